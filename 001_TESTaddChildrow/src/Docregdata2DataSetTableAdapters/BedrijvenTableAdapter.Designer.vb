@@ -1,3 +1,4 @@
+Namespace Docregdata2DataSetTableAdapters
 
 '''<summary>
 '''Represents the connection and commands used to retrieve and save data.
@@ -95,23 +96,23 @@ Public Class BedrijvenTableAdapter
         tableMapping.ColumnMappings.Add("Bedrijfsnaam", "Bedrijfsnaam")
         tableMapping.ColumnMappings.Add("Adres", "Adres")
         tableMapping.ColumnMappings.Add("Postbus", "Postbus")
-        tableMapping.ColumnMappings.Add("Postcode", "Postcode")
+        tableMapping.ColumnMappings.Add("Postcode 1", "Postcode 1")
         tableMapping.ColumnMappings.Add("Plaats", "Plaats")
         tableMapping.ColumnMappings.Add("Telefoon", "Telefoon")
         tableMapping.ColumnMappings.Add("Fax", "Fax")
-        tableMapping.ColumnMappings.Add("E-Mail", "E-Mail")
+        tableMapping.ColumnMappings.Add("Postcode 2", "Postcode 2")
         Me._adapter.TableMappings.Add(tableMapping)
         Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
         Me._adapter.DeleteCommand.Connection = Me.Connection
-        Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[Bedrijven] WHERE (([BedrijvenID] = @Original_BedrijvenID) AND ("& _ 
-            "[Bedrijfsnaam] = @Original_Bedrijfsnaam) AND ((@IsNull_Adres = 1 AND [Adres] IS "& _ 
-            "NULL) OR ([Adres] = @Original_Adres)) AND ((@IsNull_Postbus = 1 AND [Postbus] IS"& _ 
-            " NULL) OR ([Postbus] = @Original_Postbus)) AND ((@IsNull_Postcode = 1 AND [Postc"& _ 
-            "ode] IS NULL) OR ([Postcode] = @Original_Postcode)) AND ((@IsNull_Plaats = 1 AND "& _ 
-            "[Plaats] IS NULL) OR ([Plaats] = @Original_Plaats)) AND ((@IsNull_Telefoon = 1 AN"& _ 
-            "D [Telefoon] IS NULL) OR ([Telefoon] = @Original_Telefoon)) AND ((@IsNull_Fax = 1"& _ 
-            " AND [Fax] IS NULL) OR ([Fax] = @Original_Fax)) AND ((@p3 = 1 AND [E-Mail] IS NU"& _ 
-            "LL) OR ([E-Mail] = @p2)))"
+        Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[Bedrijven] WHERE (([BedrijvenID] = @Original_BedrijvenID) AND"& _ 
+            " ([Bedrijfsnaam] = @Original_Bedrijfsnaam) AND ((@IsNull_Adres = 1 AND [Adres] I"& _ 
+            "S NULL) OR ([Adres] = @Original_Adres)) AND ((@IsNull_Postbus = 1 AND [Postbus] "& _ 
+            "IS NULL) OR ([Postbus] = @Original_Postbus)) AND ((@IsNull_Postcode = 1 AND [Pos"& _ 
+            "tcode 1] IS NULL) OR ([Postcode 1] = @Original_Postcode)) AND ((@IsNull_Plaats ="& _ 
+            " 1 AND [Plaats] IS NULL) OR ([Plaats] = @Original_Plaats)) AND ((@IsNull_Telefoo"& _ 
+            "n = 1 AND [Telefoon] IS NULL) OR ([Telefoon] = @Original_Telefoon)) AND ((@IsNul"& _ 
+            "l_Fax = 1 AND [Fax] IS NULL) OR ([Fax] = @Original_Fax)) AND ((@p3 = 1 AND [Post"& _ 
+            "code 2] IS NULL) OR ([Postcode 2] = @p2)))"
         Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
         Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_BedrijvenID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "BedrijvenID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Bedrijfsnaam", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Bedrijfsnaam", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
@@ -119,79 +120,79 @@ Public Class BedrijvenTableAdapter
         Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Adres", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Adres", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_Postbus", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Postbus", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
         Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Postbus", Global.System.Data.SqlDbType.NChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Postbus", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
-        Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_Postcode", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Postcode", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
-        Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Postcode", Global.System.Data.SqlDbType.NChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Postcode", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+        Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_Postcode", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Postcode 1", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+        Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Postcode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Postcode 1", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_Plaats", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Plaats", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
         Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Plaats", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Plaats", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_Telefoon", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Telefoon", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
         Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Telefoon", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Telefoon", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_Fax", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Fax", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
         Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Fax", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Fax", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
-        Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@p3", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "E-Mail", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
-        Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@p2", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "E-Mail", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+        Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@p3", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Postcode 2", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+        Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@p2", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Postcode 2", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
         Me._adapter.InsertCommand.Connection = Me.Connection
-        Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[Bedrijven] ([Bedrijfsnaam], [Adres], [Postbus], [Postcode], [P"& _ 
-            "laats], [Telefoon], [Fax], [E-Mail]) VALUES (@Bedrijfsnaam, @Adres, @Postbus, @P"& _ 
-            "ostcode, @Plaats, @Telefoon, @Fax, @p1);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT "& _ 
-            "BedrijvenID, Bedrijfsnaam, Adres, Postbus, Postcode, Plaats, Telefoon, Fax, [E-M"& _ 
-            "ail] FROM Bedrijven WHERE (BedrijvenID = SCOPE_IDENTITY())"
+        Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[Bedrijven] ([Bedrijfsnaam], [Adres], [Postbus], [Postcode 1],"& _ 
+            " [Plaats], [Telefoon], [Fax], [Postcode 2]) VALUES (@Bedrijfsnaam, @Adres, @Post"& _ 
+            "bus, @Postcode, @Plaats, @Telefoon, @Fax, @p1);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT BedrijvenID, Bedrijfsnaa"& _ 
+            "m, Adres, Postbus, [Postcode 1], Plaats, Telefoon, Fax, [Postcode 2] FROM Bedrij"& _ 
+            "ven WHERE (BedrijvenID = SCOPE_IDENTITY())"
         Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
         Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Bedrijfsnaam", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Bedrijfsnaam", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Adres", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Adres", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Postbus", Global.System.Data.SqlDbType.NChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Postbus", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-        Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Postcode", Global.System.Data.SqlDbType.NChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Postcode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+        Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Postcode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Postcode 1", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Plaats", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Plaats", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Telefoon", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Telefoon", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Fax", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Fax", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-        Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@p1", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "E-Mail", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+        Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@p1", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Postcode 2", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
         Me._adapter.UpdateCommand.Connection = Me.Connection
-        Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[Bedrijven] SET [Bedrijfsnaam] = @Bedrijfsnaam, [Adres] = @Adres, [P"& _ 
-            "ostbus] = @Postbus, [Postcode] = @Postcode, [Plaats] = @Plaats, [Telefoon] = @Te"& _ 
-            "lefoon, [Fax] = @Fax, [E-Mail] = @p1 WHERE (([BedrijvenID] = @Original_BedrijvenI"& _ 
-            "D) AND ([Bedrijfsnaam] = @Original_Bedrijfsnaam) AND ((@IsNull_Adres = 1 AND [Ad"& _ 
-            "res] IS NULL) OR ([Adres] = @Original_Adres)) AND ((@IsNull_Postbus = 1 AND [Pos"& _ 
-            "tbus] IS NULL) OR ([Postbus] = @Original_Postbus)) AND ((@IsNull_Postcode = 1 AN"& _ 
-            "D [Postcode] IS NULL) OR ([Postcode] = @Original_Postcode)) AND ((@IsNull_Plaats "& _ 
-            "= 1 AND [Plaats] IS NULL) OR ([Plaats] = @Original_Plaats)) AND ((@IsNull_Telefoo"& _ 
-            "n = 1 AND [Telefoon] IS NULL) OR ([Telefoon] = @Original_Telefoon)) AND ((@IsNull"& _ 
-            "_Fax = 1 AND [Fax] IS NULL) OR ([Fax] = @Original_Fax)) AND ((@p3 = 1 AND [E-Mai"& _ 
-            "l] IS NULL) OR ([E-Mail] = @p2)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT BedrijvenI"& _ 
-            "D, Bedrijfsnaam, Adres, Postbus, Postcode, Plaats, Telefoon, Fax, [E-Mail] FROM "& _ 
-            "Bedrijven WHERE (BedrijvenID = @BedrijvenID)"
+        Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[Bedrijven] SET [Bedrijfsnaam] = @Bedrijfsnaam, [Adres] = @Adres, ["& _ 
+            "Postbus] = @Postbus, [Postcode 1] = @Postcode, [Plaats] = @Plaats, [Telefoon] = "& _ 
+            "@Telefoon, [Fax] = @Fax, [Postcode 2] = @p1 WHERE (([BedrijvenID] = @Original_Be"& _ 
+            "drijvenID) AND ([Bedrijfsnaam] = @Original_Bedrijfsnaam) AND ((@IsNull_Adres = 1"& _ 
+            " AND [Adres] IS NULL) OR ([Adres] = @Original_Adres)) AND ((@IsNull_Postbus = 1 "& _ 
+            "AND [Postbus] IS NULL) OR ([Postbus] = @Original_Postbus)) AND ((@IsNull_Postcod"& _ 
+            "e = 1 AND [Postcode 1] IS NULL) OR ([Postcode 1] = @Original_Postcode)) AND ((@I"& _ 
+            "sNull_Plaats = 1 AND [Plaats] IS NULL) OR ([Plaats] = @Original_Plaats)) AND ((@"& _ 
+            "IsNull_Telefoon = 1 AND [Telefoon] IS NULL) OR ([Telefoon] = @Original_Telefoon)"& _ 
+            ") AND ((@IsNull_Fax = 1 AND [Fax] IS NULL) OR ([Fax] = @Original_Fax)) AND ((@p3"& _ 
+            " = 1 AND [Postcode 2] IS NULL) OR ([Postcode 2] = @p2)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT BedrijvenID, B"& _ 
+            "edrijfsnaam, Adres, Postbus, [Postcode 1], Plaats, Telefoon, Fax, [Postcode 2] F"& _ 
+            "ROM Bedrijven WHERE (BedrijvenID = @BedrijvenID)"
         Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Bedrijfsnaam", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Bedrijfsnaam", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Adres", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Adres", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Postbus", Global.System.Data.SqlDbType.NChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Postbus", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Postcode", Global.System.Data.SqlDbType.NChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Postcode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Postcode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Postcode 1", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Plaats", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Plaats", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Telefoon", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Telefoon", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Fax", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Fax", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
-        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@p1", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "E-Mail", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@p1", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Postcode 2", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_BedrijvenID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "BedrijvenID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Bedrijfsnaam", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Bedrijfsnaam", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_Adres", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Adres", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Adres", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Adres", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_Postbus", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Postbus", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Postbus", Global.System.Data.SqlDbType.NChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Postbus", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
-        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_Postcode", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Postcode", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
-        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Postcode", Global.System.Data.SqlDbType.NChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Postcode", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_Postcode", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Postcode 1", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Postcode", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Postcode 1", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_Plaats", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Plaats", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Plaats", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Plaats", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_Telefoon", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Telefoon", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Telefoon", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Telefoon", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_Fax", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Fax", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Fax", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Fax", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
-        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@p3", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "E-Mail", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
-        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@p2", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "E-Mail", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@p3", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Postcode 2", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+        Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@p2", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Postcode 2", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
         Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@BedrijvenID", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "BedrijvenID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub InitConnection()
         Me._connection = New Global.System.Data.SqlClient.SqlConnection()
-        Me._connection.ConnectionString = My.MySettings.Default.DocRegDataConnectionString
+        Me._connection.ConnectionString = My.MySettings.Default.Docregdata2ConnectionString
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -199,15 +200,15 @@ Public Class BedrijvenTableAdapter
         Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
         Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
         Me._commandCollection(0).Connection = Me.Connection
-        Me._commandCollection(0).CommandText = "SELECT BedrijvenID, Bedrijfsnaam, Adres, Postbus, Postcode, Plaats, Telefoon, Fax"& _ 
-            ", [E-Mail] FROM dbo.Bedrijven"
+        Me._commandCollection(0).CommandText = "SELECT BedrijvenID, Bedrijfsnaam, Adres, Postbus, [Postcode 1], Plaats, Telefoon"& _ 
+            ", Fax, [Postcode 2] FROM dbo.Bedrijven"
         Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
      Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
-    Public Overridable Overloads Function Fill(ByVal dataTable As DocRegDataDataSet.BedrijvenDataTable) As Integer
+    Public Overridable Overloads Function Fill(ByVal dataTable As Global.TESTaddChildrow.Docregdata2DataSet.BedrijvenDataTable) As Integer
         Me.Adapter.SelectCommand = Me.CommandCollection(0)
         If (Me.ClearBeforeFill = true) Then
             dataTable.Clear
@@ -219,22 +220,22 @@ Public Class BedrijvenTableAdapter
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
      Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
-    Public Overridable Overloads Function [GetData]() As DocRegDataDataSet.BedrijvenDataTable
+    Public Overridable Overloads Function [GetData]() As Global.TESTaddChildrow.Docregdata2DataSet.BedrijvenDataTable
         Me.Adapter.SelectCommand = Me.CommandCollection(0)
-        Dim dataTable As DocRegDataDataSet.BedrijvenDataTable = New DocRegDataDataSet.BedrijvenDataTable()
+        Dim dataTable As Global.TESTaddChildrow.Docregdata2DataSet.BedrijvenDataTable = New Global.TESTaddChildrow.Docregdata2DataSet.BedrijvenDataTable()
         Me.Adapter.Fill(dataTable)
         Return dataTable
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-    Public Overridable Overloads Function Update(ByVal dataTable As DocRegDataDataSet.BedrijvenDataTable) As Integer
+    Public Overridable Overloads Function Update(ByVal dataTable As Global.TESTaddChildrow.Docregdata2DataSet.BedrijvenDataTable) As Integer
         Return Me.Adapter.Update(dataTable)
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-    Public Overridable Overloads Function Update(ByVal dataSet As DocRegDataDataSet) As Integer
+    Public Overridable Overloads Function Update(ByVal dataSet As Global.TESTaddChildrow.Docregdata2DataSet) As Integer
         Return Me.Adapter.Update(dataSet, "Bedrijven")
     End Function
     
@@ -498,3 +499,4 @@ Public Class BedrijvenTableAdapter
         End Try
     End Function
 End Class
+End Namespace

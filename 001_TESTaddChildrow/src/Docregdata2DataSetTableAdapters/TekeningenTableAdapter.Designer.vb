@@ -1,4 +1,4 @@
-Namespace Testdocregdata2DataSetTableAdapters
+Namespace Docregdata2DataSetTableAdapters
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
@@ -126,14 +126,16 @@ Namespace Testdocregdata2DataSetTableAdapters
             tableMapping.ColumnMappings.Add("Bladnummer", "Bladnummer")
             tableMapping.ColumnMappings.Add("BedrijvenID", "BedrijvenID")
             tableMapping.ColumnMappings.Add("Werknummer", "Werknummer")
+            tableMapping.ColumnMappings.Add("Tekenkastnr", "Tekenkastnr")
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand
             Me._adapter.DeleteCommand.Connection = Me.Connection
             Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[Tekeningen] WHERE (([TekeningID] = @Original_TekeningID) AND "& _ 
-                "([Naam] = @Original_Naam) AND ((@IsNull_Bladnummer = 1 AND [Bladnummer] IS NULL"& _ 
-                ") OR ([Bladnummer] = @Original_Bladnummer)) AND ([BedrijvenID] = @Original_Bed"& _ 
-                "rijvenID) AND ((@IsNull_Werknummer = 1 AND [Werknummer] IS NULL) OR ([Werknumme"& _ 
-                "r] = @Original_Werknummer)))"
+                "([Naam] = @Original_Naam) AND ((@IsNull_Bladnummer = 1 AND [Bladnummer] IS NULL)"& _ 
+                " OR ([Bladnummer] = @Original_Bladnummer)) AND ([BedrijvenID] = @Original_Bedrij"& _ 
+                "venID) AND ((@IsNull_Werknummer = 1 AND [Werknummer] IS NULL) OR ([Werknummer] ="& _ 
+                " @Original_Werknummer)) AND ((@IsNull_Tekenkastnr = 1 AND [Tekenkastnr] IS NULL)"& _ 
+                " OR ([Tekenkastnr] = @Original_Tekenkastnr)))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_TekeningID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TekeningID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Naam", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Naam", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
@@ -142,31 +144,37 @@ Namespace Testdocregdata2DataSetTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_BedrijvenID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "BedrijvenID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_Werknummer", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Werknummer", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Werknummer", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Werknummer", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_Tekenkastnr", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Tekenkastnr", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Tekenkastnr", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Tekenkastnr", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[Tekeningen] ([Naam], [Bladnummer], [BedrijvenID], [Werknummer]"& _ 
-                ") VALUES (@Naam, @Bladnummer, @BedrijvenID, @Werknummer);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "SELECT TekeningID, Naam, Bladnummer, BedrijvenID, Werknummer FROM Tekeningen WHE"& _ 
-                "RE (TekeningID = SCOPE_IDENTITY())"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[Tekeningen] ([Naam], [Bladnummer], [BedrijvenID], [Werknummer"& _ 
+                "], [Tekenkastnr]) VALUES (@Naam, @Bladnummer, @BedrijvenID, @Werknummer, @Tekenk"& _ 
+                "astnr);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT TekeningID, Naam, Bladnummer, BedrijvenID, Werknummer, Tekenkast"& _ 
+                "nr FROM Tekeningen WHERE (TekeningID = SCOPE_IDENTITY())"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Naam", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Naam", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Bladnummer", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Bladnummer", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@BedrijvenID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "BedrijvenID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Werknummer", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Werknummer", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Tekenkastnr", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Tekenkastnr", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[Tekeningen] SET [Naam] = @Naam, [Bladnummer] = @Bladnummer, [Bedrij"& _ 
-                "venID] = @BedrijvenID, [Werknummer] = @Werknummer WHERE (([TekeningID] = @Origin"& _ 
-                "al_TekeningID) AND ([Naam] = @Original_Naam) AND ((@IsNull_Bladnummer = 1 AND [B"& _ 
-                "ladnummer] IS NULL) OR ([Bladnummer] = @Original_Bladnummer)) AND ([BedrijvenID]"& _ 
-                " = @Original_BedrijvenID) AND ((@IsNull_Werknummer = 1 AND [Werknummer] IS NULL)"& _ 
-                " OR ([Werknummer] = @Original_Werknummer)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT TekeningID, Naam, Bladnummer,"& _ 
-                " BedrijvenID, Werknummer FROM Tekeningen WHERE (TekeningID = @TekeningID)"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[Tekeningen] SET [Naam] = @Naam, [Bladnummer] = @Bladnummer, [Bedri"& _ 
+                "jvenID] = @BedrijvenID, [Werknummer] = @Werknummer, [Tekenkastnr] = @Tekenkastnr"& _ 
+                " WHERE (([TekeningID] = @Original_TekeningID) AND ([Naam] = @Original_Naam) AND "& _ 
+                "((@IsNull_Bladnummer = 1 AND [Bladnummer] IS NULL) OR ([Bladnummer] = @Original_"& _ 
+                "Bladnummer)) AND ([BedrijvenID] = @Original_BedrijvenID) AND ((@IsNull_Werknumme"& _ 
+                "r = 1 AND [Werknummer] IS NULL) OR ([Werknummer] = @Original_Werknummer)) AND (("& _ 
+                "@IsNull_Tekenkastnr = 1 AND [Tekenkastnr] IS NULL) OR ([Tekenkastnr] = @Original"& _ 
+                "_Tekenkastnr)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT TekeningID, Naam, Bladnummer, BedrijvenID, Werknummer, "& _ 
+                "Tekenkastnr FROM Tekeningen WHERE (TekeningID = @TekeningID)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Naam", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Naam", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Bladnummer", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Bladnummer", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@BedrijvenID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "BedrijvenID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Werknummer", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Werknummer", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Tekenkastnr", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Tekenkastnr", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_TekeningID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TekeningID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Naam", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Naam", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_Bladnummer", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Bladnummer", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
@@ -174,28 +182,37 @@ Namespace Testdocregdata2DataSetTableAdapters
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_BedrijvenID", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "BedrijvenID", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_Werknummer", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Werknummer", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Werknummer", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Werknummer", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_Tekenkastnr", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Tekenkastnr", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Tekenkastnr", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Tekenkastnr", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TekeningID", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "TekeningID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitConnection()
             Me._connection = New Global.System.Data.SqlClient.SqlConnection
-            Me._connection.ConnectionString = My.MySettings.Default.Test_sqlexpress_docregdata2ConnectionString
+            Me._connection.ConnectionString = My.MySettings.Default.Docregdata2ConnectionString
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitCommandCollection()
-            Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
+            Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(1) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT TekeningID, Naam, Bladnummer, BedrijvenID, Werknummer FROM dbo.Tekeningen"
+            Me._commandCollection(0).CommandText = "SELECT TekeningID, Naam, Bladnummer, BedrijvenID, Werknummer, Tekenkastnr FROM d"& _ 
+                "bo.Tekeningen"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand
+            Me._commandCollection(1).Connection = Me.Connection
+            Me._commandCollection(1).CommandText = "SELECT TekeningID, Naam, Bladnummer, BedrijvenID, Werknummer, Tekenkastnr FROM d"& _ 
+                "bo.Tekeningen WHERE (Werknummer = @Werknummer)"
+            Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Werknummer", Global.System.Data.SqlDbType.NVarChar, 20, Global.System.Data.ParameterDirection.Input, 0, 0, "Werknummer", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
-        Public Overloads Overridable Function Fill(ByVal dataTable As Testdocregdata2DataSet.TekeningenDataTable) As Integer
+        Public Overloads Overridable Function Fill(ByVal dataTable As Global.TESTaddChildrow.Docregdata2DataSet.TekeningenDataTable) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
@@ -206,23 +223,40 @@ Namespace Testdocregdata2DataSetTableAdapters
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, false)>  _
+        Public Overloads Overridable Function FillBy(ByVal dataTable As Global.TESTaddChildrow.Docregdata2DataSet.TekeningenDataTable, ByVal Werknummer As String) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(1)
+            If (Werknummer Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Werknummer")
+            Else
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(Werknummer,String)
+            End If
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
-        Public Overloads Overridable Function GetData() As Testdocregdata2DataSet.TekeningenDataTable
+        Public Overloads Overridable Function GetData() As Global.TESTaddChildrow.Docregdata2DataSet.TekeningenDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            Dim dataTable As Testdocregdata2DataSet.TekeningenDataTable = New Testdocregdata2DataSet.TekeningenDataTable
+            Dim dataTable As Global.TESTaddChildrow.Docregdata2DataSet.TekeningenDataTable = New Global.TESTaddChildrow.Docregdata2DataSet.TekeningenDataTable
             Me.Adapter.Fill(dataTable)
             Return dataTable
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function Update(ByVal dataTable As Testdocregdata2DataSet.TekeningenDataTable) As Integer
+        Public Overloads Overridable Function Update(ByVal dataTable As Global.TESTaddChildrow.Docregdata2DataSet.TekeningenDataTable) As Integer
             Return Me.Adapter.Update(dataTable)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function Update(ByVal dataSet As Testdocregdata2DataSet) As Integer
+        Public Overloads Overridable Function Update(ByVal dataSet As Global.TESTaddChildrow.Docregdata2DataSet) As Integer
             Return Me.Adapter.Update(dataSet, "Tekeningen")
         End Function
         
@@ -236,145 +270,6 @@ Namespace Testdocregdata2DataSetTableAdapters
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
         Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
             Return Me.Adapter.Update(dataRows)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
-         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Delete, true)>  _
-        Public Overloads Overridable Function Delete(ByVal Original_TekeningID As Integer, ByVal Original_Naam As String, ByVal Original_Bladnummer As String, ByVal Original_BedrijvenID As Integer, ByVal Original_Werknummer As String) As Integer
-            Me.Adapter.DeleteCommand.Parameters(0).Value = CType(Original_TekeningID,Integer)
-            If (Original_Naam Is Nothing) Then
-                Throw New Global.System.ArgumentNullException("Original_Naam")
-            Else
-                Me.Adapter.DeleteCommand.Parameters(1).Value = CType(Original_Naam,String)
-            End If
-            If (Original_Bladnummer Is Nothing) Then
-                Me.Adapter.DeleteCommand.Parameters(2).Value = CType(1,Object)
-                Me.Adapter.DeleteCommand.Parameters(3).Value = Global.System.DBNull.Value
-            Else
-                Me.Adapter.DeleteCommand.Parameters(2).Value = CType(0,Object)
-                Me.Adapter.DeleteCommand.Parameters(3).Value = CType(Original_Bladnummer,String)
-            End If
-            Me.Adapter.DeleteCommand.Parameters(4).Value = CType(Original_BedrijvenID,Integer)
-            If (Original_Werknummer Is Nothing) Then
-                Me.Adapter.DeleteCommand.Parameters(5).Value = CType(1,Object)
-                Me.Adapter.DeleteCommand.Parameters(6).Value = Global.System.DBNull.Value
-            Else
-                Me.Adapter.DeleteCommand.Parameters(5).Value = CType(0,Object)
-                Me.Adapter.DeleteCommand.Parameters(6).Value = CType(Original_Werknummer,String)
-            End If
-            Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.DeleteCommand.Connection.State
-            If ((Me.Adapter.DeleteCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
-                        <> Global.System.Data.ConnectionState.Open) Then
-                Me.Adapter.DeleteCommand.Connection.Open
-            End If
-            Try 
-                Dim returnValue As Integer = Me.Adapter.DeleteCommand.ExecuteNonQuery
-                Return returnValue
-            Finally
-                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
-                    Me.Adapter.DeleteCommand.Connection.Close
-                End If
-            End Try
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
-         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Insert, true)>  _
-        Public Overloads Overridable Function Insert(ByVal Naam As String, ByVal Bladnummer As String, ByVal BedrijvenID As Integer, ByVal Werknummer As String) As Integer
-            If (Naam Is Nothing) Then
-                Throw New Global.System.ArgumentNullException("Naam")
-            Else
-                Me.Adapter.InsertCommand.Parameters(0).Value = CType(Naam,String)
-            End If
-            If (Bladnummer Is Nothing) Then
-                Me.Adapter.InsertCommand.Parameters(1).Value = Global.System.DBNull.Value
-            Else
-                Me.Adapter.InsertCommand.Parameters(1).Value = CType(Bladnummer,String)
-            End If
-            Me.Adapter.InsertCommand.Parameters(2).Value = CType(BedrijvenID,Integer)
-            If (Werknummer Is Nothing) Then
-                Me.Adapter.InsertCommand.Parameters(3).Value = Global.System.DBNull.Value
-            Else
-                Me.Adapter.InsertCommand.Parameters(3).Value = CType(Werknummer,String)
-            End If
-            Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.InsertCommand.Connection.State
-            If ((Me.Adapter.InsertCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
-                        <> Global.System.Data.ConnectionState.Open) Then
-                Me.Adapter.InsertCommand.Connection.Open
-            End If
-            Try 
-                Dim returnValue As Integer = Me.Adapter.InsertCommand.ExecuteNonQuery
-                Return returnValue
-            Finally
-                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
-                    Me.Adapter.InsertCommand.Connection.Close
-                End If
-            End Try
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
-         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, true)>  _
-        Public Overloads Overridable Function Update(ByVal Naam As String, ByVal Bladnummer As String, ByVal BedrijvenID As Integer, ByVal Werknummer As String, ByVal Original_TekeningID As Integer, ByVal Original_Naam As String, ByVal Original_Bladnummer As String, ByVal Original_BedrijvenID As Integer, ByVal Original_Werknummer As String, ByVal TekeningID As Integer) As Integer
-            If (Naam Is Nothing) Then
-                Throw New Global.System.ArgumentNullException("Naam")
-            Else
-                Me.Adapter.UpdateCommand.Parameters(0).Value = CType(Naam,String)
-            End If
-            If (Bladnummer Is Nothing) Then
-                Me.Adapter.UpdateCommand.Parameters(1).Value = Global.System.DBNull.Value
-            Else
-                Me.Adapter.UpdateCommand.Parameters(1).Value = CType(Bladnummer,String)
-            End If
-            Me.Adapter.UpdateCommand.Parameters(2).Value = CType(BedrijvenID,Integer)
-            If (Werknummer Is Nothing) Then
-                Me.Adapter.UpdateCommand.Parameters(3).Value = Global.System.DBNull.Value
-            Else
-                Me.Adapter.UpdateCommand.Parameters(3).Value = CType(Werknummer,String)
-            End If
-            Me.Adapter.UpdateCommand.Parameters(4).Value = CType(Original_TekeningID,Integer)
-            If (Original_Naam Is Nothing) Then
-                Throw New Global.System.ArgumentNullException("Original_Naam")
-            Else
-                Me.Adapter.UpdateCommand.Parameters(5).Value = CType(Original_Naam,String)
-            End If
-            If (Original_Bladnummer Is Nothing) Then
-                Me.Adapter.UpdateCommand.Parameters(6).Value = CType(1,Object)
-                Me.Adapter.UpdateCommand.Parameters(7).Value = Global.System.DBNull.Value
-            Else
-                Me.Adapter.UpdateCommand.Parameters(6).Value = CType(0,Object)
-                Me.Adapter.UpdateCommand.Parameters(7).Value = CType(Original_Bladnummer,String)
-            End If
-            Me.Adapter.UpdateCommand.Parameters(8).Value = CType(Original_BedrijvenID,Integer)
-            If (Original_Werknummer Is Nothing) Then
-                Me.Adapter.UpdateCommand.Parameters(9).Value = CType(1,Object)
-                Me.Adapter.UpdateCommand.Parameters(10).Value = Global.System.DBNull.Value
-            Else
-                Me.Adapter.UpdateCommand.Parameters(9).Value = CType(0,Object)
-                Me.Adapter.UpdateCommand.Parameters(10).Value = CType(Original_Werknummer,String)
-            End If
-            Me.Adapter.UpdateCommand.Parameters(11).Value = CType(TekeningID,Integer)
-            Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.UpdateCommand.Connection.State
-            If ((Me.Adapter.UpdateCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
-                        <> Global.System.Data.ConnectionState.Open) Then
-                Me.Adapter.UpdateCommand.Connection.Open
-            End If
-            Try 
-                Dim returnValue As Integer = Me.Adapter.UpdateCommand.ExecuteNonQuery
-                Return returnValue
-            Finally
-                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
-                    Me.Adapter.UpdateCommand.Connection.Close
-                End If
-            End Try
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
-         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, true)>  _
-        Public Overloads Overridable Function Update(ByVal Naam As String, ByVal Bladnummer As String, ByVal BedrijvenID As Integer, ByVal Werknummer As String, ByVal Original_TekeningID As Integer, ByVal Original_Naam As String, ByVal Original_Bladnummer As String, ByVal Original_BedrijvenID As Integer, ByVal Original_Werknummer As String) As Integer
-            Return Me.Update(Naam, Bladnummer, BedrijvenID, Werknummer, Original_TekeningID, Original_Naam, Original_Bladnummer, Original_BedrijvenID, Original_Werknummer, Original_TekeningID)
         End Function
     End Class
     

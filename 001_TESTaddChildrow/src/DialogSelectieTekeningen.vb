@@ -1,0 +1,3 @@
+Public Class DialogSelectieTekeningen
+
+End Class

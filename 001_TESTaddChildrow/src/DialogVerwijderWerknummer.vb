@@ -1,0 +1,3 @@
+Public Class DialogVerwijderWerknummer
+
+End Class
