@@ -150,10 +150,11 @@ Partial Public Class Bedrijven
 
         ' Loopen door elke rij in DataGridView.'
 
-        For i As Integer = 0 To DgrBedrijven.RowCount - 2
-            For j As Integer = 0 To DgrBedrijven.ColumnCount - 1
-                ' Row 1 holds the headers and Excel counts from 1, so grid cell (0,0) lands in A2.
-                objSheet.Cells(i + 2, j + 1) = DgrBedrijven.Item(j, i).Value.ToString
+        For i As Integer = 0 To DgrBedrijven.RowCount - 1
+            For j As Integer = 1 To DgrBedrijven.ColumnCount - 1
+                ' Row 1 holds the headers and Excel counts from 1; column 0 is the hidden BedrijvenID,
+                ' so grid cell (0,1), the first Bedrijfsnaam, lands in A2.
+                objSheet.Cells(i + 2, j) = DgrBedrijven.Item(j, i).Value.ToString
             Next
         Next
 

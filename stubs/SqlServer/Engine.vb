@@ -277,6 +277,8 @@ Partial Class Session
             p = Regex.Replace(p, "\bGETDATE\s*\(\s*\)", "strftime('%Y-%m-%d %H:%M:%f','now','localtime')", Ic)
             p = Regex.Replace(p, "\bISNULL\s*\(", "IFNULL(", Ic)
             p = Regex.Replace(p, "\bLEN\s*\(", "LENGTH(", Ic)
+            ' CONVERT(nvarchar(n), x, 105): the date as dd-mm-yyyy; x may hold one pair of brackets, as MIN(d.Datum).
+            p = Regex.Replace(p, "\bCONVERT\s*\(\s*n?varchar\s*\(\s*\d+\s*\)\s*,\s*([^,()]+(?:\([^()]*\))?)\s*,\s*105\s*\)", "strftime('%d-%m-%Y', $1)", Ic)
             p = Regex.Replace(p, "\bWITH\s*\(\s*NOLOCK\s*\)", "", Ic)
             p = Regex.Replace(p, "\bCOLLATE\s+\w+", "COLLATE NOCASE", Ic)
             p = Regex.Replace(p, "\b(NON)?CLUSTERED\b", "", Ic)

@@ -1,7 +1,7 @@
 ' Test helpers: the SQL Server stand-in started once for the run on a new database made from the program's
 ' schema script, each test on its own UI thread (so it gets its own default form instances), and a timer that
 ' answers the message boxes and dialogs that a job opens.
-Public Module Harness
+Friend Module Harness
 
     Private server As Process
     Private ReadOnly serverLock As New Object
@@ -30,7 +30,12 @@ Public Module Harness
             Dim exe = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SqlServerStandIn.exe")
             Dim db = Path.Combine(NewFolder(), "docregdata2.db")
             Dim schema = Path.Combine(RepoRoot, "001_TESTaddChildrow", "src", "Database", "Docregdata2.sql")
-            Dim info As New ProcessStartInfo("mono", String.Format("""{0}"" ""{1}"" ""{2}"" 14330", exe, db, schema))
+            ' A free port, so that a test run does not meet a stand-in that is already running.
+            Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+            probe.Start()
+            Dim port = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+            probe.Stop()
+            Dim info As New ProcessStartInfo("mono", String.Format("""{0}"" ""{1}"" ""{2}"" {3}", exe, db, schema, port))
             info.UseShellExecute = False
             info.RedirectStandardOutput = True
             server = Process.Start(info)
@@ -42,7 +47,7 @@ Public Module Harness
             Dim config = Configuration.ConfigurationManager.OpenExeConfiguration(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TESTaddChildrow.exe"))
             For Each setting As Configuration.ConnectionStringSettings In config.ConnectionStrings.ConnectionStrings
                 If setting.Name.StartsWith("TESTaddChildrow.My.MySettings.") Then
-                    Global.TESTaddChildrow.My.MySettings.Default(setting.Name.Substring(30)) = setting.ConnectionString
+                    Global.TESTaddChildrow.My.MySettings.Default(setting.Name.Substring(30)) = setting.ConnectionString.Replace(",14330;", "," & port & ";")
                 End If
             Next
             ' The program has no screen for users: the first one is added as the README adds it.
@@ -80,18 +85,29 @@ Public Module Harness
         If failure IsNot Nothing Then failure.Throw()
     End Sub
 
-    ' Runs action while each modal window it opens is answered with the next answer (OK when none is left).
+    ' Runs action while each modal window it opens is answered in turn: a DialogResult is set on it, an
+    ' Action(Of Form) does what the user does in it (and closes it); OK when no answer is left.
     ' Returns the message boxes' texts and the dialogs' names, in order.
-    Public Function Answering(action As Action, ParamArray answers As DialogResult()) As List(Of String)
+    Public Function Answering(action As Action, ParamArray answers As Object()) As List(Of String)
         Dim seen As New List(Of String)
-        Dim queue As New Queue(Of DialogResult)(answers)
+        Dim queue As New Queue(Of Object)(answers)
+        Dim answered As New HashSet(Of Form)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
-                                   For Each window In Application.OpenForms.Cast(Of Form).ToList()
-                                       If window.Modal AndAlso window.Visible AndAlso window.DialogResult = DialogResult.None Then
+                                   Dim open = Application.OpenForms.Cast(Of Form).ToList()
+                                   answered.RemoveWhere(Function(w) Not w.Visible OrElse Not open.Contains(w))
+                                   For Each window In open
+                                       If window.Modal AndAlso window.Visible AndAlso answered.Add(window) Then
                                            Dim text = window.GetType().GetField("msgbox_text", flags)
                                            seen.Add(If(text Is Nothing, window.Name, CStr(text.GetValue(window))))
-                                           window.DialogResult = If(queue.Count > 0, queue.Dequeue(), DialogResult.OK)
+                                           Dim answer = If(queue.Count > 0, queue.Dequeue(), DialogResult.OK)
+                                           ' Mono keeps a dialog's last DialogResult when it is shown again.
+                                           window.DialogResult = DialogResult.None
+                                           If TypeOf answer Is Action(Of Form) Then
+                                               CType(answer, Action(Of Form))(window)
+                                           Else
+                                               window.DialogResult = CType(answer, DialogResult)
+                                           End If
                                        End If
                                    Next
                                End Sub
@@ -106,13 +122,81 @@ Public Module Harness
     End Function
 
     ' Clicks a button (or menu item) as the user would, whether or not its form is shown.
-    Public Function Click(control As Object, ParamArray answers As DialogResult()) As List(Of String)
-        Return Answering(Sub() control.GetType().GetMethod("OnClick", flags, Nothing, {GetType(EventArgs)}, Nothing).Invoke(control, {EventArgs.Empty}), answers)
+    Public Sub Press(control As Object)
+        control.GetType().GetMethod("OnClick", flags, Nothing, {GetType(EventArgs)}, Nothing).Invoke(control, {EventArgs.Empty})
+    End Sub
+
+    ' Clicks and answers what the click opens (see Answering).
+    Public Function Click(control As Object, ParamArray answers As Object()) As List(Of String)
+        Return Answering(Sub() Press(control), answers)
     End Function
 
     ' Calls one of a form's own event handlers by name.
-    Public Function Handle(form As Object, handler As String, args As EventArgs, ParamArray answers As DialogResult()) As List(Of String)
+    Public Function Handle(form As Object, handler As String, args As EventArgs, ParamArray answers As Object()) As List(Of String)
         Return Answering(Sub() form.GetType().GetMethod(handler, flags).Invoke(form, {form, args}), answers)
+    End Function
+
+    ' The program's default form instances (My.Forms) on this thread.
+    Public ReadOnly Property Forms As Global.TESTaddChildrow.My.MyProject.MyForms
+        Get
+            Return Global.TESTaddChildrow.My.MyProject.Forms
+        End Get
+    End Property
+
+    ' A new werk with its project folder, added on the Instellingen screen (J18) as the user adds one;
+    ' returns its number. Werk numbers are kept the same length, as the login screen finds a werk's
+    ' folder by a substring match.
+    Public Function NewWerk(Optional ByRef folder As String = Nothing) As String
+        Dim nummer = "W" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        folder = NewFolder()
+        Dim settings = Forms.FrmInstellingen
+        settings.Show()
+        settings.TxtWerknummer.Text = nummer
+        settings.TxtOmschrijving.Text = "Werk " & nummer
+        settings.TxtPlaats.Text = "Utrecht"
+        settings.TxtArchitect.Text = "Architectenbureau"
+        settings.TxtConstructeur.Text = "Constructiebureau"
+        settings.TxtProjectDirectory.Text = folder
+        Click(settings.BtnDirectoryOpslaan)
+        settings.Hide()
+        Return nummer
+    End Function
+
+    ' The login screen shown with the werk chosen, as the other screens read it from there.
+    Public Sub ChooseWerk(nummer As String)
+        Dim login = Forms.FrmInlogscherm
+        login.Show()
+        login.CmbWerknummer.SelectedValue = nummer
+    End Sub
+
+    ' A new company, added through Bedrijven's Nieuw button and FrmBedrijf (J5); returns its id.
+    Public Function NewCompany(naam As String) As Integer
+        Dim list = Forms.Bedrijven
+        list.Show()
+        Click(list.BtnNieuw, New Action(Of Form)(Sub(dialog)
+                                                     Dim company = CType(dialog, Global.TESTaddChildrow.FrmBedrijf)
+                                                     company.TxtBedrijfsNaam.Text = naam
+                                                     company.TxtPlaats.Text = "Amersfoort"
+                                                     Press(company.BtnOK)
+                                                 End Sub))
+        list.Hide()
+        Return CInt(Sql("SELECT BedrijvenID FROM Bedrijven WHERE Bedrijfsnaam = @p0", naam).Rows(0)(0))
+    End Function
+
+    ' A new drawing of the chosen werk with its first date and status, added on FrmNieuweTekening (J9).
+    Public Function NewDrawing(bedrijvenID As Integer, bladnummer As String, naam As String, datum As Date, status As String) As Integer
+        Dim screen = Forms.FrmNieuweTekening
+        screen.Show()
+        screen.BedrijfsnaamComboBoxNieuw.SelectedValue = bedrijvenID
+        screen.TxtBladnummer.Text = bladnummer
+        screen.TxtNaam.Text = naam
+        screen.TxtTekenkastnr.Text = "7"
+        screen.DateTimePickerNieuw.Value = datum
+        screen.DtpBinnenkomstNieuw.Value = datum
+        screen.CmbNieuweStatusTekening.SelectedItem = status
+        Click(screen.BtnOpslaanNieuw)
+        screen.Hide()
+        Return CInt(Sql("SELECT TekeningID FROM Tekeningen WHERE Bladnummer = @p0", bladnummer).Rows(0)(0))
     End Function
 
 End Module

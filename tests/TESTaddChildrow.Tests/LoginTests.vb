@@ -2,13 +2,17 @@
 Public Class LoginTests
 
     <Fact>
-    Public Sub StartFillsWerkenAndGebruikersAndShowsTheProjectFolder()
+    Public Sub StartFillsTheListsAndShowsTheChosenWerkWithItsFolder()
         OnUiThread(Sub()
-                       Sql("INSERT INTO Werken (Werknummer, Werkomschrijving, Plaats) VALUES ('J1-01', 'Kantoor', 'Utrecht')")
-                       Dim login = Global.TESTaddChildrow.My.MyProject.Forms.FrmInlogscherm
+                       Dim folder As String = Nothing
+                       Dim werk = NewWerk(folder)
+                       Dim login = Forms.FrmInlogscherm
                        login.Show()
                        Assert.Contains("beheerder", login.GebruikersnaamComboBox.Items.Cast(Of DataRowView).Select(Function(r) CStr(r("Gebruikersnaam"))))
-                       Assert.Contains("J1-01", login.CmbWerknummer.Items.Cast(Of DataRowView).Select(Function(r) CStr(r("Werknummer"))))
+                       login.CmbWerknummer.SelectedValue = werk
+                       Assert.Equal("Werk " & werk, login.WerkomschrijvingTextBox.Text)
+                       Assert.Equal("Architectenbureau", login.ArchitectTextBox.Text)
+                       Assert.Equal(folder, login.txtProjectdir.Text)
                    End Sub)
     End Sub
 

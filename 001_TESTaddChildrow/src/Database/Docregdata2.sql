@@ -176,16 +176,16 @@ BEGIN
     DELETE FROM dbo.Tekeningenlijst;
     INSERT INTO dbo.Tekeningenlijst (Bedrijfsnaam, Bladnr, Naam, Datum1, Datum2, Datum3, Datum4, Datum5, Datum6, Datum7, Datum8, Datum9, Datum10, Status, Tekenkastnr)
     SELECT b.Bedrijfsnaam, t.Bladnummer, t.Naam,
-        (SELECT MIN(d.Datum) FROM dbo.Datums d WHERE d.TekeningID = t.TekeningID AND (SELECT COUNT(*) FROM dbo.Datums e WHERE e.TekeningID = t.TekeningID AND e.Datum < d.Datum) = 0),
-        (SELECT MIN(d.Datum) FROM dbo.Datums d WHERE d.TekeningID = t.TekeningID AND (SELECT COUNT(*) FROM dbo.Datums e WHERE e.TekeningID = t.TekeningID AND e.Datum < d.Datum) = 1),
-        (SELECT MIN(d.Datum) FROM dbo.Datums d WHERE d.TekeningID = t.TekeningID AND (SELECT COUNT(*) FROM dbo.Datums e WHERE e.TekeningID = t.TekeningID AND e.Datum < d.Datum) = 2),
-        (SELECT MIN(d.Datum) FROM dbo.Datums d WHERE d.TekeningID = t.TekeningID AND (SELECT COUNT(*) FROM dbo.Datums e WHERE e.TekeningID = t.TekeningID AND e.Datum < d.Datum) = 3),
-        (SELECT MIN(d.Datum) FROM dbo.Datums d WHERE d.TekeningID = t.TekeningID AND (SELECT COUNT(*) FROM dbo.Datums e WHERE e.TekeningID = t.TekeningID AND e.Datum < d.Datum) = 4),
-        (SELECT MIN(d.Datum) FROM dbo.Datums d WHERE d.TekeningID = t.TekeningID AND (SELECT COUNT(*) FROM dbo.Datums e WHERE e.TekeningID = t.TekeningID AND e.Datum < d.Datum) = 5),
-        (SELECT MIN(d.Datum) FROM dbo.Datums d WHERE d.TekeningID = t.TekeningID AND (SELECT COUNT(*) FROM dbo.Datums e WHERE e.TekeningID = t.TekeningID AND e.Datum < d.Datum) = 6),
-        (SELECT MIN(d.Datum) FROM dbo.Datums d WHERE d.TekeningID = t.TekeningID AND (SELECT COUNT(*) FROM dbo.Datums e WHERE e.TekeningID = t.TekeningID AND e.Datum < d.Datum) = 7),
-        (SELECT MIN(d.Datum) FROM dbo.Datums d WHERE d.TekeningID = t.TekeningID AND (SELECT COUNT(*) FROM dbo.Datums e WHERE e.TekeningID = t.TekeningID AND e.Datum < d.Datum) = 8),
-        (SELECT MIN(d.Datum) FROM dbo.Datums d WHERE d.TekeningID = t.TekeningID AND (SELECT COUNT(*) FROM dbo.Datums e WHERE e.TekeningID = t.TekeningID AND e.Datum < d.Datum) = 9),
+        (SELECT CONVERT(nvarchar(10), MIN(d.Datum), 105) FROM dbo.Datums d WHERE d.TekeningID = t.TekeningID AND (SELECT COUNT(*) FROM dbo.Datums e WHERE e.TekeningID = t.TekeningID AND e.Datum < d.Datum) = 0),
+        (SELECT CONVERT(nvarchar(10), MIN(d.Datum), 105) FROM dbo.Datums d WHERE d.TekeningID = t.TekeningID AND (SELECT COUNT(*) FROM dbo.Datums e WHERE e.TekeningID = t.TekeningID AND e.Datum < d.Datum) = 1),
+        (SELECT CONVERT(nvarchar(10), MIN(d.Datum), 105) FROM dbo.Datums d WHERE d.TekeningID = t.TekeningID AND (SELECT COUNT(*) FROM dbo.Datums e WHERE e.TekeningID = t.TekeningID AND e.Datum < d.Datum) = 2),
+        (SELECT CONVERT(nvarchar(10), MIN(d.Datum), 105) FROM dbo.Datums d WHERE d.TekeningID = t.TekeningID AND (SELECT COUNT(*) FROM dbo.Datums e WHERE e.TekeningID = t.TekeningID AND e.Datum < d.Datum) = 3),
+        (SELECT CONVERT(nvarchar(10), MIN(d.Datum), 105) FROM dbo.Datums d WHERE d.TekeningID = t.TekeningID AND (SELECT COUNT(*) FROM dbo.Datums e WHERE e.TekeningID = t.TekeningID AND e.Datum < d.Datum) = 4),
+        (SELECT CONVERT(nvarchar(10), MIN(d.Datum), 105) FROM dbo.Datums d WHERE d.TekeningID = t.TekeningID AND (SELECT COUNT(*) FROM dbo.Datums e WHERE e.TekeningID = t.TekeningID AND e.Datum < d.Datum) = 5),
+        (SELECT CONVERT(nvarchar(10), MIN(d.Datum), 105) FROM dbo.Datums d WHERE d.TekeningID = t.TekeningID AND (SELECT COUNT(*) FROM dbo.Datums e WHERE e.TekeningID = t.TekeningID AND e.Datum < d.Datum) = 6),
+        (SELECT CONVERT(nvarchar(10), MIN(d.Datum), 105) FROM dbo.Datums d WHERE d.TekeningID = t.TekeningID AND (SELECT COUNT(*) FROM dbo.Datums e WHERE e.TekeningID = t.TekeningID AND e.Datum < d.Datum) = 7),
+        (SELECT CONVERT(nvarchar(10), MIN(d.Datum), 105) FROM dbo.Datums d WHERE d.TekeningID = t.TekeningID AND (SELECT COUNT(*) FROM dbo.Datums e WHERE e.TekeningID = t.TekeningID AND e.Datum < d.Datum) = 8),
+        (SELECT CONVERT(nvarchar(10), MIN(d.Datum), 105) FROM dbo.Datums d WHERE d.TekeningID = t.TekeningID AND (SELECT COUNT(*) FROM dbo.Datums e WHERE e.TekeningID = t.TekeningID AND e.Datum < d.Datum) = 9),
         (SELECT s.StatusNaam FROM dbo.Status s WHERE s.StatusID = (SELECT MAX(s2.StatusID) FROM dbo.Status s2 JOIN dbo.Datums d2 ON d2.DatumID = s2.DatumID WHERE d2.TekeningID = t.TekeningID AND d2.Datum = (SELECT MAX(d3.Datum) FROM dbo.Datums d3 WHERE d3.TekeningID = t.TekeningID))),
         t.Tekenkastnr
     FROM dbo.Tekeningen t

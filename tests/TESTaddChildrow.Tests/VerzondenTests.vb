@@ -1,0 +1,89 @@
+' J13 and J14 sent drawings: Verzonden_Tekeningen and VerzondenTekeningen2, over the rows the transmittal letter (J12) records.
+Public Class VerzondenTests
+
+    ' Sends the drawings with these sheet numbers to a company in a letter on FrmVerzendbrief, as the user does:
+    ' tick them, keep them, choose the addressee (and a return date), send, and answer the dialog with OK.
+    Friend Shared Sub SendLetter(aan As Integer, retour As Date?, ParamArray bladnummers As String())
+        Dim brief = Forms.FrmVerzendbrief
+        brief.Show()
+        For Each row As DataGridViewRow In brief.TekVanBedrijvenDataGridView.Rows
+            If bladnummers.Contains(CStr(row.Cells("Bladnummer").Value)) Then row.Cells(0).Value = True
+        Next
+        Click(brief.BtnTekeningenOpslaan)
+        brief.BedrijfsnaamComboBox1.SelectedValue = aan
+        If retour.HasValue Then brief.DTPRetourdatum.Value = retour.Value
+        Click(brief.BtnVerzendBrief, DialogResult.OK)
+        For Each row As DataGridViewRow In brief.TekVanBedrijvenDataGridView.Rows
+            row.Cells(0).Value = False
+        Next
+        Click(brief.BtnSelectieWissen)
+        Click(brief.BtnRetourdatumwissen)
+        brief.Hide()
+    End Sub
+
+    Friend Shared Function Column(grid As DataGridView, name As String) As List(Of String)
+        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(name).Value)).ToList()
+    End Function
+
+    <Fact>
+    Public Sub SentDrawingsPerRecipientAndTheRecipientsOfADrawing()
+        OnUiThread(Sub()
+                       Dim folder As String = Nothing
+                       Dim werk = NewWerk(folder)
+                       ChooseWerk(werk)
+                       Dim tekenaar = NewCompany("Tekenaar " & werk)
+                       Dim aannemer = NewCompany("Aannemer " & werk)
+                       Dim installateur = NewCompany("Installateur " & werk)
+                       NewDrawing(tekenaar, "V1-" & werk, "Fundering", New Date(2026, 11, 2), "Voorlopig")
+                       NewDrawing(tekenaar, "V2-" & werk, "Gevels", New Date(2026, 11, 3), "Definitief")
+                       SendLetter(aannemer, Nothing, "V1-" & werk, "V2-" & werk)
+                       SendLetter(installateur, Nothing, "V1-" & werk)
+                       Dim screen = Forms.Verzonden_Tekeningen
+                       screen.Show()
+                       Dim grid = screen.DGRVerzonden_Tekeningen
+                       Assert.Equal(3, grid.Rows.Count)
+                       screen.BedrijfsnaamComboBox.Text = "Installateur " & werk
+                       Click(screen.BtnVerzondenNaar)
+                       Assert.Equal({"V1-" & werk}, Column(grid, "Tekening_Bladnummer"))
+                       screen.BedrijfsnaamComboBox1.SelectedValue = tekenaar
+                       screen.BladnummerComboBox.SelectedValue = "V1-" & werk
+                       Click(screen.BtnOntvangenBedrijven)
+                       Assert.Equal({"Aannemer " & werk, "Installateur " & werk}, Column(grid, "Verzonden_Naar").OrderBy(Function(n) n))
+                       ' The letter named in a row opens with the program for its file type; this machine has none, so
+                       ' Process.Start finds the file and then fails ("Access denied"; a missing file gives "Cannot find").
+                       Dim cell = grid.Rows(0).Cells("Bestandsnaam_verzendbrief")
+                       Assert.True(File.Exists(CStr(cell.Value)))
+                       grid.CurrentCell = cell
+                       Dim failed = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() Handle(screen, "DGRVerzonden_Tekeningen_CellContentDoubleClick", New DataGridViewCellEventArgs(cell.ColumnIndex, 0)))
+                       Assert.Equal("Access denied", failed.InnerException.Message)
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SentDrawingsToACompanyAndTheRecipientsOfADrawingDateAndStatus()
+        OnUiThread(Sub()
+                       Dim werk = NewWerk()
+                       ChooseWerk(werk)
+                       Dim tekenaar = NewCompany("Tekenaar " & werk)
+                       Dim aannemer = NewCompany("Aannemer " & werk)
+                       Dim installateur = NewCompany("Installateur " & werk)
+                       Dim v1 = NewDrawing(tekenaar, "V1-" & werk, "Fundering", New Date(2026, 11, 2), "Voorlopig")
+                       NewDrawing(tekenaar, "V2-" & werk, "Gevels", New Date(2026, 11, 3), "Definitief")
+                       SendLetter(aannemer, New Date(2026, 12, 24), "V1-" & werk, "V2-" & werk)
+                       SendLetter(installateur, Nothing, "V1-" & werk)
+                       Dim screen = Forms.VerzondenTekeningen2
+                       screen.Show()
+                       Dim grid = screen.DgrVerzondenTekeningen
+                       screen.BedrijfsnaamComboBox.SelectedValue = aannemer
+                       Click(screen.BtnVerzondenNaar)
+                       Assert.Equal({"V1-" & werk, "V2-" & werk}, Column(grid, "Bladnummer"))
+                       screen.BedrijfsnaamComboBox1.SelectedValue = tekenaar
+                       screen.NaamComboBox.SelectedValue = v1
+                       Click(screen.BtnOntvangenBedrijven)
+                       Assert.Equal({"Aannemer " & werk, "Installateur " & werk}, Column(grid, "Verzonden naar"))
+                       Assert.Equal({Date.Today, Date.Today}, grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CDate(r.Cells("Verzenddatum").Value)))
+                       Assert.Equal(New Date(2026, 12, 24), CDate(grid.Rows(0).Cells("Retour_gevraagd").Value))
+                   End Sub)
+    End Sub
+
+End Class
