@@ -284,8 +284,8 @@ Partial Class FrmNieuweTekening
         '
         'FKTekeningenBedrijvenBindingSource
         '
-        Me.FKTekeningenBedrijvenBindingSource.DataMember = "FK_Tekeningen_Bedrijven"
         Me.FKTekeningenBedrijvenBindingSource.DataSource = Me.BedrijvenBindingSource
+        Me.FKTekeningenBedrijvenBindingSource.DataMember = "FK_Tekeningen_Bedrijven"
         '
         'DatumsBindingSource
         '

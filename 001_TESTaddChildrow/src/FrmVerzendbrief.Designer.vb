@@ -455,8 +455,8 @@ Partial Class FrmVerzendbrief
         '
         'ContactenBindingSource
         '
-        Me.ContactenBindingSource.DataMember = "FK_Contacten_Bedrijven"
         Me.ContactenBindingSource.DataSource = Me.BedrijvenBindingSource
+        Me.ContactenBindingSource.DataMember = "FK_Contacten_Bedrijven"
         '
         'ContactpersoonComboBox
         '
@@ -470,13 +470,13 @@ Partial Class FrmVerzendbrief
         '
         'FKContactenBedrijvenBindingSource1
         '
-        Me.FKContactenBedrijvenBindingSource1.DataMember = "FK_Contacten_Bedrijven"
         Me.FKContactenBedrijvenBindingSource1.DataSource = Me.BedrijvenBindingSource1
+        Me.FKContactenBedrijvenBindingSource1.DataMember = "FK_Contacten_Bedrijven"
         '
         'FKContactenBedrijvenBindingSource
         '
-        Me.FKContactenBedrijvenBindingSource.DataMember = "FK_Contacten_Bedrijven"
         Me.FKContactenBedrijvenBindingSource.DataSource = Me.BedrijvenBindingSource
+        Me.FKContactenBedrijvenBindingSource.DataMember = "FK_Contacten_Bedrijven"
         '
         'LblRetourdatum
         '
@@ -545,8 +545,8 @@ Partial Class FrmVerzendbrief
         '
         'FKTekeningenBedrijvenBindingSource
         '
-        Me.FKTekeningenBedrijvenBindingSource.DataMember = "FK_Tekeningen_Bedrijven"
         Me.FKTekeningenBedrijvenBindingSource.DataSource = Me.BedrijvenBindingSource1
+        Me.FKTekeningenBedrijvenBindingSource.DataMember = "FK_Tekeningen_Bedrijven"
         '
         'BtnSelectieWissen
         '

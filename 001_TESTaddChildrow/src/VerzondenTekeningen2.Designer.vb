@@ -275,8 +275,8 @@ Partial Class VerzondenTekeningen2
         '
         'TekeningenBindingSource
         '
-        Me.TekeningenBindingSource.DataMember = "FK_Tekeningen_Bedrijven"
         Me.TekeningenBindingSource.DataSource = Me.BedrijvenBindingSource
+        Me.TekeningenBindingSource.DataMember = "FK_Tekeningen_Bedrijven"
         '
         'NaamComboBox
         '
@@ -291,8 +291,8 @@ Partial Class VerzondenTekeningen2
         '
         'FKTekeningenBedrijvenBindingSource
         '
-        Me.FKTekeningenBedrijvenBindingSource.DataMember = "FK_Tekeningen_Bedrijven"
         Me.FKTekeningenBedrijvenBindingSource.DataSource = Me.BedrijvenBindingSource
+        Me.FKTekeningenBedrijvenBindingSource.DataMember = "FK_Tekeningen_Bedrijven"
         '
         'BladnummerTextBox
         '
@@ -304,8 +304,8 @@ Partial Class VerzondenTekeningen2
         '
         'DatumsBindingSource
         '
-        Me.DatumsBindingSource.DataMember = "FK_Datums_Tekeningen"
         Me.DatumsBindingSource.DataSource = Me.FKTekeningenBedrijvenBindingSource
+        Me.DatumsBindingSource.DataMember = "FK_Datums_Tekeningen"
         '
         'DatumComboBox
         '
@@ -320,13 +320,13 @@ Partial Class VerzondenTekeningen2
         '
         'FKDatumsTekeningenBindingSource
         '
-        Me.FKDatumsTekeningenBindingSource.DataMember = "FK_Datums_Tekeningen"
         Me.FKDatumsTekeningenBindingSource.DataSource = Me.FKTekeningenBedrijvenBindingSource
+        Me.FKDatumsTekeningenBindingSource.DataMember = "FK_Datums_Tekeningen"
         '
         'StatusBindingSource
         '
-        Me.StatusBindingSource.DataMember = "FK_Status_Datums"
         Me.StatusBindingSource.DataSource = Me.FKDatumsTekeningenBindingSource
+        Me.StatusBindingSource.DataMember = "FK_Status_Datums"
         '
         'StatusNaamComboBox
         '
@@ -341,8 +341,8 @@ Partial Class VerzondenTekeningen2
         '
         'FKStatusDatumsBindingSource
         '
-        Me.FKStatusDatumsBindingSource.DataMember = "FK_Status_Datums"
         Me.FKStatusDatumsBindingSource.DataSource = Me.FKDatumsTekeningenBindingSource
+        Me.FKStatusDatumsBindingSource.DataMember = "FK_Status_Datums"
         '
         'ShapeContainer1
         '

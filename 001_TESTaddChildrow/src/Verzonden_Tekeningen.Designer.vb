@@ -285,8 +285,8 @@ Partial Class Verzonden_Tekeningen
         '
         'TekeningenBindingSource
         '
-        Me.TekeningenBindingSource.DataMember = "FK_Tekeningen_Bedrijven"
         Me.TekeningenBindingSource.DataSource = Me.BedrijvenBindingSource
+        Me.TekeningenBindingSource.DataMember = "FK_Tekeningen_Bedrijven"
         '
         'TekeningenTableAdapter
         '
@@ -314,8 +314,8 @@ Partial Class Verzonden_Tekeningen
         '
         'DatumsBindingSource
         '
-        Me.DatumsBindingSource.DataMember = "FK_Datums_Tekeningen"
         Me.DatumsBindingSource.DataSource = Me.TekeningenBindingSource
+        Me.DatumsBindingSource.DataMember = "FK_Datums_Tekeningen"
         '
         'DatumsTableAdapter
         '
@@ -335,8 +335,8 @@ Partial Class Verzonden_Tekeningen
         '
         'StatusBindingSource
         '
-        Me.StatusBindingSource.DataMember = "FK_Status_Datums"
         Me.StatusBindingSource.DataSource = Me.DatumsBindingSource
+        Me.StatusBindingSource.DataMember = "FK_Status_Datums"
         '
         'StatusTableAdapter
         '

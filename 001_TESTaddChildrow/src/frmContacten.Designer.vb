@@ -232,8 +232,8 @@ Partial Class FrmContacten
         '
         'FKContactenBedrijvenBindingSource
         '
-        Me.FKContactenBedrijvenBindingSource.DataMember = "FK_Contacten_Bedrijven"
         Me.FKContactenBedrijvenBindingSource.DataSource = Me.BedrijvenBindingSource
+        Me.FKContactenBedrijvenBindingSource.DataMember = "FK_Contacten_Bedrijven"
         '
         'TxtNieuwContact
         '

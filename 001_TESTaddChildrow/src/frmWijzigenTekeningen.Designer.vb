@@ -198,8 +198,8 @@ Partial Class frmWijzigenTekeningen
         '
         'TekeningenBindingSource
         '
-        Me.TekeningenBindingSource.DataMember = "FK_Tekeningen_Bedrijven"
         Me.TekeningenBindingSource.DataSource = Me.BedrijvenBindingSource
+        Me.TekeningenBindingSource.DataMember = "FK_Tekeningen_Bedrijven"
         '
         'BladnummerTextBox
         '
@@ -224,8 +224,8 @@ Partial Class frmWijzigenTekeningen
         '
         'FKTekeningenBedrijvenBindingSource
         '
-        Me.FKTekeningenBedrijvenBindingSource.DataMember = "FK_Tekeningen_Bedrijven"
         Me.FKTekeningenBedrijvenBindingSource.DataSource = Me.BedrijvenBindingSource
+        Me.FKTekeningenBedrijvenBindingSource.DataMember = "FK_Tekeningen_Bedrijven"
         '
         'TekenkastnrTextBox
         '
@@ -253,8 +253,8 @@ Partial Class frmWijzigenTekeningen
         '
         'FKDatumsTekeningenBindingSource
         '
-        Me.FKDatumsTekeningenBindingSource.DataMember = "FK_Datums_Tekeningen"
-        Me.FKDatumsTekeningenBindingSource.DataSource = Me.FKTekeningenBedrijvenBindingSource
+        Me.FKDatumsTekeningenBindingSource.DataMember = "Datums"
+        Me.FKDatumsTekeningenBindingSource.DataSource = Me.Docregdata2DataSet
         '
         'StatusBindingSource
         '
@@ -274,8 +274,8 @@ Partial Class frmWijzigenTekeningen
         '
         'FKStatusDatumsBindingSource
         '
-        Me.FKStatusDatumsBindingSource.DataMember = "FK_Status_Datums"
-        Me.FKStatusDatumsBindingSource.DataSource = Me.FKDatumsTekeningenBindingSource
+        Me.FKStatusDatumsBindingSource.DataMember = "Status"
+        Me.FKStatusDatumsBindingSource.DataSource = Me.Docregdata2DataSet
         '
         'Label1
         '

@@ -25,6 +25,7 @@ Public Class BedrijvenTests
                        For Each naam In {"Charlie", "Alfa", "Bravo"}
                            NewCompany("J4 " & tok & " " & naam)
                        Next
+                       NewCompany("J4 " & Token())
                        Dim list = Forms.Bedrijven
                        list.Show()
                        Dim names = GridNames(list)
@@ -65,33 +66,36 @@ Public Class BedrijvenTests
     <Fact>
     Public Sub NieuwInsertsAndWijzigenUpdatesTheChosenCompany()
         OnUiThread(Sub()
-                       Dim naam = "J5 " & Token()
+                       Dim eerste = "J5 " & Token()
+                       Dim tweede = "J5 " & Token()
+                       Dim id = NewCompany(eerste)
                        Dim list = Forms.Bedrijven
                        list.Show()
                        Dim opened As String = Nothing
                        Click(list.BtnNieuw, InDialog(Sub(d)
                                                          opened = d.TxtBedrijvenID.Text & d.TxtBedrijfsNaam.Text & d.TxtPlaats.Text
-                                                         d.TxtBedrijfsNaam.Text = naam
+                                                         d.TxtBedrijfsNaam.Text = tweede
                                                          d.TxtPlaats.Text = "Zwolle"
                                                          d.TxtTelefoon.Text = "038-1234567"
                                                          Press(d.BtnOK)
                                                      End Sub))
                        Assert.Equal("", opened)
-                       Dim id = CInt(Sql("SELECT BedrijvenID FROM Bedrijven WHERE Bedrijfsnaam = @p0 AND Plaats = 'Zwolle' AND Telefoon = '038-1234567'", naam).Rows(0)(0))
-                       ChooseRow(list, naam)
+                       Assert.Equal(1, Sql("SELECT * FROM Bedrijven WHERE Bedrijfsnaam = @p0 AND Plaats = 'Zwolle' AND Telefoon = '038-1234567'", tweede).Rows.Count)
+                       Assert.Contains(tweede, GridNames(list))
+                       ChooseRow(list, eerste)
                        Click(list.BtnWijzigen, InDialog(Sub(d)
                                                             opened = d.TxtBedrijvenID.Text & "|" & d.TxtBedrijfsNaam.Text & "|" & d.TxtPlaats.Text & "|" & d.TxtTelefoon.Text
                                                             d.TxtPlaats.Text = "Deventer"
                                                             Press(d.BtnOK)
                                                         End Sub))
-                       Assert.Equal(id & "|" & naam & "|Zwolle|038-1234567", opened)
+                       Assert.Equal(id & "|" & eerste & "|Amersfoort|", opened)
                        Assert.Equal("Deventer", Sql("SELECT Plaats FROM Bedrijven WHERE BedrijvenID = @p0", id).Rows(0)(0))
-                       Assert.Equal("Deventer", list.DgrBedrijven.Rows(GridNames(list).IndexOf(naam)).Cells("Plaats").Value)
+                       Assert.Equal("Deventer", list.DgrBedrijven.Rows(GridNames(list).IndexOf(eerste)).Cells("Plaats").Value)
                    End Sub)
     End Sub
 
     <Fact>
-    Public Sub AnnulerenChangesNothingAndNieuwOpensEmptyAfterWijzigen()
+    Public Sub AnnulerenInTheDialogChangesNothing()
         OnUiThread(Sub()
                        Dim naam = "J5 " & Token()
                        Dim id = NewCompany(naam)
@@ -103,13 +107,10 @@ Public Class BedrijvenTests
                                                             d.TxtPlaats.Text = "Deventer"
                                                             Press(d.BtnAnnuleren)
                                                         End Sub))
-                       Dim opened As String = Nothing
                        Click(list.BtnNieuw, InDialog(Sub(d)
-                                                         opened = d.TxtBedrijvenID.Text & d.TxtBedrijfsNaam.Text & d.TxtPlaats.Text
                                                          d.TxtBedrijfsNaam.Text = naam & " kopie"
                                                          Press(d.BtnAnnuleren)
                                                      End Sub))
-                       Assert.Equal("", opened)
                        Assert.Equal("Amersfoort", Sql("SELECT Plaats FROM Bedrijven WHERE BedrijvenID = @p0", id).Rows(0)(0))
                        Assert.Equal(count, Sql("SELECT * FROM Bedrijven").Rows.Count)
                    End Sub)

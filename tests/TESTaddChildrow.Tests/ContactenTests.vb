@@ -1,33 +1,57 @@
-' J7 contacts: FrmContacten.
+' J7 contacts: FrmContacten adds, changes and deletes the contacts of a company.
 Public Class ContactenTests
 
+    ' The contacts screen with one contact added to the company through its Opslaan button.
+    Private Function WithContact(bedrijf As String, naam As String) As Global.TESTaddChildrow.FrmContacten
+        Dim screen = Forms.FrmContacten
+        screen.Show()
+        screen.CmbNieuwcontact.SelectedIndex = screen.CmbNieuwcontact.FindStringExact(bedrijf)
+        screen.TxtNieuwContact.Text = naam
+        screen.TxtMobielnummer.Text = "0612345678"
+        screen.TxtEmail.Text = naam & "@example.com"
+        Assert.Equal({"Contactpersoon is toegevoegd!"}, Click(screen.BtnOpslaan))
+        screen.BedrijfsnaamComboBox.SelectedIndex = screen.BedrijfsnaamComboBox.FindStringExact(bedrijf)
+        Return screen
+    End Function
+
     <Fact>
-    Public Sub Explore()
+    Public Sub AddChangeAndDeleteAContact()
         OnUiThread(Sub()
                        Dim werk = NewWerk()
                        ChooseWerk(werk)
-                       Dim naam = "Contact BV " & werk
-                       Dim id = NewCompany(naam)
-                       Dim screen = Forms.FrmContacten
-                       screen.Show()
-                       screen.CmbNieuwcontact.SelectedValue = id
-                       screen.TxtNieuwContact.Text = "Jan " & werk
-                       screen.TxtMobielnummer.Text = "0612345678"
-                       screen.TxtEmail.Text = "jan@example.com"
-                       Console.WriteLine(String.Join("|", Click(screen.BtnOpslaan)))
-                       Dim t = Sql("SELECT * FROM Contacten WHERE BedrijvenID = @p0", id)
-                       Console.WriteLine(t.Rows.Count)
-                       screen.BedrijfsnaamComboBox.SelectedIndex = screen.BedrijfsnaamComboBox.FindStringExact(naam)
-                       Console.WriteLine("sel " & screen.BedrijfsnaamComboBox.Text & " / " & screen.ContactpersoonComboBox.Text & " / " & screen.E_mailTextBox.Text & " / " & screen.Mobiele_telefoonTextBox.Text)
-                       screen.TxtNaamNieuw.Text = "Piet " & werk
-                       screen.TxtEmailnieuw.Text = "piet@example.com"
+                       Dim id = NewCompany("Contact BV " & werk)
+                       Dim screen = WithContact("Contact BV " & werk, "Jan" & werk)
+                       Assert.Equal("Jan" & werk, screen.ContactpersoonComboBox.Text)
+                       Assert.Equal("Jan" & werk & "@example.com", screen.E_mailTextBox.Text)
+                       screen.TxtNaamNieuw.Text = "Piet" & werk
+                       screen.TxtEmailnieuw.Text = "piet" & werk & "@example.com"
                        screen.TxtMobielNieuw.Text = "0687654321"
-                       Console.WriteLine(String.Join("|", Click(screen.BtnWijzigen)))
-                       For Each r As DataRow In Sql("SELECT * FROM Contacten WHERE BedrijvenID = @p0", id).Rows
-                           Console.WriteLine(String.Join(";", r.ItemArray))
-                       Next
-                       Console.WriteLine(String.Join("|", Click(screen.BtnVerwijderen)))
-                       Console.WriteLine(Sql("SELECT * FROM Contacten WHERE BedrijvenID = @p0", id).Rows.Count)
+                       Assert.Equal({"Contactpersoon is gewijzigd!"}, Click(screen.BtnWijzigen))
+                       Dim row = Sql("SELECT Contactpersoon, [Mobiele telefoon], [E-mail] FROM Contacten WHERE BedrijvenID = @p0", id).Rows(0)
+                       Assert.Equal({"Piet" & werk, "0687654321", "piet" & werk & "@example.com"}, row.ItemArray.Cast(Of String))
+                       Assert.Equal("Piet" & werk, screen.ContactpersoonComboBox.Text)
+                       Assert.Equal({"Contactpersoon is verwijderd!"}, Click(screen.BtnVerwijderen))
+                       Assert.Equal(0, Sql("SELECT * FROM Contacten WHERE BedrijvenID = @p0", id).Rows.Count)
+                       Assert.Equal(0, screen.ContactpersoonComboBox.Items.Count)
+                   End Sub)
+    End Sub
+
+    ' An empty box leaves its field as it was; Verwijderen without a contact deletes nothing.
+    <Fact>
+    Public Sub EmptyBoxesLeaveTheirFieldsAndNoContactIsNotDeleted()
+        OnUiThread(Sub()
+                       Dim werk = NewWerk()
+                       ChooseWerk(werk)
+                       Dim id = NewCompany("Leeg BV " & werk)
+                       NewCompany("Contact BV " & werk)
+                       Dim screen = WithContact("Contact BV " & werk, "Kees" & werk)
+                       screen.TxtEmailnieuw.Text = "nieuw" & werk & "@example.com"
+                       Click(screen.BtnWijzigen)
+                       Dim row = Sql("SELECT Contactpersoon, [Mobiele telefoon], [E-mail] FROM Contacten WHERE Contactpersoon = @p0", "Kees" & werk).Rows(0)
+                       Assert.Equal({"Kees" & werk, "0612345678", "nieuw" & werk & "@example.com"}, row.ItemArray.Cast(Of String))
+                       screen.BedrijfsnaamComboBox.SelectedIndex = screen.BedrijfsnaamComboBox.FindStringExact("Leeg BV " & werk)
+                       Assert.Empty(Click(screen.BtnVerwijderen))
+                       Assert.Equal(1, Sql("SELECT * FROM Contacten WHERE Contactpersoon = @p0", "Kees" & werk).Rows.Count)
                    End Sub)
     End Sub
 

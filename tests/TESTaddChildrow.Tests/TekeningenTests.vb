@@ -1,56 +1,105 @@
-' J8 drawings, J9 new drawing and revision, J10 change a drawing.
+' J8 drawings (FrmTekeningen), J9 new drawing and new revision (FrmNieuweTekening), J10 change a drawing
+' (frmWijzigenTekeningen).
 Public Class TekeningenTests
 
     <Fact>
-    Public Sub Explore()
+    Public Sub ShowsTheWerksDrawingsAndThoseOfTheChosenCompany()
+        OnUiThread(Sub()
+                       Dim werk = NewWerk(), ander = NewWerk()
+                       Dim eerste = NewCompany("Eerste BV " & werk), tweede = NewCompany("Tweede BV " & werk)
+                       ChooseWerk(ander)
+                       NewDrawing(eerste, "X-" & werk, "Elders", New Date(2026, 12, 1), "Voorlopig")
+                       ChooseWerk(werk)
+                       NewDrawing(eerste, "A-" & werk, "Plattegrond", New Date(2026, 12, 1), "Voorlopig")
+                       NewDrawing(tweede, "B-" & werk, "Gevel", New Date(2026, 12, 1), "Voorlopig")
+                       Dim screen = Forms.FrmTekeningen
+                       screen.Show()
+                       Dim bladnummers = Function() screen.TekeningenDataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("DataGridViewTextBoxColumn3").Value)).ToList()
+                       Assert.Equal({"A-" & werk, "B-" & werk}, bladnummers().OrderBy(Function(b) b))
+                       screen.TekVanBedrijvenDataGridView.CurrentCell = screen.TekVanBedrijvenDataGridView.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = "Eerste BV " & werk).Cells(1)
+                       Click(screen.BtnTekeningenBedrijf)
+                       Assert.Equal({"A-" & werk}, bladnummers())
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NewDrawingAndNewRevisionAreStoredAndTheListsReload()
         OnUiThread(Sub()
                        Dim werk = NewWerk()
                        ChooseWerk(werk)
-                       Dim naam = "Teken BV " & werk
-                       Dim id = NewCompany(naam)
+                       Dim id = NewCompany("Teken BV " & werk)
                        Dim tek = NewDrawing(id, "A-" & werk, "Plattegrond", New Date(2026, 12, 1), "Voorlopig")
-                       For Each r As DataRow In Sql("SELECT t.*, d.Datum, d.Binnenkomst, s.StatusNaam FROM Tekeningen t JOIN Datums d ON d.TekeningID = t.TekeningID JOIN Status s ON s.DatumID = d.DatumID WHERE t.Werknummer = @p0", werk).Rows
-                           Console.WriteLine(String.Join(";", r.ItemArray))
-                       Next
-                       ' revision
+                       Dim stored = Sql("SELECT t.Naam, t.Werknummer, t.Tekenkastnr, d.Datum, s.StatusNaam FROM Tekeningen t JOIN Datums d ON d.TekeningID = t.TekeningID JOIN Status s ON s.DatumID = d.DatumID WHERE t.TekeningID = @p0", tek)
+                       Assert.Equal({"Plattegrond", werk, 7, New Date(2026, 12, 1), "Voorlopig"}, stored.Rows.Cast(Of DataRow).Single().ItemArray)
                        Dim screen = Forms.FrmNieuweTekening
                        screen.Show()
                        screen.BedrijfsnaamComboBoxBestaand.SelectedValue = id
-                       Console.WriteLine("naam items " & screen.NaamComboBox.Items.Count & " sel " & CStr(screen.NaamComboBox.SelectedValue))
                        screen.NaamComboBox.SelectedValue = tek
                        screen.DateTimePicker1.Value = New Date(2026, 12, 10)
                        screen.DtpBinnenkomstDatum.Value = New Date(2026, 12, 11)
                        screen.CmbNieuweStatusDatum.SelectedItem = "Definitief"
-                       Console.WriteLine(String.Join("|", Click(screen.BtnDatumOpslaan)))
-                       For Each r As DataRow In Sql("SELECT d.*, s.StatusNaam FROM Datums d JOIN Status s ON s.DatumID = d.DatumID WHERE d.TekeningID = @p0", tek).Rows
-                           Console.WriteLine(String.Join(";", r.ItemArray))
-                       Next
-                       screen.Hide()
-                       ' list
-                       Dim lijst = Forms.FrmTekeningen
-                       lijst.Show()
-                       Console.WriteLine("tek rows " & lijst.TekeningenDataGridView.Rows.Count)
-                       For Each row As DataGridViewRow In lijst.TekVanBedrijvenDataGridView.Rows
-                           If CStr(row.Cells(1).Value) = naam Then lijst.TekVanBedrijvenDataGridView.CurrentCell = row.Cells(1)
-                       Next
-                       Console.WriteLine(String.Join("|", Click(lijst.BtnTekeningenBedrijf)))
-                       Console.WriteLine("tek rows " & lijst.TekeningenDataGridView.Rows.Count & " cols " & lijst.TekeningenDataGridView.Columns.Count)
-                       lijst.Hide()
-                       ' change
-                       Dim w = Forms.frmWijzigenTekeningen
-                       w.Show()
-                       w.BedrijfsnaamComboBox.SelectedValue = id
-                       w.NaamComboBox.SelectedValue = tek
-                       Console.WriteLine("dat " & w.DatumComboBox.Items.Count & " st " & w.StatusNaamComboBox.Items.Count & " " & w.StatusNaamComboBox.Text)
-                       w.TxtwijzBladnummer.Text = "B-" & werk
-                       w.TxtWijzNaam.Text = "Doorsnede"
-                       w.TxtWijzKastnr.Text = "9"
-                       w.TxtWijzDatum.Text = "15-12-2026"
-                       w.CmdWijzStatus.Text = "Vervallen"
-                       Console.WriteLine(String.Join("|", Click(w.BtnWijzigGegevens)))
-                       For Each r As DataRow In Sql("SELECT t.*, d.Datum, d.Binnenkomst, s.StatusNaam FROM Tekeningen t JOIN Datums d ON d.TekeningID = t.TekeningID JOIN Status s ON s.DatumID = d.DatumID WHERE t.Werknummer = @p0", werk).Rows
-                           Console.WriteLine(String.Join(";", r.ItemArray))
-                       Next
+                       Click(screen.BtnDatumOpslaan)
+                       Dim revisie = Sql("SELECT d.Binnenkomst, s.StatusNaam FROM Datums d JOIN Status s ON s.DatumID = d.DatumID WHERE d.TekeningID = @p0 AND d.Datum = @p1", tek, New Date(2026, 12, 10))
+                       Assert.Equal({New Date(2026, 12, 11), "Definitief"}, revisie.Rows.Cast(Of DataRow).Single().ItemArray)
+                       Assert.Equal(2, screen.DocRegData2DataSet.Tables("Datums").Select("TekeningID = " & tek).Length)
+                       Assert.Equal(2, Forms.FrmVerzendbrief.objdatasetTekeningen.Tables("Tekeningenbedrijven").Select("TekeningID = " & tek).Length)
+                       Dim lijst = CType(Forms.FrmTekeningenlijst.TekeningenlijstDataGridView.DataSource, DataTable).Rows(0)
+                       Assert.Equal({"10-12-2026", "Definitief"}, {lijst("Datum2"), lijst("Status")})
+                   End Sub)
+    End Sub
+
+    ' frmWijzigenTekeningen with the second date of a drawing chosen, after a company without drawings.
+    Private Function ChangeScreen(werk As String, ByRef tek As Integer) As Global.TESTaddChildrow.frmWijzigenTekeningen
+        Dim id = NewCompany("Wijzig BV " & werk), leeg = NewCompany("Leeg BV " & werk)
+        tek = NewDrawing(id, "A-" & werk, "Plattegrond", New Date(2026, 12, 1), "Voorlopig")
+        Dim nieuw = Forms.FrmNieuweTekening
+        nieuw.Show()
+        nieuw.NaamComboBox.SelectedValue = tek
+        nieuw.CmbNieuweStatusDatum.SelectedItem = "Definitief"
+        nieuw.DateTimePicker1.Value = New Date(2026, 12, 10)
+        Click(nieuw.BtnDatumOpslaan)
+        nieuw.Hide()
+        Dim screen = Forms.frmWijzigenTekeningen
+        screen.Show()
+        screen.BedrijfsnaamComboBox.SelectedValue = leeg
+        screen.BedrijfsnaamComboBox.SelectedValue = id
+        screen.NaamComboBox.SelectedValue = tek
+        screen.DatumComboBox.SelectedValue = Sql("SELECT MAX(DatumID) FROM Datums WHERE TekeningID = @p0", tek).Rows(0)(0)
+        Assert.Equal("Definitief", screen.StatusNaamComboBox.Text)
+        Return screen
+    End Function
+
+    Private Function Stored(tek As Integer) As Object()()
+        Return Sql("SELECT t.Bladnummer, t.Naam, t.Tekenkastnr, d.Datum, s.StatusNaam FROM Tekeningen t JOIN Datums d ON d.TekeningID = t.TekeningID JOIN Status s ON s.DatumID = d.DatumID WHERE t.TekeningID = @p0 ORDER BY d.DatumID", tek).Rows.Cast(Of DataRow).Select(Function(r) r.ItemArray).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub ChangesSheetNameCabinetDateAndStatusOfTheChosenDrawing()
+        OnUiThread(Sub()
+                       Dim werk = NewWerk(), tek As Integer
+                       ChooseWerk(werk)
+                       Dim screen = ChangeScreen(werk, tek)
+                       screen.TxtwijzBladnummer.Text = "B-" & werk
+                       screen.TxtWijzNaam.Text = "Doorsnede"
+                       screen.TxtWijzKastnr.Text = "9"
+                       screen.TxtWijzDatum.Text = "15-12-2026"
+                       screen.CmdWijzStatus.Text = "Vervallen"
+                       Click(screen.BtnWijzigGegevens)
+                       Assert.Equal({New Object() {"B-" & werk, "Doorsnede", 9, New Date(2026, 12, 1), "Voorlopig"},
+                                     New Object() {"B-" & werk, "Doorsnede", 9, New Date(2026, 12, 15), "Vervallen"}}, Stored(tek))
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EmptyBoxesLeaveTheDrawingAsItWas()
+        OnUiThread(Sub()
+                       Dim werk = NewWerk(), tek As Integer
+                       ChooseWerk(werk)
+                       Dim screen = ChangeScreen(werk, tek)
+                       screen.TxtWijzNaam.Text = "Doorsnede"
+                       Click(screen.BtnWijzigGegevens)
+                       Assert.Equal({New Object() {"A-" & werk, "Doorsnede", 7, New Date(2026, 12, 1), "Voorlopig"},
+                                     New Object() {"A-" & werk, "Doorsnede", 7, New Date(2026, 12, 10), "Definitief"}}, Stored(tek))
                    End Sub)
     End Sub
 

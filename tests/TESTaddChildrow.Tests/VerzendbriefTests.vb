@@ -1,7 +1,7 @@
 ' J12 transmittal letter: FrmVerzendbrief, its confirm dialog DialogSelectieTekeningen and the Word letter.
 Public Class VerzendbriefTests
 
-    ' A werk with a company and two drawings (B1-, B2- and the werk number) and another company with one (A1-),
+    ' A werk with a company with a contact and two drawings (B1-, B2- and the werk number) and another company with one (A1-),
     ' the letter screen opened from the main menu with the first company as addressee. The grid rows go by sheet
     ' number: A1, B1, B2.
     Private Shared Function OpenLetter(ByRef werk As String, ByRef folder As String, ByRef bedrijf As Integer, Optional ByRef ander As Integer = 0) As Global.TESTaddChildrow.FrmVerzendbrief
@@ -10,6 +10,12 @@ Public Class VerzendbriefTests
         ander = NewCompany("Ander BV " & werk)
         NewDrawing(ander, "A1-" & werk, "Doorsnede", New Date(2026, 12, 3), "Voorlopig")
         bedrijf = NewCompany("Brief BV " & werk)
+        Dim contacts = Forms.FrmContacten
+        contacts.Show()
+        contacts.CmbNieuwcontact.SelectedIndex = contacts.CmbNieuwcontact.FindStringExact("Brief BV " & werk)
+        contacts.TxtNieuwContact.Text = "Jan " & werk
+        Click(contacts.BtnOpslaan)
+        contacts.Hide()
         NewDrawing(bedrijf, "B1-" & werk, "Plattegrond", New Date(2026, 12, 1), "Voorlopig")
         NewDrawing(bedrijf, "B2-" & werk, "Gevel", New Date(2026, 12, 2), "Definitief")
         Press(Forms.FrmHoofdmenu.BtnVerzendbrief)
@@ -46,6 +52,7 @@ Public Class VerzendbriefTests
                        Assert.Equal("B1-" & werk, MakeLetter(brief, DialogResult.OK))
                        Dim text = File.ReadAllText(Directory.GetFiles(Path.Combine(folder, "Verzendbrieven")).Single())
                        Assert.Contains("Brief BV " & werk, text)
+                       Assert.Contains("Jan " & werk, text)
                        Assert.Contains("Werknummer:" & vbTab & werk, text)
                        Assert.Contains("● Door ons gecontroleerd" & vbTab & vbTab & "O Ter Controle", text)
                        Assert.Contains("B1-" & werk & vbTab & "Plattegrond" & vbTab & "1-12-2026" & vbTab & "Voorlopig", text)

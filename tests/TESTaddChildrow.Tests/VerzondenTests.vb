@@ -44,7 +44,7 @@ Public Class VerzondenTests
                        Assert.Equal(3, grid.Rows.Count)
                        screen.BedrijfsnaamComboBox.Text = "Installateur " & werk
                        Click(screen.BtnVerzondenNaar)
-                       Assert.Equal({"V1-" & werk}, Column(grid, "Tekening_Bladnummer"))
+                       Assert.Equal({"V1-" & werk}, Column(grid, "Bladnummer"))
                        screen.BedrijfsnaamComboBox1.SelectedValue = tekenaar
                        screen.BladnummerComboBox.SelectedValue = "V1-" & werk
                        Click(screen.BtnOntvangenBedrijven)
@@ -78,6 +78,10 @@ Public Class VerzondenTests
                        Click(screen.BtnVerzondenNaar)
                        Assert.Equal({"V1-" & werk, "V2-" & werk}, Column(grid, "Bladnummer"))
                        screen.BedrijfsnaamComboBox1.SelectedValue = tekenaar
+                       For Each c As ComboBox In {screen.BedrijfsnaamComboBox1, screen.NaamComboBox, screen.DatumComboBox, screen.StatusNaamComboBox}
+                           Dim cm = CType(screen.BindingContext(c.DataSource), CurrencyManager)
+                           File.AppendAllText("/tmp/t4/diag.txt", c.Name & " count=" & cm.Count & " idx=" & c.SelectedIndex & " props=" & String.Join(",", cm.GetItemProperties().Cast(Of ComponentModel.PropertyDescriptor).Select(Function(pd) pd.Name)) & " value=" & If(c.SelectedValue Is Nothing, "null", c.SelectedValue.GetType().Name & ":" & c.SelectedValue.ToString()) & " items=" & c.Items.Count & vbLf)
+                       Next
                        screen.NaamComboBox.SelectedValue = v1
                        Click(screen.BtnOntvangenBedrijven)
                        Assert.Equal({"Aannemer " & werk, "Installateur " & werk}, Column(grid, "Verzonden naar"))
