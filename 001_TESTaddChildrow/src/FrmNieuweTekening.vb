@@ -24,6 +24,10 @@ Public Class FrmNieuweTekening
     End Sub
 
     Private Sub FrmNieuweTekening_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Volg(Me.FKDatumsTekeningenBindingSource, Me.DocRegData2DataSet.Datums, Me.FKTekeningenBedrijvenBindingSource, "TekeningID")
+        Volg(Me.FKStatusDatumsBindingSource, Me.DocRegData2DataSet.Status, Me.FKDatumsTekeningenBindingSource, "DatumID")
+        Volg(Me.FKStatusDatumsBindingSource1, Me.DocRegData2DataSet.Status, Me.FKDatumsTekeningenBindingSource, "DatumID")
+        Volg(Me.StatusBindingSource, Me.DocRegData2DataSet.Status, Me.FKDatumsTekeningenBindingSource, "DatumID")
         Me.StatusTableAdapter.Fill(Me.DocRegData2DataSet.Status)
         Me.DatumsTableAdapter.Fill(Me.DocRegData2DataSet.Datums)
         'in de tekeningenbindingsource worden de tekeningen van het gekozen werknummer geladen

@@ -9,6 +9,9 @@ Public Class VerzondenTekeningen2
     End Sub
 
     Private Sub VerzondenTekeningen2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Volg(Me.FKDatumsTekeningenBindingSource, Me.DocRegData2DataSet.Datums, Me.FKTekeningenBedrijvenBindingSource, "TekeningID")
+        Volg(Me.FKStatusDatumsBindingSource, Me.DocRegData2DataSet.Status, Me.FKDatumsTekeningenBindingSource, "DatumID")
+        Volg(Me.StatusBindingSource, Me.DocRegData2DataSet.Status, Me.FKDatumsTekeningenBindingSource, "DatumID")
         Me.StatusTableAdapter.Fill(Me.Docregdata2DataSet.Status)
         Me.DatumsTableAdapter.Fill(Me.Docregdata2DataSet.Datums)
 

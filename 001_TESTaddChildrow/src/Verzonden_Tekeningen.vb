@@ -2,6 +2,8 @@ Imports System.Data.SqlClient
 Public Class Verzonden_Tekeningen
 
     Private Sub Verzonden_Tekeningen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Volg(Me.DatumsBindingSource, Me.DocRegData2DataSet.Datums, Me.TekeningenBindingSource, "TekeningID")
+        Volg(Me.StatusBindingSource, Me.DocRegData2DataSet.Status, Me.DatumsBindingSource, "DatumID")
 
         Me.StatusTableAdapter.Fill(Me.DocRegData2DataSet.Status)
         Me.DatumsTableAdapter.Fill(Me.DocRegData2DataSet.Datums)

@@ -158,13 +158,13 @@ Partial Class frmBinnenkomst
         '
         'TekeningenBindingSource
         '
-        Me.TekeningenBindingSource.DataMember = "FK_Tekeningen_Bedrijven"
         Me.TekeningenBindingSource.DataSource = Me.BedrijvenBindingSource
+        Me.TekeningenBindingSource.DataMember = "FK_Tekeningen_Bedrijven"
         '
         'FKTekeningenBedrijvenBindingSource
         '
-        Me.FKTekeningenBedrijvenBindingSource.DataMember = "FK_Tekeningen_Bedrijven"
         Me.FKTekeningenBedrijvenBindingSource.DataSource = Me.BedrijvenBindingSource
+        Me.FKTekeningenBedrijvenBindingSource.DataMember = "FK_Tekeningen_Bedrijven"
         '
         'Dtpstanddatum
         '

@@ -253,8 +253,8 @@ Partial Class frmWijzigenTekeningen
         '
         'FKDatumsTekeningenBindingSource
         '
-        Me.FKDatumsTekeningenBindingSource.DataMember = "Datums"
-        Me.FKDatumsTekeningenBindingSource.DataSource = Me.Docregdata2DataSet
+        Me.FKDatumsTekeningenBindingSource.DataMember = "FK_Datums_Tekeningen"
+        Me.FKDatumsTekeningenBindingSource.DataSource = Me.FKTekeningenBedrijvenBindingSource
         '
         'StatusBindingSource
         '
@@ -274,8 +274,8 @@ Partial Class frmWijzigenTekeningen
         '
         'FKStatusDatumsBindingSource
         '
-        Me.FKStatusDatumsBindingSource.DataMember = "Status"
-        Me.FKStatusDatumsBindingSource.DataSource = Me.Docregdata2DataSet
+        Me.FKStatusDatumsBindingSource.DataMember = "FK_Status_Datums"
+        Me.FKStatusDatumsBindingSource.DataSource = Me.FKDatumsTekeningenBindingSource
         '
         'Label1
         '

@@ -6,6 +6,8 @@ Imports System.Math
 Public Class frmWijzigenTekeningen
 
     Private Sub frmWijzigenTekeningen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Volg(Me.FKDatumsTekeningenBindingSource, Me.Docregdata2DataSet.Datums, Me.FKTekeningenBedrijvenBindingSource, "TekeningID")
+        Volg(Me.FKStatusDatumsBindingSource, Me.Docregdata2DataSet.Status, Me.FKDatumsTekeningenBindingSource, "DatumID")
         Me.StatusTableAdapter.Fill(Me.Docregdata2DataSet.Status)
         Me.DatumsTableAdapter.Fill(Me.Docregdata2DataSet.Datums)
         ' Drawings are limited to the werknummer chosen on the login form, which must have a
@@ -14,24 +16,6 @@ Public Class frmWijzigenTekeningen
         Me.TekeningenTableAdapter.FillBy(Me.Docregdata2DataSet.Tekeningen, WerknummerStr)
         Me.BedrijvenTableAdapter.Fill(Me.Docregdata2DataSet.Bedrijven)
     End Sub
-
-    ' Mono's BindingSource does not follow a relation of a relation (Datums under the company's drawings:
-    ' it drops it, or fails once a list was empty), so the chosen drawing's dates and the chosen date's
-    ' statuses are filtered here.
-    Private Sub FKTekeningenBedrijvenBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FKTekeningenBedrijvenBindingSource.CurrentChanged, FKTekeningenBedrijvenBindingSource.ListChanged
-        FKDatumsTekeningenBindingSource.Filter = "TekeningID = " & Gekozen(FKTekeningenBedrijvenBindingSource, "TekeningID")
-    End Sub
-
-    Private Sub FKDatumsTekeningenBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FKDatumsTekeningenBindingSource.CurrentChanged, FKDatumsTekeningenBindingSource.ListChanged
-        FKStatusDatumsBindingSource.Filter = "DatumID = " & Gekozen(FKDatumsTekeningenBindingSource, "DatumID")
-    End Sub
-
-    ' The key of the row at the list's position; -1 when there is none (while Mono resets a list, its
-    ' position may lie outside it).
-    Private Function Gekozen(ByVal bron As BindingSource, ByVal kolom As String) As Object
-        If bron.Position < 0 OrElse bron.Position >= bron.Count Then Return -1
-        Return CType(bron.List(bron.Position), DataRowView)(kolom)
-    End Function
 
     Private Sub BtnHoofdmenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnHoofdmenu.Click
         ' Hiding keeps this instance and its loaded data. Load does not run again when the form is

@@ -269,28 +269,16 @@ Partial Class Session
     Private Function Translate(sql As String) As String
         sql = Regex.Replace(sql, "(?<![\w'])N'", "'")
         Dim parts() As String = Regex.Split(sql, "('(?:[^']|'')*')")
-        Dim limit As String = ""
         For i As Integer = 0 To parts.Length - 1 Step 2
             Dim p As String = parts(i)
             p = Regex.Replace(p, "(\[dbo\]|\bdbo)\s*\.\s*", "", Ic)
-            p = Regex.Replace(p, "\bSCOPE_IDENTITY\s*\(\s*\)|@@IDENTITY", If(IsDBNull(LastIdentity), "NULL", Convert.ToString(LastIdentity, Inv)), Ic)
-            p = Regex.Replace(p, "\bGETDATE\s*\(\s*\)", "strftime('%Y-%m-%d %H:%M:%f','now','localtime')", Ic)
-            p = Regex.Replace(p, "\bISNULL\s*\(", "IFNULL(", Ic)
-            p = Regex.Replace(p, "\bLEN\s*\(", "LENGTH(", Ic)
+            p = Regex.Replace(p, "\bSCOPE_IDENTITY\s*\(\s*\)", If(IsDBNull(LastIdentity), "NULL", Convert.ToString(LastIdentity, Inv)), Ic)
             ' CONVERT(nvarchar(n), x, 105): the date as dd-mm-yyyy; x may hold one pair of brackets, as MIN(d.Datum).
             p = Regex.Replace(p, "\bCONVERT\s*\(\s*n?varchar\s*\(\s*\d+\s*\)\s*,\s*([^,()]+(?:\([^()]*\))?)\s*,\s*105\s*\)", "strftime('%d-%m-%Y', $1)", Ic)
-            p = Regex.Replace(p, "\bWITH\s*\(\s*NOLOCK\s*\)", "", Ic)
-            p = Regex.Replace(p, "\bCOLLATE\s+\w+", "COLLATE NOCASE", Ic)
-            p = Regex.Replace(p, "\b(NON)?CLUSTERED\b", "", Ic)
             p = Regex.Replace(p, "(?<!@)@(\w+)", Function(m) "@" & m.Groups(1).Value.ToLowerInvariant())
-            Dim top As Match = Regex.Match(p, "\bTOP\s*\(?\s*(\d+)\s*\)?", Ic)
-            If top.Success AndAlso limit = "" Then
-                limit = " LIMIT " & top.Groups(1).Value
-                p = p.Remove(top.Index, top.Length)
-            End If
             parts(i) = p
         Next
-        Return String.Concat(parts).TrimEnd() & limit
+        Return String.Concat(parts).TrimEnd()
     End Function
 
     ' CREATE TABLE: IDENTITY column becomes INTEGER PRIMARY KEY AUTOINCREMENT, text columns compare without case.

@@ -45,10 +45,6 @@ Public Class VerzondenTests
                        screen.BedrijfsnaamComboBox.Text = "Installateur " & werk
                        Click(screen.BtnVerzondenNaar)
                        Assert.Equal({"V1-" & werk}, Column(grid, "Bladnummer"))
-                       screen.BedrijfsnaamComboBox1.SelectedValue = tekenaar
-                       screen.BladnummerComboBox.SelectedValue = "V1-" & werk
-                       Click(screen.BtnOntvangenBedrijven)
-                       Assert.Equal({"Aannemer " & werk, "Installateur " & werk}, Column(grid, "Verzonden_Naar").OrderBy(Function(n) n))
                        ' The letter named in a row opens with the program for its file type; this machine has none, so
                        ' Process.Start finds the file and then fails ("Access denied"; a missing file gives "Cannot find").
                        Dim cell = grid.Rows(0).Cells("Bestandsnaam_verzendbrief")
@@ -56,6 +52,10 @@ Public Class VerzondenTests
                        grid.CurrentCell = cell
                        Dim failed = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() Handle(screen, "DGRVerzonden_Tekeningen_CellContentDoubleClick", New DataGridViewCellEventArgs(cell.ColumnIndex, 0)))
                        Assert.Equal("Access denied", failed.InnerException.Message)
+                       screen.BedrijfsnaamComboBox1.Text = "Tekenaar " & werk
+                       screen.BladnummerComboBox.SelectedValue = "V1-" & werk
+                       Click(screen.BtnOntvangenBedrijven)
+                       Assert.Equal({"Aannemer " & werk, "Installateur " & werk}, Column(grid, "Verzonden_Naar").OrderBy(Function(n) n))
                    End Sub)
     End Sub
 
@@ -78,11 +78,9 @@ Public Class VerzondenTests
                        Click(screen.BtnVerzondenNaar)
                        Assert.Equal({"V1-" & werk, "V2-" & werk}, Column(grid, "Bladnummer"))
                        screen.BedrijfsnaamComboBox1.SelectedValue = tekenaar
-                       For Each c As ComboBox In {screen.BedrijfsnaamComboBox1, screen.NaamComboBox, screen.DatumComboBox, screen.StatusNaamComboBox}
-                           Dim cm = CType(screen.BindingContext(c.DataSource), CurrencyManager)
-                           File.AppendAllText("/tmp/t4/diag.txt", c.Name & " count=" & cm.Count & " idx=" & c.SelectedIndex & " props=" & String.Join(",", cm.GetItemProperties().Cast(Of ComponentModel.PropertyDescriptor).Select(Function(pd) pd.Name)) & " value=" & If(c.SelectedValue Is Nothing, "null", c.SelectedValue.GetType().Name & ":" & c.SelectedValue.ToString()) & " items=" & c.Items.Count & vbLf)
-                       Next
                        screen.NaamComboBox.SelectedValue = v1
+                       screen.DatumComboBox.SelectedIndex = 0
+                       screen.StatusNaamComboBox.SelectedIndex = 0
                        Click(screen.BtnOntvangenBedrijven)
                        Assert.Equal({"Aannemer " & werk, "Installateur " & werk}, Column(grid, "Verzonden naar"))
                        Assert.Equal({Date.Today, Date.Today}, grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CDate(r.Cells("Verzenddatum").Value)))
