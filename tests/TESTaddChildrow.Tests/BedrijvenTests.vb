@@ -141,4 +141,19 @@ Public Class BedrijvenTests
                    End Sub)
     End Sub
 
+    ' The TableAdapters' optimistic concurrency: a company changed since it was read is not overwritten.
+    <Fact>
+    Public Sub UpdateOfACompanyChangedSinceItWasReadFails()
+        OnUiThread(Sub()
+                       Dim id = NewCompany("Gelijktijdig BV " & Guid.NewGuid().ToString("N").Substring(0, 8))
+                       Dim adapter As New Global.TESTaddChildrow.Docregdata2DataSetTableAdapters.BedrijvenTableAdapter
+                       Dim data As New Global.TESTaddChildrow.Docregdata2DataSet
+                       adapter.Fill(data.Bedrijven)
+                       Sql("UPDATE Bedrijven SET Plaats = 'Zwolle' WHERE BedrijvenID = @p0", id)
+                       data.Bedrijven.FindByBedrijvenID(id).Plaats = "Delft"
+                       Assert.Throws(Of DBConcurrencyException)(Sub() adapter.Update(data.Bedrijven))
+                       Assert.Equal("Zwolle", Sql("SELECT Plaats FROM Bedrijven WHERE BedrijvenID = @p0", id).Rows(0)(0))
+                   End Sub)
+    End Sub
+
 End Class
