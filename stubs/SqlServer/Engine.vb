@@ -10,7 +10,7 @@ Partial Class Session
 
     Public Sub RunBatch(sql As String, prms As Dictionary(Of String, Object))
         LastError = Nothing
-        If Regex.IsMatch(sql, "^\s*(CREATE|ALTER)\s+PROC", Ic) Then
+        If Regex.IsMatch(sql, "^\s*CREATE\s+PROC", Ic) Then
             Try
                 StoreProcedure(sql)
             Catch ex As Exception
@@ -40,12 +40,7 @@ Partial Class Session
         For i As Integer = 0 To declared.Count - 1
             Dim v As Object = DBNull.Value
             Dim k As Integer = names.IndexOf(declared(i)(0))
-            If k < 0 AndAlso i < names.Count AndAlso names(i) = "" Then k = i
-            If k >= 0 Then
-                v = values(k)
-            ElseIf declared(i)(2) <> "" Then
-                v = Scalar("SELECT " & Translate(declared(i)(2)), prms)
-            End If
+            If k >= 0 Then v = values(k)
             prms(declared(i)(0)) = ConvertTo(v, declared(i)(1))
         Next
         EndProcedure(ExecStatements(CStr(found(0)(1)), prms, &HFF))
@@ -89,8 +84,6 @@ Partial Class Session
                 Dim m As Match = Regex.Match(s, "^SET\s+(\w+)\s+(ON|OFF)", Ic)
                 If m.Success AndAlso m.Groups(1).Value.ToUpperInvariant() = "FMTONLY" Then FmtOnly = m.Groups(2).Value.ToUpperInvariant() = "ON"
                 If m.Success AndAlso m.Groups(1).Value.ToUpperInvariant() = "NO_BROWSETABLE" Then Browse = m.Groups(2).Value.ToUpperInvariant() = "ON"
-                Return Nothing
-            Case "USE", "PRINT", "BEGIN", "END"
                 Return Nothing
             Case "RETURN"
                 Dim expr As String = s.Substring(6).Trim()
@@ -162,15 +155,13 @@ Partial Class Session
     ' ---- Stored procedures ----
 
     Private Sub StoreProcedure(sql As String)
-        Dim m As Match = Regex.Match(sql, "^\s*(?:CREATE|ALTER)\s+PROC(?:EDURE)?\s+([\w\.\[\]]+)(.*?)\bAS\b(.*)$", Ic)
+        Dim m As Match = Regex.Match(sql, "^\s*CREATE\s+PROC(?:EDURE)?\s+([\w\.\[\]]+)(.*?)\bAS\b(.*)$", Ic)
         If Not m.Success Then Throw New Exception("Incorrect syntax in CREATE PROCEDURE.")
         Dim body As String = m.Groups(3).Value
         Dim block As Match = Regex.Match(body, "^\s*BEGIN\b(.*)\bEND\s*;?\s*$", Ic)
         If block.Success Then body = block.Groups(1).Value
-        Dim params As String = m.Groups(2).Value.Trim()
-        If params.StartsWith("(") AndAlso params.EndsWith(")") Then params = params.Substring(1, params.Length - 2)
         Dim p As New Dictionary(Of String, Object) From {
-            {"n", Regex.Replace(m.Groups(1).Value, "^.*\.|[\[\]]", "")}, {"p", params}, {"b", body}}
+            {"n", Regex.Replace(m.Groups(1).Value, "^.*\.|[\[\]]", "")}, {"p", m.Groups(2).Value}, {"b", body}}
         Using cmd As SqliteCommand = MakeCommand("CREATE TABLE IF NOT EXISTS __procedures (name TEXT PRIMARY KEY COLLATE NOCASE, params TEXT, body TEXT);" &
                                                   "INSERT OR REPLACE INTO __procedures VALUES (@n, @p, @b)", p)
             cmd.ExecuteNonQuery()
@@ -178,11 +169,11 @@ Partial Class Session
         AddDone(&HFD, 0, 0, 0)
     End Sub
 
-    ' "@a int, @b nvarchar(50) = NULL" -> {name, type, default}
+    ' "@a int, @b nvarchar(50)" -> {name, type}
     Private Function ParseParameters(src As String) As List(Of String())
         Dim list As New List(Of String())
-        For Each m As Match In Regex.Matches(src, "@(\w+)\s+(?:AS\s+)?(\w+(?:\s*\([^)]*\))?)(?:\s*=\s*('(?:[^']|'')*'|N'(?:[^']|'')*'|[^,\s]+))?", Ic)
-            list.Add({m.Groups(1).Value.ToLowerInvariant(), m.Groups(2).Value.ToUpperInvariant(), m.Groups(3).Value})
+        For Each m As Match In Regex.Matches(src, "@(\w+)\s+(\w+(?:\s*\([^)]*\))?)", Ic)
+            list.Add({m.Groups(1).Value.ToLowerInvariant(), m.Groups(2).Value.ToUpperInvariant()})
         Next
         Return list
     End Function
@@ -205,7 +196,7 @@ Partial Class Session
     ' Splits a batch or procedure body into statements: at ";" and where a new statement's keyword starts.
     Private Function SplitStatements(sql As String) As List(Of String)
         Dim result As New List(Of String), cur As New StringBuilder
-        Dim depth As Integer = 0, i As Integer = 0, prev As String = ""
+        Dim depth As Integer = 0, i As Integer = 0
         While i < sql.Length
             Dim c As Char = sql(i)
             If c = "'"c OrElse c = """"c OrElse c = "["c Then
@@ -218,20 +209,15 @@ Partial Class Session
                 Dim j As Integer = sql.IndexOf(vbLf, i)
                 i = If(j < 0, sql.Length, j)
                 Continue While
-            ElseIf c = "/"c AndAlso i + 1 < sql.Length AndAlso sql(i + 1) = "*"c Then
-                Dim j As Integer = sql.IndexOf("*/", i + 2)
-                i = If(j < 0, sql.Length, j + 2)
-                Continue While
             ElseIf c = ";"c AndAlso depth = 0 Then
                 result.Add(cur.ToString()) : cur.Clear()
                 i += 1
                 Continue While
             ElseIf Char.IsLetter(c) AndAlso (i = 0 OrElse Not (Char.IsLetterOrDigit(sql(i - 1)) OrElse "_@#.".Contains(sql(i - 1)))) Then
                 Dim w As String = Regex.Match(sql.Substring(i), "^\w+").Value
-                If depth = 0 AndAlso StartsStatement(w.ToUpperInvariant(), cur.ToString(), prev) Then
+                If depth = 0 AndAlso StartsStatement(w.ToUpperInvariant(), cur.ToString()) Then
                     result.Add(cur.ToString()) : cur.Clear()
                 End If
-                prev = w.ToUpperInvariant()
                 cur.Append(w)
                 i += w.Length
                 Continue While
@@ -245,14 +231,13 @@ Partial Class Session
         Return result.FindAll(Function(x) x.Trim() <> "")
     End Function
 
-    Private Function StartsStatement(w As String, cur As String, prev As String) As Boolean
+    Private Function StartsStatement(w As String, cur As String) As Boolean
         If cur.Trim() = "" Then Return False
         Dim first As String = Regex.Match(cur.Trim(), "^\w*").Value.ToUpperInvariant()
         Select Case w
-            Case "INSERT", "UPDATE", "DELETE", "RETURN", "CREATE", "DROP", "ALTER", "PRINT", "USE", "DECLARE"
-                Return prev <> "ON"
+            Case "INSERT", "UPDATE", "DELETE", "RETURN", "CREATE"
+                Return True
             Case "SELECT"
-                If prev = "UNION" OrElse prev = "ALL" OrElse prev = "EXCEPT" OrElse prev = "INTERSECT" Then Return False
                 Return Not (first = "INSERT" AndAlso Not Regex.IsMatch(StripLiterals(cur), "\b(VALUES|SELECT)\b", Ic))
             Case "SET"
                 Return Not (first = "UPDATE" AndAlso Not Regex.IsMatch(cur, "\bSET\b", Ic))

@@ -276,7 +276,7 @@ Public Class TdsReader
     Function Value() As Object
         Dim type As Integer = Byte1()
         Select Case type
-            Case &H26, &H68, &H6D, &H6F, &H6E, &H24 ' INTN, BITN, FLTN, DATETIMN, MONEYN, GUID
+            Case &H26, &H68, &H6D, &H6F ' INTN, BITN, FLTN, DATETIMN
                 Byte1()
                 Dim n As Integer = Byte1()
                 If n = 0 Then Return DBNull.Value
@@ -285,29 +285,13 @@ Public Class TdsReader
                     Case &H26 : Return If(n = 1, CLng(d(0)), If(n = 2, CLng(BitConverter.ToInt16(d, 0)), If(n = 4, CLng(BitConverter.ToInt32(d, 0)), BitConverter.ToInt64(d, 0))))
                     Case &H68 : Return CLng(d(0))
                     Case &H6D : Return If(n = 4, CDbl(BitConverter.ToSingle(d, 0)), BitConverter.ToDouble(d, 0))
-                    Case &H6F
+                    Case Else
                         If n = 4 Then Return DateText(New DateTime(1900, 1, 1).AddDays(BitConverter.ToUInt16(d, 0)).AddMinutes(BitConverter.ToUInt16(d, 2)))
                         Return DateText(New DateTime(1900, 1, 1).AddDays(BitConverter.ToInt32(d, 0)).AddMilliseconds(Math.Round(BitConverter.ToUInt32(d, 4) / 0.3)))
-                    Case &H6E
-                        If n = 4 Then Return BitConverter.ToInt32(d, 0) / 10000.0
-                        Return ((CLng(BitConverter.ToInt32(d, 0)) << 32) Or BitConverter.ToUInt32(d, 4)) / 10000.0
-                    Case Else : Return New Guid(d).ToString()
                 End Select
-            Case &H6A, &H6C ' DECIMALN, NUMERICN
-                Byte1() : Byte1()
-                Dim scale As Integer = Byte1()
-                Dim n As Integer = Byte1()
-                If n = 0 Then Return DBNull.Value
-                Dim sign As Integer = Byte1()
-                Dim d() As Byte = Take(n - 1)
-                Dim v As Double = 0
-                For i As Integer = d.Length - 1 To 0 Step -1
-                    v = v * 256 + d(i)
-                Next
-                Return If(sign = 1, 1, -1) * v / Math.Pow(10, scale)
-            Case &HE7, &HEF, &HA7, &HAF, &HA5, &HAD ' NVARCHAR, NCHAR, VARCHAR, CHAR, VARBINARY, BINARY
+            Case &HE7, &HEF, &HA7, &HAF ' NVARCHAR, NCHAR, VARCHAR, CHAR
                 Dim max As Integer = UShort2()
-                If type <> &HA5 AndAlso type <> &HAD Then Take(5)
+                Take(5)
                 Dim d() As Byte
                 If max = &HFFFF Then
                     d = Plp()
@@ -317,13 +301,7 @@ Public Class TdsReader
                 End If
                 If d Is Nothing Then Return DBNull.Value
                 If type = &HE7 OrElse type = &HEF Then Return Encoding.Unicode.GetString(d)
-                If type = &HA7 OrElse type = &HAF Then Return Encoding.GetEncoding(1252).GetString(d)
-                Return d
-            Case &H63, &H23 ' NTEXT, TEXT
-                Pos += 4 + 5
-                Dim n As Integer = BitConverter.ToInt32(Take(4), 0)
-                If n = -1 Then Return DBNull.Value
-                Return If(type = &H63, Encoding.Unicode.GetString(Take(n)), Encoding.GetEncoding(1252).GetString(Take(n)))
+                Return Encoding.GetEncoding(1252).GetString(d)
             Case Else
                 Throw New NotSupportedException("parameter type 0x" & Hex(type))
         End Select

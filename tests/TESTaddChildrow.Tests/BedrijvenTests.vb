@@ -136,8 +136,7 @@ Public Class BedrijvenTests
                        Dim cells = {"Bedrijfsnaam", "Plaats", "Adres", "Postcode1", "Postbus", "Postcode2", "Telefoon", "Fax"}.Select(Function(h, i) "1" & vbTab & (i + 1) & vbTab & h).ToList()
                        cells.AddRange({"2" & vbTab & "1" & vbTab & "J6 " & tok & " Alfa", "2" & vbTab & "2" & vbTab & "Amersfoort",
                                        "3" & vbTab & "1" & vbTab & "J6 " & tok & " Bravo", "3" & vbTab & "2" & vbTab & "Amersfoort"})
-                       Dim lines = IO.File.ReadAllLines(file)
-                       Assert.Equal(cells, lines.SkipWhile(Function(l) l <> "sheet" & vbTab & "Blad1").Skip(1).TakeWhile(Function(l) Not l.StartsWith("sheet")))
+                       Assert.Equal(cells, SheetLines(file, "Blad1"))
                    End Sub)
     End Sub
 

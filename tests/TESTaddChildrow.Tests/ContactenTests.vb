@@ -3,13 +3,8 @@ Public Class ContactenTests
 
     ' The contacts screen with one contact added to the company through its Opslaan button.
     Private Function WithContact(bedrijf As String, naam As String) As Global.TESTaddChildrow.FrmContacten
+        Assert.Equal({"Contactpersoon is toegevoegd!"}, NewContact(bedrijf, naam))
         Dim screen = Forms.FrmContacten
-        screen.Show()
-        screen.CmbNieuwcontact.SelectedIndex = screen.CmbNieuwcontact.FindStringExact(bedrijf)
-        screen.TxtNieuwContact.Text = naam
-        screen.TxtMobielnummer.Text = "0612345678"
-        screen.TxtEmail.Text = naam & "@example.com"
-        Assert.Equal({"Contactpersoon is toegevoegd!"}, Click(screen.BtnOpslaan))
         screen.BedrijfsnaamComboBox.SelectedIndex = screen.BedrijfsnaamComboBox.FindStringExact(bedrijf)
         Return screen
     End Function

@@ -199,4 +199,45 @@ Friend Module Harness
         Return CInt(Sql("SELECT TekeningID FROM Tekeningen WHERE Bladnummer = @p0", bladnummer).Rows(0)(0))
     End Function
 
+    ' A new contact of a company with a mobile number and e-mail, added on FrmContacten (J7); returns its messages.
+    Public Function NewContact(bedrijf As String, naam As String) As List(Of String)
+        Dim screen = Forms.FrmContacten
+        screen.Show()
+        screen.CmbNieuwcontact.SelectedIndex = screen.CmbNieuwcontact.FindStringExact(bedrijf)
+        screen.TxtNieuwContact.Text = naam
+        screen.TxtMobielnummer.Text = "0612345678"
+        screen.TxtEmail.Text = naam & "@example.com"
+        Return Click(screen.BtnOpslaan)
+    End Function
+
+    ' Sends the drawings with these sheet numbers to a company in a letter on FrmVerzendbrief, as the user does:
+    ' tick them, keep them, choose the addressee (and a return date), send, and answer the dialog with OK.
+    Public Sub SendLetter(aan As Integer, retour As Date?, ParamArray bladnummers As String())
+        Dim brief = Forms.FrmVerzendbrief
+        brief.Show()
+        For Each row As DataGridViewRow In brief.TekVanBedrijvenDataGridView.Rows
+            If bladnummers.Contains(CStr(row.Cells("Bladnummer").Value)) Then row.Cells(0).Value = True
+        Next
+        Click(brief.BtnTekeningenOpslaan)
+        brief.BedrijfsnaamComboBox1.SelectedValue = aan
+        If retour.HasValue Then brief.DTPRetourdatum.Value = retour.Value
+        Click(brief.BtnVerzendBrief, DialogResult.OK)
+        For Each row As DataGridViewRow In brief.TekVanBedrijvenDataGridView.Rows
+            row.Cells(0).Value = False
+        Next
+        Click(brief.BtnSelectieWissen)
+        Click(brief.BtnRetourdatumwissen)
+        brief.Hide()
+    End Sub
+
+    ' The texts of one column of a grid, row by row.
+    Public Function Column(grid As DataGridView, name As String) As List(Of String)
+        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(name).Value)).ToList()
+    End Function
+
+    ' The "row <TAB> column <TAB> value" lines of one sheet in an Excel stand-in workbook file.
+    Public Function SheetLines(file As String, sheet As String) As List(Of String)
+        Return IO.File.ReadAllLines(file).SkipWhile(Function(l) l <> "sheet" & vbTab & sheet).Skip(1).TakeWhile(Function(l) Not l.StartsWith("sheet" & vbTab)).ToList()
+    End Function
+
 End Module

@@ -1,11 +1,6 @@
 ' J11 drawing list: FrmTekeningenlijst, its grid from Vullen_Tekeningenlijst7 and its two Excel exports.
 Public Class TekeningenlijstTests
 
-    ' The "row <TAB> column <TAB> value" lines of one sheet in an Excel stand-in workbook file.
-    Private Shared Function SheetLines(file As String, sheet As String) As List(Of String)
-        Return IO.File.ReadAllLines(file).SkipWhile(Function(l) l <> "sheet" & vbTab & sheet).Skip(1).TakeWhile(Function(l) Not l.StartsWith("sheet" & vbTab)).ToList()
-    End Function
-
     <Fact>
     Public Sub ListOfTheWerkIsShownAndExportedToExcel()
         OnUiThread(Sub()

@@ -10,12 +10,7 @@ Public Class VerzendbriefTests
         ander = NewCompany("Ander BV " & werk)
         NewDrawing(ander, "A1-" & werk, "Doorsnede", New Date(2026, 12, 3), "Voorlopig")
         bedrijf = NewCompany("Brief BV " & werk)
-        Dim contacts = Forms.FrmContacten
-        contacts.Show()
-        contacts.CmbNieuwcontact.SelectedIndex = contacts.CmbNieuwcontact.FindStringExact("Brief BV " & werk)
-        contacts.TxtNieuwContact.Text = "Jan " & werk
-        Click(contacts.BtnOpslaan)
-        contacts.Hide()
+        NewContact("Brief BV " & werk, "Jan " & werk)
         NewDrawing(bedrijf, "B1-" & werk, "Plattegrond", New Date(2026, 12, 1), "Voorlopig")
         NewDrawing(bedrijf, "B2-" & werk, "Gevel", New Date(2026, 12, 2), "Definitief")
         Press(Forms.FrmHoofdmenu.BtnVerzendbrief)

@@ -1,30 +1,6 @@
 ' J13 and J14 sent drawings: Verzonden_Tekeningen and VerzondenTekeningen2, over the rows the transmittal letter (J12) records.
 Public Class VerzondenTests
 
-    ' Sends the drawings with these sheet numbers to a company in a letter on FrmVerzendbrief, as the user does:
-    ' tick them, keep them, choose the addressee (and a return date), send, and answer the dialog with OK.
-    Friend Shared Sub SendLetter(aan As Integer, retour As Date?, ParamArray bladnummers As String())
-        Dim brief = Forms.FrmVerzendbrief
-        brief.Show()
-        For Each row As DataGridViewRow In brief.TekVanBedrijvenDataGridView.Rows
-            If bladnummers.Contains(CStr(row.Cells("Bladnummer").Value)) Then row.Cells(0).Value = True
-        Next
-        Click(brief.BtnTekeningenOpslaan)
-        brief.BedrijfsnaamComboBox1.SelectedValue = aan
-        If retour.HasValue Then brief.DTPRetourdatum.Value = retour.Value
-        Click(brief.BtnVerzendBrief, DialogResult.OK)
-        For Each row As DataGridViewRow In brief.TekVanBedrijvenDataGridView.Rows
-            row.Cells(0).Value = False
-        Next
-        Click(brief.BtnSelectieWissen)
-        Click(brief.BtnRetourdatumwissen)
-        brief.Hide()
-    End Sub
-
-    Friend Shared Function Column(grid As DataGridView, name As String) As List(Of String)
-        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(name).Value)).ToList()
-    End Function
-
     <Fact>
     Public Sub SentDrawingsPerRecipientAndTheRecipientsOfADrawing()
         OnUiThread(Sub()
