@@ -50,9 +50,9 @@ Public Class FrmInstellingen
     ''' from Update still leaves the XML entry in place.
     ''' </summary>
     Private Sub BtnDirectoryOpslaan_Click(sender As System.Object, e As System.EventArgs) Handles BtnDirectoryOpslaan.Click
-        'Controleerd eerst of Projectdirectorys.xml bestand nog bestaat
+        'Controleerd eerst of ProjectDirectorys.xml bestand nog bestaat
         'Zo niet dan wordt deze aangemaakt met de methode MaakXmlbestand
-        If Not IO.File.Exists(AppDomain.CurrentDomain.BaseDirectory + "/Projectdirectorys.xml") Then
+        If Not IO.File.Exists(AppDomain.CurrentDomain.BaseDirectory + "\ProjectDirectorys.xml") Then
             MaakXmlBestand()
             'Zo wel dan gaat de code naar de methode VoegtoeXmlbestand
         Else

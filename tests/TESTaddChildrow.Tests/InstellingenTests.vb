@@ -1,15 +1,18 @@
 ' J18 settings: a new werk and its folder, the folder dialog, deleting a werk after the question.
 Public Class InstellingenTests
 
+    ' A second werk is added to the file beside the first, not in its place.
     <Fact>
-    Public Sub NewWerkIsStoredWithItsFolder()
+    Public Sub NewWerkenAreStoredWithTheirFolders()
         OnUiThread(Sub()
-                       Dim folder As String = Nothing
+                       Dim folder As String = Nothing, folder2 As String = Nothing
                        Dim werk = NewWerk(folder)
+                       Dim werk2 = NewWerk(folder2)
                        Assert.Equal("Werk " & werk, Sql("SELECT Werkomschrijving FROM Werken WHERE Werknummer = @p0", werk).Rows(0)(0))
                        Assert.Contains(werk, Forms.FrmInstellingen.WerknummerComboBox.Items.Cast(Of DataRowView).Select(Function(r) CStr(r("Werknummer"))))
-                       Dim entry = XElement.Load(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ProjectDirectorys.xml")).Elements("Project").Single(Function(p) p.Element("Werknummer").Value = werk)
-                       Assert.Equal(folder, entry.Element("ProjectDirectory").Value)
+                       Dim projects = XElement.Load(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ProjectDirectorys.xml")).Elements("Project")
+                       Assert.Equal(folder, projects.Single(Function(p) p.Element("Werknummer").Value = werk).Element("ProjectDirectory").Value)
+                       Assert.Equal(folder2, projects.Single(Function(p) p.Element("Werknummer").Value = werk2).Element("ProjectDirectory").Value)
                    End Sub)
     End Sub
 
