@@ -43,6 +43,7 @@ Public Class FrmInlogscherm
     End Sub
 
     Private Sub FrmInlogscherm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        VolgPositie(Me)
         ' Werken must be filled before SelectieDirectory runs so CmbWerknummer has a Werknummer to
         ' look up.
         WerkenTableAdapter.Fill(Me.DocRegData2DataSet.Werken)

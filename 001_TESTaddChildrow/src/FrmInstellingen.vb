@@ -10,6 +10,7 @@ Public Class FrmInstellingen
     Public ProjectDirectoryXml As System.Xml.Linq.XElement
 
     Public Sub FrmInstellingen_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        VolgPositie(Me)
         Me.GebruikersTableAdapter.Fill(Me.DocRegData2DataSet.Gebruikers)
         Me.WerkenTableAdapter1.Fill(Me.DocRegData2DataSet.Werken)
 

@@ -28,6 +28,7 @@ Public Class FrmNieuweTekening
         Volg(Me.FKStatusDatumsBindingSource, Me.DocRegData2DataSet.Status, Me.FKDatumsTekeningenBindingSource, "DatumID")
         Volg(Me.FKStatusDatumsBindingSource1, Me.DocRegData2DataSet.Status, Me.FKDatumsTekeningenBindingSource, "DatumID")
         Volg(Me.StatusBindingSource, Me.DocRegData2DataSet.Status, Me.FKDatumsTekeningenBindingSource, "DatumID")
+        VolgPositie(Me)
         Me.StatusTableAdapter.Fill(Me.DocRegData2DataSet.Status)
         Me.DatumsTableAdapter.Fill(Me.DocRegData2DataSet.Datums)
         'in de tekeningenbindingsource worden de tekeningen van het gekozen werknummer geladen

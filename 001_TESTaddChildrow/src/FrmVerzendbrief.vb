@@ -54,6 +54,7 @@ Public Class FrmVerzendbrief
     Public dvTekeningen As DataView
 
     Private Sub FrmVerzendbrief_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        VolgPositie(Me)
         Me.ContactenTableAdapter.Fill(Me.DocRegData2DataSet.Contacten)
         Me.BedrijvenTableAdapter.Fill(Me.DocRegData2DataSet.Bedrijven)
 

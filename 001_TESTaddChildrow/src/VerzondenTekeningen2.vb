@@ -12,6 +12,7 @@ Public Class VerzondenTekeningen2
         Volg(Me.FKDatumsTekeningenBindingSource, Me.DocRegData2DataSet.Datums, Me.FKTekeningenBedrijvenBindingSource, "TekeningID")
         Volg(Me.FKStatusDatumsBindingSource, Me.DocRegData2DataSet.Status, Me.FKDatumsTekeningenBindingSource, "DatumID")
         Volg(Me.StatusBindingSource, Me.DocRegData2DataSet.Status, Me.FKDatumsTekeningenBindingSource, "DatumID")
+        VolgPositie(Me)
         Me.StatusTableAdapter.Fill(Me.Docregdata2DataSet.Status)
         Me.DatumsTableAdapter.Fill(Me.Docregdata2DataSet.Datums)
 

@@ -4,6 +4,7 @@ Public Class Verzonden_Tekeningen
     Private Sub Verzonden_Tekeningen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Volg(Me.DatumsBindingSource, Me.DocRegData2DataSet.Datums, Me.TekeningenBindingSource, "TekeningID")
         Volg(Me.StatusBindingSource, Me.DocRegData2DataSet.Status, Me.DatumsBindingSource, "DatumID")
+        VolgPositie(Me)
 
         Me.StatusTableAdapter.Fill(Me.DocRegData2DataSet.Status)
         Me.DatumsTableAdapter.Fill(Me.DocRegData2DataSet.Datums)

@@ -3,6 +3,7 @@ Public Class frmBinnenkomst
     Private Sub frmPlanning_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Volg(Me.DatumsBindingSource, Me.DocRegData2DataSet.Datums, Me.TekeningenBindingSource, "TekeningID")
         Volg(Me.FKDatumsTekeningenBindingSource, Me.DocRegData2DataSet.Datums, Me.FKTekeningenBedrijvenBindingSource, "TekeningID")
+        VolgPositie(Me)
         Me.DatumsTableAdapter.Fill(Me.Docregdata2DataSet.Datums)
 
         ' Needs a project chosen on the login screen; with no selection, SelectedValue is Nothing

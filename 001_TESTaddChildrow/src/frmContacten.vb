@@ -8,6 +8,7 @@ Imports System.Data.SqlClient
 Public Class FrmContacten
 
     Private Sub FrmContacten_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        VolgPositie(Me)
         ' ClearBeforeFill is set on both adapters, so each Fill replaces the table's rows rather
         ' than adding to them.
         Me.ContactenTableAdapter.Fill(Me.DocRegData2DataSet.Contacten)

@@ -8,6 +8,7 @@ Public Class frmWijzigenTekeningen
     Private Sub frmWijzigenTekeningen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Volg(Me.FKDatumsTekeningenBindingSource, Me.Docregdata2DataSet.Datums, Me.FKTekeningenBedrijvenBindingSource, "TekeningID")
         Volg(Me.FKStatusDatumsBindingSource, Me.Docregdata2DataSet.Status, Me.FKDatumsTekeningenBindingSource, "DatumID")
+        VolgPositie(Me)
         Me.StatusTableAdapter.Fill(Me.Docregdata2DataSet.Status)
         Me.DatumsTableAdapter.Fill(Me.Docregdata2DataSet.Datums)
         ' Drawings are limited to the werknummer chosen on the login form, which must have a

@@ -5,7 +5,7 @@ Public Class ContactenTests
     Private Function WithContact(bedrijf As String, naam As String) As Global.TESTaddChildrow.FrmContacten
         Assert.Equal({"Contactpersoon is toegevoegd!"}, NewContact(bedrijf, naam))
         Dim screen = Forms.FrmContacten
-        screen.BedrijfsnaamComboBox.SelectedIndex = screen.BedrijfsnaamComboBox.FindStringExact(bedrijf)
+        Choose(screen.BedrijfsnaamComboBox, bedrijf)
         Return screen
     End Function
 
@@ -31,9 +31,10 @@ Public Class ContactenTests
                    End Sub)
     End Sub
 
-    ' An empty box leaves its field as it was; Verwijderen without a contact deletes nothing.
+    ' An empty box leaves its field as it was; Wijzigen and Verwijderen on a company without contacts change
+    ' and delete nothing.
     <Fact>
-    Public Sub EmptyBoxesLeaveTheirFieldsAndNoContactIsNotDeleted()
+    Public Sub EmptyBoxesLeaveTheirFieldsAndACompanyWithoutContactsKeepsTheOthers()
         OnUiThread(Sub()
                        Dim werk = NewWerk()
                        ChooseWerk(werk)
@@ -44,7 +45,9 @@ Public Class ContactenTests
                        Click(screen.BtnWijzigen)
                        Dim row = Sql("SELECT Contactpersoon, [Mobiele telefoon], [E-mail] FROM Contacten WHERE Contactpersoon = @p0", "Kees" & werk).Rows(0)
                        Assert.Equal({"Kees" & werk, "0612345678", "nieuw" & werk & "@example.com"}, row.ItemArray.Cast(Of String))
-                       screen.BedrijfsnaamComboBox.SelectedIndex = screen.BedrijfsnaamComboBox.FindStringExact("Leeg BV " & werk)
+                       Choose(screen.BedrijfsnaamComboBox, "Leeg BV " & werk)
+                       screen.TxtNaamNieuw.Text = "Niemand" & werk
+                       Click(screen.BtnWijzigen)
                        Assert.Empty(Click(screen.BtnVerwijderen))
                        Assert.Equal(1, Sql("SELECT * FROM Contacten WHERE Contactpersoon = @p0", "Kees" & werk).Rows.Count)
                    End Sub)

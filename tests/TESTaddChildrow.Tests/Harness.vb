@@ -50,8 +50,9 @@ Friend Module Harness
                     Global.TESTaddChildrow.My.MySettings.Default(setting.Name.Substring(30)) = setting.ConnectionString.Replace(",14330;", "," & port & ";")
                 End If
             Next
-            ' The program has no screen for users: the first one is added as the README adds it.
+            ' The program has no screen for users: the first one is added as the README adds it, and a second.
             Sql("INSERT INTO Gebruikers (Gebruikersnaam, Wachtwoord, [E-mail]) VALUES ('beheerder', 'geheim', 'beheerder@example.com')")
+            Sql("INSERT INTO Gebruikers (Gebruikersnaam, Wachtwoord, [E-mail]) VALUES ('tekenaar', 'potlood', 'tekenaar@example.com')")
         End SyncLock
     End Sub
 
@@ -162,11 +163,23 @@ Friend Module Harness
         Return nummer
     End Function
 
+    ' Chooses the row with this value (or text) in a bound list as the user does: only where the list does
+    ' not show it already.
+    Public Sub Choose(list As ComboBox, value As Object)
+        Dim row = list.Items.Cast(Of Object).First(Function(r) list.GetItemText(r) = CStr(value) OrElse list.ValueMember <> "" AndAlso CStr(CType(r, DataRowView)(list.ValueMember)) = CStr(value))
+        If list.Text <> list.GetItemText(row) Then list.SelectedItem = row
+    End Sub
+
+    ' The value of the row that a bound list opens with.
+    Public Function FirstRow(list As ComboBox) As Object
+        Return CType(list.Items(0), DataRowView)(list.ValueMember)
+    End Function
+
     ' The login screen shown with the werk chosen, as the other screens read it from there.
     Public Sub ChooseWerk(nummer As String)
         Dim login = Forms.FrmInlogscherm
         login.Show()
-        login.CmbWerknummer.SelectedValue = nummer
+        Choose(login.CmbWerknummer, nummer)
     End Sub
 
     ' A new company, added through Bedrijven's Nieuw button and FrmBedrijf (J5); returns its id.
@@ -187,7 +200,7 @@ Friend Module Harness
     Public Function NewDrawing(bedrijvenID As Integer, bladnummer As String, naam As String, datum As Date, status As String) As Integer
         Dim screen = Forms.FrmNieuweTekening
         screen.Show()
-        screen.BedrijfsnaamComboBoxNieuw.SelectedValue = bedrijvenID
+        Choose(screen.BedrijfsnaamComboBoxNieuw, bedrijvenID)
         screen.TxtBladnummer.Text = bladnummer
         screen.TxtNaam.Text = naam
         screen.TxtTekenkastnr.Text = "7"
@@ -203,7 +216,7 @@ Friend Module Harness
     Public Function NewContact(bedrijf As String, naam As String) As List(Of String)
         Dim screen = Forms.FrmContacten
         screen.Show()
-        screen.CmbNieuwcontact.SelectedIndex = screen.CmbNieuwcontact.FindStringExact(bedrijf)
+        Choose(screen.CmbNieuwcontact, bedrijf)
         screen.TxtNieuwContact.Text = naam
         screen.TxtMobielnummer.Text = "0612345678"
         screen.TxtEmail.Text = naam & "@example.com"
@@ -219,7 +232,7 @@ Friend Module Harness
             If bladnummers.Contains(CStr(row.Cells("Bladnummer").Value)) Then row.Cells(0).Value = True
         Next
         Click(brief.BtnTekeningenOpslaan)
-        brief.BedrijfsnaamComboBox1.SelectedValue = aan
+        Choose(brief.BedrijfsnaamComboBox1, aan)
         If retour.HasValue Then brief.DTPRetourdatum.Value = retour.Value
         Click(brief.BtnVerzendBrief, DialogResult.OK)
         For Each row As DataGridViewRow In brief.TekVanBedrijvenDataGridView.Rows

@@ -22,19 +22,23 @@ Public Class TekeningenTests
                    End Sub)
     End Sub
 
+    ' The new drawing goes to the company that the list opens with.
     <Fact>
     Public Sub NewDrawingAndNewRevisionAreStoredAndTheListsReload()
         OnUiThread(Sub()
                        Dim werk = NewWerk()
                        ChooseWerk(werk)
-                       Dim id = NewCompany("Teken BV " & werk)
-                       Dim tek = NewDrawing(id, "A-" & werk, "Plattegrond", New Date(2026, 12, 1), "Voorlopig")
-                       Dim stored = Sql("SELECT t.Naam, t.Werknummer, t.Tekenkastnr, d.Datum, s.StatusNaam FROM Tekeningen t JOIN Datums d ON d.TekeningID = t.TekeningID JOIN Status s ON s.DatumID = d.DatumID WHERE t.TekeningID = @p0", tek)
-                       Assert.Equal({"Plattegrond", werk, 7, New Date(2026, 12, 1), "Voorlopig"}, stored.Rows.Cast(Of DataRow).Single().ItemArray)
+                       NewCompany("Teken BV " & werk)
+                       NewCompany("Ander BV " & werk)
                        Dim screen = Forms.FrmNieuweTekening
                        screen.Show()
-                       screen.BedrijfsnaamComboBoxBestaand.SelectedValue = id
-                       screen.NaamComboBox.SelectedValue = tek
+                       Dim id = CInt(FirstRow(screen.BedrijfsnaamComboBoxNieuw))
+                       Dim tek = NewDrawing(id, "A-" & werk, "Plattegrond", New Date(2026, 12, 1), "Voorlopig")
+                       Dim stored = Sql("SELECT t.BedrijvenID, t.Naam, t.Werknummer, t.Tekenkastnr, d.Datum, s.StatusNaam FROM Tekeningen t JOIN Datums d ON d.TekeningID = t.TekeningID JOIN Status s ON s.DatumID = d.DatumID WHERE t.TekeningID = @p0", tek)
+                       Assert.Equal({id, "Plattegrond", werk, 7, New Date(2026, 12, 1), "Voorlopig"}, stored.Rows.Cast(Of DataRow).Single().ItemArray)
+                       screen.Show()
+                       Choose(screen.BedrijfsnaamComboBoxBestaand, id)
+                       Choose(screen.NaamComboBox, tek)
                        screen.DateTimePicker1.Value = New Date(2026, 12, 10)
                        screen.DtpBinnenkomstDatum.Value = New Date(2026, 12, 11)
                        screen.CmbNieuweStatusDatum.SelectedItem = "Definitief"
@@ -54,17 +58,17 @@ Public Class TekeningenTests
         tek = NewDrawing(id, "A-" & werk, "Plattegrond", New Date(2026, 12, 1), "Voorlopig")
         Dim nieuw = Forms.FrmNieuweTekening
         nieuw.Show()
-        nieuw.NaamComboBox.SelectedValue = tek
+        Choose(nieuw.NaamComboBox, tek)
         nieuw.CmbNieuweStatusDatum.SelectedItem = "Definitief"
         nieuw.DateTimePicker1.Value = New Date(2026, 12, 10)
         Click(nieuw.BtnDatumOpslaan)
         nieuw.Hide()
         Dim screen = Forms.frmWijzigenTekeningen
         screen.Show()
-        screen.BedrijfsnaamComboBox.SelectedValue = leeg
-        screen.BedrijfsnaamComboBox.SelectedValue = id
-        screen.NaamComboBox.SelectedValue = tek
-        screen.DatumComboBox.SelectedValue = Sql("SELECT MAX(DatumID) FROM Datums WHERE TekeningID = @p0", tek).Rows(0)(0)
+        Choose(screen.BedrijfsnaamComboBox, leeg)
+        Choose(screen.BedrijfsnaamComboBox, id)
+        Choose(screen.NaamComboBox, tek)
+        Choose(screen.DatumComboBox, Sql("SELECT MAX(DatumID) FROM Datums WHERE TekeningID = @p0", tek).Rows(0)(0))
         Assert.Equal("Definitief", screen.StatusNaamComboBox.Text)
         Return screen
     End Function

@@ -2,19 +2,18 @@
 Public Class VerzendbriefTests
 
     ' A werk with a company with a contact and two drawings (B1-, B2- and the werk number) and another company with one (A1-),
-    ' the letter screen opened from the main menu with the first company as addressee. The grid rows go by sheet
+    ' the letter screen opened from the main menu with the addressee as it opens. The grid rows go by sheet
     ' number: A1, B1, B2.
     Private Shared Function OpenLetter(ByRef werk As String, ByRef folder As String, ByRef bedrijf As Integer, Optional ByRef ander As Integer = 0) As Global.TESTaddChildrow.FrmVerzendbrief
         werk = NewWerk(folder)
         ChooseWerk(werk)
         ander = NewCompany("Ander BV " & werk)
-        NewDrawing(ander, "A1-" & werk, "Doorsnede", New Date(2026, 12, 3), "Voorlopig")
         bedrijf = NewCompany("Brief BV " & werk)
         NewContact("Brief BV " & werk, "Jan " & werk)
+        NewDrawing(ander, "A1-" & werk, "Doorsnede", New Date(2026, 12, 3), "Voorlopig")
         NewDrawing(bedrijf, "B1-" & werk, "Plattegrond", New Date(2026, 12, 1), "Voorlopig")
         NewDrawing(bedrijf, "B2-" & werk, "Gevel", New Date(2026, 12, 2), "Definitief")
         Press(Forms.FrmHoofdmenu.BtnVerzendbrief)
-        Forms.FrmVerzendbrief.BedrijfsnaamComboBox1.SelectedValue = bedrijf
         Return Forms.FrmVerzendbrief
     End Function
 
@@ -42,6 +41,7 @@ Public Class VerzendbriefTests
                        Dim werk As String = Nothing, folder As String = Nothing, bedrijf As Integer
                        Dim brief = OpenLetter(werk, folder, bedrijf)
                        Assert.Equal(3, brief.TekVanBedrijvenDataGridView.Rows.Count)
+                       Choose(brief.BedrijfsnaamComboBox1, bedrijf)
                        brief.CheckBoxGecontroleerd.Checked = True
                        Tick(brief, 1)
                        Assert.Equal("B1-" & werk, MakeLetter(brief, DialogResult.OK))
@@ -61,11 +61,13 @@ Public Class VerzendbriefTests
                    End Sub)
     End Sub
 
+    ' Sent to the addressee that the list opens with, recorded in both tables.
     <Fact>
     Public Sub AReturnDateIsAskedInTheLetterUntilItIsWiped()
         OnUiThread(Sub()
                        Dim werk As String = Nothing, folder As String = Nothing, bedrijf As Integer
                        Dim brief = OpenLetter(werk, folder, bedrijf)
+                       Dim aan = CInt(FirstRow(brief.BedrijfsnaamComboBox1))
                        Tick(brief, 2)
                        brief.DTPRetourdatum.Value = New Date(2026, 12, 24, 15, 30, 0)
                        MakeLetter(brief, DialogResult.OK)
@@ -75,9 +77,10 @@ Public Class VerzendbriefTests
                        Assert.Contains("Door u gecontroleerde tekeningen gaarne retour voor: 24-12-2026" & vbLf, letters(0))
                        Assert.DoesNotContain("retour voor", letters(1))
                        Assert.All(letters, Sub(l) Assert.Contains("B2-" & werk & vbTab & "Gevel", l))
-                       Dim asked = Sql("SELECT Retour_gevraagd FROM Verzonden_Tekeningen2 WHERE Verzonden_naar = @p0 ORDER BY Verzonden_ID", bedrijf).Rows
+                       Dim asked = Sql("SELECT Retour_gevraagd FROM Verzonden_Tekeningen2 WHERE Verzonden_naar = @p0 AND Werknummer = @p1 ORDER BY Verzonden_ID", aan, werk).Rows
                        Assert.Equal(New Date(2026, 12, 24), asked(0)(0))
                        Assert.True(IsDBNull(asked(1)(0)))
+                       Assert.Equal(Enumerable.Repeat(brief.BedrijfsnaamComboBox1.Text, 2), Sql("SELECT Verzonden_Naar FROM Verzonden_Tekeningen WHERE Werknummer = @p0", werk).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
                    End Sub)
     End Sub
 
@@ -100,7 +103,7 @@ Public Class VerzendbriefTests
                        Assert.All(brief.TekVanBedrijvenDataGridView.Rows.Cast(Of DataGridViewRow), Sub(r) Assert.Equal(False, r.Cells(0).Value))
                        Tick(brief, 0, 1)
                        Assert.Equal("A1-" & werk & " ; B1-" & werk, MakeLetter(brief, DialogResult.Cancel))
-                       Assert.Equal(0, Sql("SELECT COUNT(*) FROM Verzonden_Tekeningen2 WHERE Verzonden_naar = @p0", bedrijf).Rows(0)(0))
+                       Assert.Equal(0, Sql("SELECT COUNT(*) FROM Verzonden_Tekeningen2 WHERE Werknummer = @p0", werk).Rows(0)(0))
                    End Sub)
     End Sub
 
@@ -110,7 +113,7 @@ Public Class VerzendbriefTests
                        Dim werk As String = Nothing, folder As String = Nothing, bedrijf, ander As Integer
                        Dim brief = OpenLetter(werk, folder, bedrijf, ander)
                        Dim sheets = Function() brief.TekVanBedrijvenDataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("Bladnummer").Value)).ToArray()
-                       brief.BedrijfsnaamComboBox.SelectedValue = ander
+                       Choose(brief.BedrijfsnaamComboBox, ander)
                        Click(brief.BtnTekeningenBedrijf)
                        Assert.Equal({"A1-" & werk}, sheets())
                        Click(brief.BtnAlleTekeningen)

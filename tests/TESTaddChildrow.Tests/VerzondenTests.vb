@@ -18,7 +18,7 @@ Public Class VerzondenTests
                        screen.Show()
                        Dim grid = screen.DGRVerzonden_Tekeningen
                        Assert.Equal(3, grid.Rows.Count)
-                       screen.BedrijfsnaamComboBox.Text = "Installateur " & werk
+                       Choose(screen.BedrijfsnaamComboBox, "Installateur " & werk)
                        Click(screen.BtnVerzondenNaar)
                        Assert.Equal({"V1-" & werk}, Column(grid, "Bladnummer"))
                        ' The letter named in a row opens with the program for its file type; this machine has none, so
@@ -28,8 +28,8 @@ Public Class VerzondenTests
                        grid.CurrentCell = cell
                        Dim failed = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() Handle(screen, "DGRVerzonden_Tekeningen_CellContentDoubleClick", New DataGridViewCellEventArgs(cell.ColumnIndex, 0)))
                        Assert.Equal("Access denied", failed.InnerException.Message)
-                       screen.BedrijfsnaamComboBox1.Text = "Tekenaar " & werk
-                       screen.BladnummerComboBox.SelectedValue = "V1-" & werk
+                       Choose(screen.BedrijfsnaamComboBox1, "Tekenaar " & werk)
+                       Choose(screen.BladnummerComboBox, "V1-" & werk)
                        Click(screen.BtnOntvangenBedrijven)
                        Assert.Equal({"Aannemer " & werk, "Installateur " & werk}, Column(grid, "Verzonden_Naar").OrderBy(Function(n) n))
                    End Sub)
@@ -50,13 +50,11 @@ Public Class VerzondenTests
                        Dim screen = Forms.VerzondenTekeningen2
                        screen.Show()
                        Dim grid = screen.DgrVerzondenTekeningen
-                       screen.BedrijfsnaamComboBox.SelectedValue = aannemer
+                       Choose(screen.BedrijfsnaamComboBox, aannemer)
                        Click(screen.BtnVerzondenNaar)
                        Assert.Equal({"V1-" & werk, "V2-" & werk}, Column(grid, "Bladnummer"))
-                       screen.BedrijfsnaamComboBox1.SelectedValue = tekenaar
-                       screen.NaamComboBox.SelectedValue = v1
-                       screen.DatumComboBox.SelectedIndex = 0
-                       screen.StatusNaamComboBox.SelectedIndex = 0
+                       Choose(screen.BedrijfsnaamComboBox1, tekenaar)
+                       Choose(screen.NaamComboBox, v1)
                        Click(screen.BtnOntvangenBedrijven)
                        Assert.Equal({"Aannemer " & werk, "Installateur " & werk}, Column(grid, "Verzonden naar"))
                        Assert.Equal({Date.Today, Date.Today}, grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CDate(r.Cells("Verzenddatum").Value)))
