@@ -16,7 +16,7 @@ Module Relatielijsten
     End Sub
 
     ''' <summary>
-    ''' Mono's ComboBox selects nothing when the list under it is refilled, though the list stands on a row
+    ''' Mono's ComboBox selects nothing when the list under it is (re)filled, though the list stands on a row
     ''' (on Windows the shown row is the selected one), and Mono leaves a bound box's value when its list
     ''' becomes empty (on Windows the box clears). Called once from the Load of each form whose lists are read.
     ''' </summary>
