@@ -71,6 +71,7 @@ Public Class FrmBedrijf
                 TxtPostcode2.Text = objDataReader("Postcode 2").ToString
             End If
         End If
+        objDataReader.Close()
 
     End Sub
     Private Sub Bedrijfopslaan()
