@@ -10,8 +10,9 @@ Public Class FrmInlogscherm
         Dim conn As SqlConnection = New SqlConnection(Connstring)
         'Geopende connectie
         conn.Open()
+        Try
         'Aanmaken van de Command
-        Dim Accountcmd As SqlCommand = conn.CreateCommand()
+        Using Accountcmd As SqlCommand = conn.CreateCommand()
         ' Sql command aanmaken
         Accountcmd.CommandType = CommandType.StoredProcedure 'Declareren dat het een Stored Procedures is.
         Accountcmd.CommandText = "Goedgekeurde_gebruiker" 'Stored Procedure die uitgevoerd zal worden.
@@ -37,8 +38,11 @@ Public Class FrmInlogscherm
             ' Error message tonen in een messagebox.
             MsgBox("Onjuiste gebruikersnaam of wachtwoord. Probeer opnieuw!")
         End If
+        End Using
+        Finally
         'Sluiten van connectie
         conn.Close()
+        End Try
 
     End Sub
 
