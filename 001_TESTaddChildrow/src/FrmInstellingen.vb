@@ -118,9 +118,13 @@ Public Class FrmInstellingen
         'Als user input = ok dan wordt het volgende uitgevoerd
         If DialogVerwijderWerknummer.DialogResult = Windows.Forms.DialogResult.OK Then
             cn.Open()
-            cmdVerwijderwerk.ExecuteNonQuery()
-            cn.Close()
+            Try
+                cmdVerwijderwerk.ExecuteNonQuery()
+            Finally
+                cn.Close()
+            End Try
             MsgBox("Werk " & WerknummerComboBox.Text & " is verwijderd!")
+            Me.WerkenTableAdapter1.Fill(Me.DocRegData2DataSet.Werken) 'Tabel Werken wordt opnieuw gevuld vanuit de database
         Else
             MsgBox("Werk " & WerknummerComboBox.Text & " is NIET verwijderd!")
         End If
