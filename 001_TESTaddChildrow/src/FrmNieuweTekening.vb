@@ -70,7 +70,12 @@ Public Class FrmNieuweTekening
 
         ' NaamComboBox has TekeningID as its ValueMember.
         IntTekeningID = Me.NaamComboBox.SelectedValue
+        If Me.CmbNieuweStatusDatum.SelectedItem Is Nothing Then
+            MessageBox.Show("Kies eerst een status.")
+            Exit Sub
+        End If
         connection3.Open()
+        Try
 
         With Datumscommand
 
@@ -89,8 +94,6 @@ Public Class FrmNieuweTekening
         With Statuscommand
 
             .CommandType = CommandType.StoredProcedure
-            ' A status must be chosen here; the date row is already stored by the time this line
-            ' runs.
             StrNieuweStatusDatum = Me.CmbNieuweStatusDatum.SelectedItem
 
             .Parameters.AddWithValue("@DatumID", IDNieuweTekeningsdatum)
@@ -106,7 +109,9 @@ Public Class FrmNieuweTekening
         Me.DatumsTableAdapter.Fill(Me.DocRegData2DataSet.Datums)
         Me.StatusTableAdapter.Update(Me.DocRegData2DataSet.Status)
         Me.StatusTableAdapter.Fill(Me.DocRegData2DataSet.Status)
-        connection3.Close()
+        Finally
+            connection3.Close()
+        End Try
 
         'update/fill verzendbrievendatasettables
         FrmVerzendbrief.refill_datasetTable()
@@ -137,7 +142,13 @@ Public Class FrmNieuweTekening
 
         Dim IntBedrijvenID As Integer = Me.BedrijfsnaamComboBoxNieuw.SelectedValue
 
+        If Me.CmbNieuweStatusTekening.SelectedItem Is Nothing Then
+            MessageBox.Show("Kies eerst een status.")
+            Exit Sub
+        End If
+
         connection3.Open()
+        Try
 
         With TekeningCommand
             .Parameters.AddWithValue("@BedrijvenID", IntBedrijvenID)
@@ -167,7 +178,6 @@ Public Class FrmNieuweTekening
 
         StatusCommand.CommandType = CommandType.StoredProcedure
 
-        ' A status must be chosen; the drawing and date rows are already stored by this point.
         strNieuweStatusTekening = Me.CmbNieuweStatusTekening.SelectedItem
 
         With StatusCommand
@@ -179,13 +189,15 @@ Public Class FrmNieuweTekening
 
 
         FrmTekeningen.TekeningenTableAdapter.Update(Me.DocRegData2DataSet.Tekeningen)
-        FrmTekeningen.TekeningenTableAdapter.Fill(Me.DocRegData2DataSet.Tekeningen)
+        Me.TekeningenTableAdapter.FillBy(Me.DocRegData2DataSet.Tekeningen, FrmInlogscherm.CmbWerknummer.SelectedValue.ToString)
         Me.DatumsTableAdapter.Update(Me.DocRegData2DataSet.Datums)
         Me.DatumsTableAdapter.Fill(Me.DocRegData2DataSet.Datums)
         Me.StatusTableAdapter.Update(Me.DocRegData2DataSet.Status)
         Me.StatusTableAdapter.Fill(Me.DocRegData2DataSet.Status)
 
-        connection3.Close()
+        Finally
+            connection3.Close()
+        End Try
 
         'clearen en heruitlezen database van datagridview verzendbrieven
         FrmVerzendbrief.objdatasetTekeningen.Clear()
