@@ -142,12 +142,14 @@ Public Class FrmPlanning
 
         Next i
 
-        da.Update(ds, "TekeningenRetourVraag")
-        Inladen_Tekeningen_retourgevraagd()
-
         If con.State = ConnectionState.Open Then
             con.Close()
         End If
+
+        ' Cell edits cannot be saved through UpdateVerzonden2, and the reload below drops them anyway.
+        ds.RejectChanges()
+        da.Update(ds, "TekeningenRetourVraag")
+        Inladen_Tekeningen_retourgevraagd()
 
     End Sub
 End Class
