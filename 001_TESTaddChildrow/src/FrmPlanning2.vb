@@ -105,11 +105,12 @@ Public Class FrmPlanning2
             ' values.
             Cmd.Parameters.Clear()
         Next teller
+        ds.Tables("TekeningenRetourVraag").AcceptChanges()
         da.Update(ds, "TekeningenRetourVraag")
-        Inladen_Tekeningen_retourgevraagd()
         If con.State = ConnectionState.Open Then
             con.Close()
         End If
+        Inladen_Tekeningen_retourgevraagd()
     End Sub
 
 End Class
