@@ -33,8 +33,11 @@ Public Class FrmTekeningenlijst
         objcommand.Parameters.AddWithValue("@Werknummer", strwerknummer)
         objdataAdapterlijst.SelectCommand = objcommand
         objconnection.Open()
-        objdataAdapterlijst.Fill(objdataset, "Tekeningenlijst")
-        objconnection.Close()
+        Try
+            objdataAdapterlijst.Fill(objdataset, "Tekeningenlijst")
+        Finally
+            objconnection.Close()
+        End Try
         TekeningenlijstDataGridView.AutoGenerateColumns = True
         ' Result columns not covered by the designer columns are generated, so the export writes
         ' every column the procedure returns.
@@ -91,6 +94,11 @@ Public Class FrmTekeningenlijst
         ' The workbook is closed before the insert because it was saved with exclusive access, and
         ' the Jet provider must open the file itself.
         wb.Close()
+        releaseObject(wsl)
+        releaseObject(blad)
+        releaseObject(wb)
+        app.Quit()
+        releaseObject(app)
 
 
         cmdSpecial = New SqlCommand
@@ -105,13 +113,16 @@ Public Class FrmTekeningenlijst
 
         objconnection.Open()
 
-        With cmdSpecial
-            .CommandText = Excelquery
-            .Connection = objconnection
-            .ExecuteReader()
-        End With
-        cmdSpecial = Nothing
-        objconnection.Close()
+        Try
+            With cmdSpecial
+                .CommandText = Excelquery
+                .Connection = objconnection
+                .ExecuteReader()
+            End With
+            cmdSpecial = Nothing
+        Finally
+            objconnection.Close()
+        End Try
 
     End Sub
     Sub BtnHoofdmenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnHoofdmenu.Click

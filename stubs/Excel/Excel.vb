@@ -20,6 +20,10 @@ End Enum
 Public Class Application
     Public Property Visible As Boolean
     Public ReadOnly Property Workbooks As New Workbooks
+
+    ''' <summary>Workbooks live in this process only, so quitting has nothing to end.</summary>
+    Public Sub Quit()
+    End Sub
 End Class
 
 Public Class Workbooks
