@@ -524,7 +524,9 @@ Public Class FrmVerzendbrief
         objsqlcommand.Parameters.AddWithValue("@Werknummer", werknummer)
         objdataAdapter.SelectCommand = objsqlcommand
         objconnection.Open()
-        objdatasetTekeningen.Clear()
+        If objdatasetTekeningen.Tables.Contains("AlleTekeningen") Then
+            objdatasetTekeningen.Tables("AlleTekeningen").Clear()
+        End If
         ' A separate table name is used, so the Tekeningenbedrijven table does not receive these
         ' rows.
         objdataAdapter.Fill(objdatasetTekeningen, "AlleTekeningen")
