@@ -48,15 +48,17 @@ Public Class VerzondenTekeningen2
         cmdet.Connection = conne
 
 
-        conne.Open()
+        Try
+            conne.Open()
 
-        cmdet.Parameters.AddWithValue("@BedrID", bedrijvenID)
+            cmdet.Parameters.AddWithValue("@BedrID", bedrijvenID)
 
-        cmdet.Parameters.AddWithValue("@Werknummer", Werknummer)
+            cmdet.Parameters.AddWithValue("@Werknummer", Werknummer)
 
-        cmdet.ExecuteReader()
-
-        conne.Close()
+            cmdet.ExecuteReader()
+        Finally
+            conne.Close()
+        End Try
 
         '*** get de gegevens en plaats ze in de dataschaduw grid (werking zie veel voorkomfrij formulier
         ' Dataadapter vul de tabel met geretourneerde gegevens van de commando
@@ -99,17 +101,19 @@ Public Class VerzondenTekeningen2
         cmdet.CommandType = CommandType.StoredProcedure
         cmdet.Connection = conne
 
-        conne.Open()
+        Try
+            conne.Open()
 
-        ' ommand paramaters zijn hetzefde als de parameters in de query
+            ' ommand paramaters zijn hetzefde als de parameters in de query
 
-        cmdet.Parameters.AddWithValue("@TekeningID", tekeningID)
-        cmdet.Parameters.AddWithValue("@DatumID", datumID)
-        cmdet.Parameters.AddWithValue("@StatusID", StatusID)
-        cmdet.Parameters.AddWithValue("@Werknummer", Werknummer)
-        cmdet.ExecuteReader()
-
-        conne.Close()
+            cmdet.Parameters.AddWithValue("@TekeningID", tekeningID)
+            cmdet.Parameters.AddWithValue("@DatumID", datumID)
+            cmdet.Parameters.AddWithValue("@StatusID", StatusID)
+            cmdet.Parameters.AddWithValue("@Werknummer", Werknummer)
+            cmdet.ExecuteReader()
+        Finally
+            conne.Close()
+        End Try
 
         '*** get de gegevens en plaats ze in de dataschaduw grid (werking zie veel voorkomfrij formulier
         ' Dataadapter vul de tabel met geretourneerde gegevens van de commando
