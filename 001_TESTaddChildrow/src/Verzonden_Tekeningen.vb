@@ -57,7 +57,7 @@ Public Class Verzonden_Tekeningen
 
         Dim Bladnummer As String = CStr(BladnummerComboBox.SelectedValue)
         Dim Naam As String = NaamTextBox.Text
-        Dim Datum As String = DatumComboBox.SelectedText
+        Dim Datum As String = DatumComboBox.Text
         Dim StatusNaam As String = CStr(StatusNaamComboBox.SelectedValue)
         Dim Werknummer As String = FrmInlogscherm.CmbWerknummer.SelectedValue.ToString()
 
@@ -112,8 +112,12 @@ Public Class Verzonden_Tekeningen
 
         ' The value of the double-clicked cell, in whatever column, is passed to the shell as a
         ' file path and opened with its associated program.
-        strFilenaamTekening = Me.DGRVerzonden_Tekeningen.CurrentCell.Value.ToString
-        System.Diagnostics.Process.Start(strFilenaamTekening)
+        Try
+            strFilenaamTekening = Me.DGRVerzonden_Tekeningen.CurrentCell.Value.ToString
+            System.Diagnostics.Process.Start(strFilenaamTekening)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
 
     End Sub
 

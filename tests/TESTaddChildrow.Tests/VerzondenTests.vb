@@ -22,12 +22,12 @@ Public Class VerzondenTests
                        Click(screen.BtnVerzondenNaar)
                        Assert.Equal({"V1-" & werk}, Column(grid, "Bladnummer"))
                        ' The letter named in a row opens with the program for its file type; this machine has none, so
-                       ' Process.Start finds the file and then fails ("Access denied"; a missing file gives "Cannot find").
+                       ' Process.Start finds the file and then fails, and the screen says why ("Access denied"; a missing file
+                       ' gives "Cannot find").
                        Dim cell = grid.Rows(0).Cells("Bestandsnaam_verzendbrief")
                        Assert.True(File.Exists(CStr(cell.Value)))
                        grid.CurrentCell = cell
-                       Dim failed = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() Handle(screen, "DGRVerzonden_Tekeningen_CellContentDoubleClick", New DataGridViewCellEventArgs(cell.ColumnIndex, 0)))
-                       Assert.Equal("Access denied", failed.InnerException.Message)
+                       Assert.Equal({"Access denied"}, Handle(screen, "DGRVerzonden_Tekeningen_CellContentDoubleClick", New DataGridViewCellEventArgs(cell.ColumnIndex, 0)))
                        Choose(screen.BedrijfsnaamComboBox1, "Tekenaar " & werk)
                        Choose(screen.BladnummerComboBox, "V1-" & werk)
                        Click(screen.BtnOntvangenBedrijven)

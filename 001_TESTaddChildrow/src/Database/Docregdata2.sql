@@ -1,8 +1,8 @@
 -- The program's database Docregdata2: its tables, keys and stored procedures, taken from the typed
 -- DataSet Docregdata2DataSet, the TableAdapters' SQL and the forms' calls. Run it on a new, empty
 -- database. It holds no rows: the first user and werk are added by hand (see the README).
--- GetVerzondenNaarTekeningen2 takes @Datum but does not compare it: its caller sends the selected
--- text of a DropDownList ComboBox, which is always empty.
+-- GetVerzondenNaarTekeningen2 takes @Datum but does not compare it: its caller sends the date as
+-- its list shows it, in the user's own date format.
 
 CREATE TABLE dbo.Bedrijven (
     BedrijvenID int IDENTITY(1,1) NOT NULL,
