@@ -274,7 +274,7 @@ Partial Class frmBinnenkomst
         'BinnenkomstTextBox
         '
         Me.BinnenkomstTextBox.BackColor = System.Drawing.SystemColors.Window
-        Me.BinnenkomstTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DatumsBindingSource, "Binnenkomst", True))
+        Me.BinnenkomstTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FKDatumsTekeningenBindingSource, "Binnenkomst", True))
         Me.BinnenkomstTextBox.Location = New System.Drawing.Point(88, 157)
         Me.BinnenkomstTextBox.Name = "BinnenkomstTextBox"
         Me.BinnenkomstTextBox.ReadOnly = True
