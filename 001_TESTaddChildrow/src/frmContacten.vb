@@ -28,6 +28,7 @@ Public Class FrmContacten
 
 
             Dim bericht As String = "Weet U zeker dat u deze klant wilt verwijderen?"
+            If MsgBox(bericht, MsgBoxStyle.YesNo) <> MsgBoxResult.Yes Then Exit Sub
             With cmddelete
                 ' The delete goes straight to the database. The local row stays until the Fill
                 ' below reloads the table.
@@ -38,6 +39,7 @@ Public Class FrmContacten
                 .Connection.Open()
 
                 .ExecuteNonQuery()
+                .Connection.Dispose()
             End With
             Me.ContactenTableAdapter.Update(DocRegData2DataSet.Contacten)
             Me.ContactenTableAdapter.Fill(DocRegData2DataSet.Contacten)
@@ -87,25 +89,26 @@ Public Class FrmContacten
         Dim oudemobiel As String
         Dim nieuwemail As String
         Dim oudemail As String
-        ' The old name is taken from the combo's displayed text and used as the match key.
+        ' The old name is taken from the combo's displayed text.
         naamoud = Me.ContactpersoonComboBox.Text
         naamnieuw = Me.TxtNaamNieuw.Text
 
         Dim cmd As New SqlCommand
+        cmd.Parameters.AddWithValue("@ContactenID", If(Me.ContactpersoonComboBox.SelectedValue, DBNull.Value))
 
 
         'Dit voer uit als er iets in "naam nieuw stond"
         If Me.TxtNaamNieuw.Text <> "" Then
             With cmd
                 .CommandType = CommandType.Text
-                ' The match is on the name, not on ContactenID, so every row with the old name
-                ' gets the new one.
-                .CommandText = "Update Contacten SET Contactpersoon = @Naamnieuw Where Contactpersoon = @NaamOud"
+                ' The match is on ContactenID, so only the selected contact gets the new name.
+                .CommandText = "Update Contacten SET Contactpersoon = @Naamnieuw Where ContactenID = @ContactenID"
                 .Connection = New SqlConnection(My.Settings.Docregdata2ConnectionString)
                 .Parameters.AddWithValue("@NaamOud", naamoud)
                 .Parameters.AddWithValue("@naamNieuw", naamnieuw)
                 .Connection.Open()
                 .ExecuteNonQuery()
+                .Connection.Dispose()
             End With
         Else
 
@@ -118,12 +121,13 @@ Public Class FrmContacten
             nieuwemail = Me.TxtEmailnieuw.Text
             With cmd
                 .CommandType = CommandType.Text
-                .CommandText = "Update Contacten SET [E-mail] = @Emailnieuw Where [E-mail] = @emailoud"
+                .CommandText = "Update Contacten SET [E-mail] = @Emailnieuw Where ContactenID = @ContactenID"
                 .Connection = New SqlConnection(My.Settings.Docregdata2ConnectionString)
                 .Parameters.AddWithValue("Emailoud", oudemail)
                 .Parameters.AddWithValue("Emailnieuw", nieuwemail)
                 .Connection.Open()
                 .ExecuteNonQuery()
+                .Connection.Dispose()
             End With
         Else
 
@@ -137,13 +141,14 @@ Public Class FrmContacten
 
             With cmd
                 .CommandType = CommandType.Text
-                .CommandText = "Update Contacten SET [Mobiele telefoon]=@mobielnieuw Where [Mobiele telefoon]=@mobieloud"
+                .CommandText = "Update Contacten SET [Mobiele telefoon]=@mobielnieuw Where ContactenID=@ContactenID"
                 .Connection = New SqlConnection(My.Settings.Docregdata2ConnectionString)
                 .Parameters.AddWithValue("@Mobieloud", oudemobiel)
                 .Parameters.AddWithValue("@Mobielnieuw", nieuwemobiel)
 
                 .Connection.Open()
                 .ExecuteNonQuery()
+                .Connection.Dispose()
             End With
         Else
 

@@ -15,6 +15,8 @@ Public Class ContactenTests
                        Dim werk = NewWerk()
                        ChooseWerk(werk)
                        Dim id = NewCompany("Contact BV " & werk)
+                       Dim ander = NewCompany("Ander BV " & werk)
+                       NewContact("Ander BV " & werk, "Jan" & werk)
                        Dim screen = WithContact("Contact BV " & werk, "Jan" & werk)
                        Assert.Equal("Jan" & werk, screen.ContactpersoonComboBox.Text)
                        Assert.Equal("Jan" & werk & "@example.com", screen.E_mailTextBox.Text)
@@ -25,7 +27,13 @@ Public Class ContactenTests
                        Dim row = Sql("SELECT Contactpersoon, [Mobiele telefoon], [E-mail] FROM Contacten WHERE BedrijvenID = @p0", id).Rows(0)
                        Assert.Equal({"Piet" & werk, "0687654321", "piet" & werk & "@example.com"}, row.ItemArray.Cast(Of String))
                        Assert.Equal("Piet" & werk, screen.ContactpersoonComboBox.Text)
-                       Assert.Equal({"Contactpersoon is verwijderd!"}, Click(screen.BtnVerwijderen))
+                       ' Only the chosen contact changes, not another one of the same name.
+                       row = Sql("SELECT Contactpersoon, [Mobiele telefoon], [E-mail] FROM Contacten WHERE BedrijvenID = @p0", ander).Rows(0)
+                       Assert.Equal({"Jan" & werk, "0612345678", "Jan" & werk & "@example.com"}, row.ItemArray.Cast(Of String))
+                       Dim vraag = "Weet U zeker dat u deze klant wilt verwijderen?"
+                       Assert.Equal({vraag}, Click(screen.BtnVerwijderen, DialogResult.No))
+                       Assert.Equal(1, Sql("SELECT * FROM Contacten WHERE BedrijvenID = @p0", id).Rows.Count)
+                       Assert.Equal({vraag, "Contactpersoon is verwijderd!"}, Click(screen.BtnVerwijderen, DialogResult.Yes))
                        Assert.Equal(0, Sql("SELECT * FROM Contacten WHERE BedrijvenID = @p0", id).Rows.Count)
                        Assert.Equal(0, screen.ContactpersoonComboBox.Items.Count)
                    End Sub)
