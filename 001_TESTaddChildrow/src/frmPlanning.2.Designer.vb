@@ -221,7 +221,7 @@ Partial Class frmPlanning
         'FKDatumsTekeningenBindingSource
         '
         Me.FKDatumsTekeningenBindingSource.DataMember = "FK_Datums_Tekeningen"
-        Me.FKDatumsTekeningenBindingSource.DataSource = Me.TekeningenBindingSource
+        Me.FKDatumsTekeningenBindingSource.DataSource = Me.FKTekeningenBedrijvenBindingSource
         '
         'BinnenkomstTextBox
         '
