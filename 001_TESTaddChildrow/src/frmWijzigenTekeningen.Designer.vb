@@ -204,7 +204,7 @@ Partial Class frmWijzigenTekeningen
         'BladnummerTextBox
         '
         Me.BladnummerTextBox.BackColor = System.Drawing.SystemColors.Window
-        Me.BladnummerTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TekeningenBindingSource, "Bladnummer", True))
+        Me.BladnummerTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FKTekeningenBedrijvenBindingSource, "Bladnummer", True))
         Me.BladnummerTextBox.Location = New System.Drawing.Point(97, 77)
         Me.BladnummerTextBox.Name = "BladnummerTextBox"
         Me.BladnummerTextBox.ReadOnly = True
@@ -229,7 +229,7 @@ Partial Class frmWijzigenTekeningen
         '
         'TekenkastnrTextBox
         '
-        Me.TekenkastnrTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TekeningenBindingSource, "Tekenkastnr", True))
+        Me.TekenkastnrTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FKTekeningenBedrijvenBindingSource, "Tekenkastnr", True))
         Me.TekenkastnrTextBox.Location = New System.Drawing.Point(97, 130)
         Me.TekenkastnrTextBox.Name = "TekenkastnrTextBox"
         Me.TekenkastnrTextBox.Size = New System.Drawing.Size(168, 20)
