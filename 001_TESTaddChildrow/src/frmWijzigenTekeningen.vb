@@ -35,6 +35,11 @@ Public Class frmWijzigenTekeningen
         Dim Naamnieuw As String = TxtWijzNaam.Text
         Dim Kastnrnieuw As String = TxtWijzKastnr.Text
         Dim Statusnieuw As String = CmdWijzStatus.Text
+        Dim Datumcontrole As Date
+        If TxtWijzDatum.Text <> "" AndAlso Not Date.TryParse(TxtWijzDatum.Text, Datumcontrole) Then
+            MessageBox.Show("Ongeldige datum.")
+            Exit Sub
+        End If
 
         Dim SqlCmdTekningnieuwebladnummer As New SqlCommand()
         Dim SqlCmdTekeningennieuwenaam As New SqlCommand()
@@ -53,6 +58,7 @@ Public Class frmWijzigenTekeningen
                 .Parameters.AddWithValue("@BladnrNieuw", Bladnummernieuw)
                 .Connection.Open()
                 .ExecuteNonQuery()
+                .Connection.Dispose()
             Else
             End If
         End With
@@ -66,6 +72,7 @@ Public Class frmWijzigenTekeningen
                 .Parameters.AddWithValue("@NaamNieuw", Naamnieuw)
                 .Connection.Open()
                 .ExecuteNonQuery()
+                .Connection.Dispose()
             Else
             End If
         End With
@@ -79,14 +86,15 @@ Public Class frmWijzigenTekeningen
                 .Parameters.AddWithValue("@TekenkastnrNieuw", Kastnrnieuw)
                 .Connection.Open()
                 .ExecuteNonQuery()
+                .Connection.Dispose()
             Else
             End If
         End With
 
         With SqlCmdDatumsnieuw
             If TxtWijzDatum.Text <> "" Then
-                ' The conversion uses the current culture. Text that does not parse throws here,
-                ' after the Tekeningen updates above have already been saved.
+                ' The conversion uses the current culture. The text was checked at the start,
+                ' before any update ran.
                 Dim Datumnieuw As Date = TxtWijzDatum.Text
                 .CommandType = CommandType.Text
                 .CommandText = "Update Datums SET Datum = @DatumNieuw Where DatumID = @DatumID"
@@ -95,6 +103,7 @@ Public Class frmWijzigenTekeningen
                 .Parameters.AddWithValue("@DatumNieuw", Datumnieuw)
                 .Connection.Open()
                 .ExecuteNonQuery()
+                .Connection.Dispose()
             Else
             End If
         End With
@@ -110,15 +119,16 @@ Public Class frmWijzigenTekeningen
                 .Parameters.AddWithValue("@StatusNieuw", Statusnieuw)
                 .Connection.Open()
                 .ExecuteNonQuery()
+                .Connection.Dispose()
             Else
             End If
         End With
 
         ' Update first writes pending edits from the bound fields, such as the editable kastnr
         ' box. Fill then reloads the database state, so swapping the two would discard those
-        ' edits. This Fill is unfiltered, unlike FillBy in Load.
+        ' edits. The reload uses the same werknummer filter as FillBy in Load.
         Me.TekeningenTableAdapter.Update(Me.Docregdata2DataSet.Tekeningen)
-        Me.TekeningenTableAdapter.Fill(Me.Docregdata2DataSet.Tekeningen)
+        Me.TekeningenTableAdapter.FillBy(Me.Docregdata2DataSet.Tekeningen, FrmInlogscherm.CmbWerknummer.SelectedValue.ToString)
         Me.DatumsTableAdapter.Update(Me.Docregdata2DataSet.Datums)
         Me.DatumsTableAdapter.Fill(Me.Docregdata2DataSet.Datums)
         Me.StatusTableAdapter.Update(Me.Docregdata2DataSet.Status)
