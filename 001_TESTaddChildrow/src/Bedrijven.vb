@@ -78,6 +78,7 @@ Partial Public Class Bedrijven
             'Kijken met welke klant met welke id je bezig bent -> je geeft de waarde terug die verkregen is uit je vorige klik(je kiest nl een klant uit een rij)'
             BedrijfsId = CInt(DgrBedrijven.CurrentRow.Cells("BedrijvenID").Value)
             Dim bericht As String = "Weet U zeker dat u deze klant wilt verwijderen?"
+            If MsgBox(bericht, MsgBoxStyle.YesNo) <> MsgBoxResult.Yes Then Exit Sub
             With objCommand
 
                 'Zaken die voor de query nodig zijn'
@@ -86,6 +87,7 @@ Partial Public Class Bedrijven
                 .CommandText = "DELETE FROM Bedrijven Where BedrijvenID= " & CStr(BedrijfsId)
                 .Connection.Open()
                 .ExecuteNonQuery()
+                .Connection.Dispose()
             End With
 
             'Verversen van de grid'

@@ -41,7 +41,10 @@ Public Class BedrijvenTests
                        Click(list.BtnZoek)
                        Assert.Equal({"J4 " & tok & " Alfa", "J4 " & tok & " Bravo", "J4 " & tok & " Charlie"}, GridNames(list))
                        ChooseRow(list, "J4 " & tok & " Bravo")
-                       Click(list.BtnVerwijderen)
+                       Dim vraag = "Weet U zeker dat u deze klant wilt verwijderen?"
+                       Assert.Equal({vraag}, Click(list.BtnVerwijderen, DialogResult.No))
+                       Assert.Equal(1, Sql("SELECT * FROM Bedrijven WHERE Bedrijfsnaam = @p0", "J4 " & tok & " Bravo").Rows.Count)
+                       Assert.Equal({vraag}, Click(list.BtnVerwijderen, DialogResult.Yes))
                        Assert.Equal(0, Sql("SELECT * FROM Bedrijven WHERE Bedrijfsnaam = @p0", "J4 " & tok & " Bravo").Rows.Count)
                        Assert.Equal({"J4 " & tok & " Alfa", "J4 " & tok & " Charlie"}, GridNames(list).Where(Function(n) n.Contains(tok)))
                    End Sub)
