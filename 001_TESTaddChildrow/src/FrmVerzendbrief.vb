@@ -73,8 +73,11 @@ Public Class FrmVerzendbrief
         objconnection.Open()
         ' The table is cleared so that a refill does not add the rows a second time.
         objdatasetTekeningen.Clear()
-        objdataAdapter.Fill(objdatasetTekeningen, "Tekeningenbedrijven")
-        objconnection.Close()
+        Try
+            objdataAdapter.Fill(objdatasetTekeningen, "Tekeningenbedrijven")
+        Finally
+            objconnection.Close()
+        End Try
         objbindingsource.DataSource = objdatasetTekeningen.Tables("Tekeningenbedrijven")
         TekVanBedrijvenDataGridView.AutoGenerateColumns = True
         TekVanBedrijvenDataGridView.DataSource = objbindingsource
@@ -110,8 +113,11 @@ Public Class FrmVerzendbrief
         objsqlcommand.Parameters.AddWithValue("@Werknummer", strWerknummer)
         objdataAdapter.SelectCommand = objsqlcommand
         objconnection.Open()
-        objdataAdapter.Fill(objdatasetTekeningen, "Tekeningenbedrijven")
-        objconnection.Close()
+        Try
+            objdataAdapter.Fill(objdatasetTekeningen, "Tekeningenbedrijven")
+        Finally
+            objconnection.Close()
+        End Try
         objbindingsource.DataSource = objdatasetTekeningen.Tables("Tekeningenbedrijven")
         TekVanBedrijvenDataGridView.AutoGenerateColumns = True
         TekVanBedrijvenDataGridView.DataSource = objbindingsource
@@ -529,8 +535,11 @@ Public Class FrmVerzendbrief
         End If
         ' A separate table name is used, so the Tekeningenbedrijven table does not receive these
         ' rows.
-        objdataAdapter.Fill(objdatasetTekeningen, "AlleTekeningen")
-        objconnection.Close()
+        Try
+            objdataAdapter.Fill(objdatasetTekeningen, "AlleTekeningen")
+        Finally
+            objconnection.Close()
+        End Try
         objbindingsource.DataSource = objdatasetTekeningen.Tables("AlleTekeningen")
         TekVanBedrijvenDataGridView.AutoGenerateColumns = True
         TekVanBedrijvenDataGridView.DataSource = objbindingsource
