@@ -33,9 +33,11 @@ Public Class TekeningenTests
                        Dim screen = Forms.FrmNieuweTekening
                        screen.Show()
                        Dim id = CInt(FirstRow(screen.BedrijfsnaamComboBoxNieuw))
+                       Sql("INSERT INTO Tekeningen (BedrijvenID, Bladnummer, Naam, Werknummer) VALUES (@p0, @p1, N'Elders', @p2)", id, "X-" & werk, "Ander" & werk)
                        Dim tek = NewDrawing(id, "A-" & werk, "Plattegrond", New Date(2026, 12, 1), "Voorlopig")
                        Dim stored = Sql("SELECT t.BedrijvenID, t.Naam, t.Werknummer, t.Tekenkastnr, d.Datum, s.StatusNaam FROM Tekeningen t JOIN Datums d ON d.TekeningID = t.TekeningID JOIN Status s ON s.DatumID = d.DatumID WHERE t.TekeningID = @p0", tek)
                        Assert.Equal({id, "Plattegrond", werk, 7, New Date(2026, 12, 1), "Voorlopig"}, stored.Rows.Cast(Of DataRow).Single().ItemArray)
+                       Assert.Empty(screen.DocRegData2DataSet.Tekeningen.Select("Werknummer <> '" & werk & "'"))
                        screen.Show()
                        Choose(screen.BedrijfsnaamComboBoxBestaand, id)
                        Choose(screen.NaamComboBox, tek)
@@ -49,12 +51,22 @@ Public Class TekeningenTests
                        Assert.Equal(2, Forms.FrmVerzendbrief.objdatasetTekeningen.Tables("Tekeningenbedrijven").Select("TekeningID = " & tek).Length)
                        Dim lijst = CType(Forms.FrmTekeningenlijst.TekeningenlijstDataGridView.DataSource, DataTable).Rows(0)
                        Assert.Equal({"10-12-2026", "Definitief"}, {lijst("Datum2"), lijst("Status")})
+                       ' Without a status neither button stores anything.
+                       screen.CmbNieuweStatusDatum.SelectedItem = Nothing
+                       Assert.Equal({"Kies eerst een status."}, Click(screen.BtnDatumOpslaan))
+                       Assert.Equal(2, Sql("SELECT * FROM Datums WHERE TekeningID = @p0", tek).Rows.Count)
+                       screen.TxtBladnummer.Text = "Z-" & werk
+                       screen.CmbNieuweStatusTekening.SelectedItem = Nothing
+                       Assert.Equal({"Kies eerst een status."}, Click(screen.BtnOpslaanNieuw))
+                       Assert.Empty(Sql("SELECT * FROM Tekeningen WHERE Bladnummer = @p0", "Z-" & werk).Rows)
                    End Sub)
     End Sub
 
-    ' frmWijzigenTekeningen with the second date of a drawing chosen, after a company without drawings.
+    ' frmWijzigenTekeningen with the second date of the company's second drawing chosen, after a company without
+    ' drawings.
     Private Function ChangeScreen(werk As String, ByRef tek As Integer) As Global.TESTaddChildrow.frmWijzigenTekeningen
         Dim id = NewCompany("Wijzig BV " & werk), leeg = NewCompany("Leeg BV " & werk)
+        NewDrawing(id, "0-" & werk, "Voorblad", New Date(2026, 11, 1), "Voorlopig")
         tek = NewDrawing(id, "A-" & werk, "Plattegrond", New Date(2026, 12, 1), "Voorlopig")
         Dim nieuw = Forms.FrmNieuweTekening
         nieuw.Show()
@@ -68,6 +80,7 @@ Public Class TekeningenTests
         Choose(screen.BedrijfsnaamComboBox, leeg)
         Choose(screen.BedrijfsnaamComboBox, id)
         Choose(screen.NaamComboBox, tek)
+        Assert.Equal("A-" & werk, screen.BladnummerTextBox.Text)
         Choose(screen.DatumComboBox, Sql("SELECT MAX(DatumID) FROM Datums WHERE TekeningID = @p0", tek).Rows(0)(0))
         Assert.Equal("Definitief", screen.StatusNaamComboBox.Text)
         Return screen
@@ -88,7 +101,9 @@ Public Class TekeningenTests
                        screen.TxtWijzKastnr.Text = "9"
                        screen.TxtWijzDatum.Text = "15-12-2026"
                        screen.CmdWijzStatus.Text = "Vervallen"
+                       Sql("INSERT INTO Tekeningen (BedrijvenID, Bladnummer, Naam, Werknummer) SELECT BedrijvenID, @p1, Naam, N'Ander' FROM Tekeningen WHERE TekeningID = @p0", tek, "X-" & werk)
                        Click(screen.BtnWijzigGegevens)
+                       Assert.Empty(screen.Docregdata2DataSet.Tekeningen.Select("Werknummer <> '" & werk & "'"))
                        Assert.Equal({New Object() {"B-" & werk, "Doorsnede", 9, New Date(2026, 12, 1), "Voorlopig"},
                                      New Object() {"B-" & werk, "Doorsnede", 9, New Date(2026, 12, 15), "Vervallen"}}, Stored(tek))
                    End Sub)
