@@ -39,6 +39,7 @@ Public Class InstellingenTests
                        Assert.Equal(1, Sql("SELECT * FROM Werken WHERE Werknummer = @p0", werk).Rows.Count)
                        Assert.Equal({"DialogVerwijderWerknummer", "Werk " & werk & " is verwijderd!"}, Click(settings.BtnVerwijderWerk, DialogResult.OK))
                        Assert.Equal(0, Sql("SELECT * FROM Werken WHERE Werknummer = @p0", werk).Rows.Count)
+                       Assert.Empty(settings.DocRegData2DataSet.Werken.Select("Werknummer = '" & werk & "'"))
                    End Sub)
     End Sub
 
