@@ -120,6 +120,8 @@ Public Class VerzendbriefTests
                        Assert.Equal({"A1-" & werk, "B1-" & werk, "B2-" & werk}, sheets())
                        Click(brief.Button1)
                        Assert.Equal({"A1-" & werk, "B1-" & werk, "B2-" & werk}, sheets())
+                       Click(brief.BtnAlleTekeningen)
+                       Assert.Equal({"A1-" & werk, "B1-" & werk, "B2-" & werk}, sheets())
                    End Sub)
     End Sub
 
