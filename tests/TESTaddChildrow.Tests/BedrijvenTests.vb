@@ -1,4 +1,4 @@
-' J4 companies, J5 add or change a company, J6 company list to Excel: the Bedrijven screen and FrmBedrijf.
+' Companies, add or change a company, company list to Excel: the Bedrijven screen and FrmBedrijf.
 Public Class BedrijvenTests
 
     Private Shared Function Token() As String

@@ -1,4 +1,4 @@
-' J7 contacts: FrmContacten adds, changes and deletes the contacts of a company.
+' Contacts: FrmContacten adds, changes and deletes the contacts of a company.
 Public Class ContactenTests
 
     ' The contacts screen with one contact added to the company through its Opslaan button.

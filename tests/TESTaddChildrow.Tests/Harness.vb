@@ -144,7 +144,7 @@ Friend Module Harness
         End Get
     End Property
 
-    ' A new werk with its project folder, added on the Instellingen screen (J18) as the user adds one;
+    ' A new werk with its project folder, added on the Instellingen screen as the user adds one;
     ' returns its number. Werk numbers are kept the same length, as the login screen finds a werk's
     ' folder by a substring match.
     Public Function NewWerk(Optional ByRef folder As String = Nothing) As String
@@ -182,7 +182,7 @@ Friend Module Harness
         Choose(login.CmbWerknummer, nummer)
     End Sub
 
-    ' A new company, added through Bedrijven's Nieuw button and FrmBedrijf (J5); returns its id.
+    ' A new company, added through Bedrijven's Nieuw button and FrmBedrijf; returns its id.
     Public Function NewCompany(naam As String) As Integer
         Dim list = Forms.Bedrijven
         list.Show()
@@ -196,7 +196,7 @@ Friend Module Harness
         Return CInt(Sql("SELECT BedrijvenID FROM Bedrijven WHERE Bedrijfsnaam = @p0", naam).Rows(0)(0))
     End Function
 
-    ' A new drawing of the chosen werk with its first date and status, added on FrmNieuweTekening (J9).
+    ' A new drawing of the chosen werk with its first date and status, added on FrmNieuweTekening.
     Public Function NewDrawing(bedrijvenID As Integer, bladnummer As String, naam As String, datum As Date, status As String) As Integer
         Dim screen = Forms.FrmNieuweTekening
         screen.Show()
@@ -212,7 +212,7 @@ Friend Module Harness
         Return CInt(Sql("SELECT TekeningID FROM Tekeningen WHERE Bladnummer = @p0", bladnummer).Rows(0)(0))
     End Function
 
-    ' A new contact of a company with a mobile number and e-mail, added on FrmContacten (J7); returns its messages.
+    ' A new contact of a company with a mobile number and e-mail, added on FrmContacten; returns its messages.
     Public Function NewContact(bedrijf As String, naam As String) As List(Of String)
         Dim screen = Forms.FrmContacten
         screen.Show()

@@ -1,4 +1,4 @@
-' J18 settings: a new werk and its folder, the folder dialog, deleting a werk after the question.
+' Settings: a new werk and its folder, the folder dialog, deleting a werk after the question.
 Public Class InstellingenTests
 
     ' A second werk is added to the file beside the first, not in its place.

@@ -1,4 +1,4 @@
-' J1 start and J2 log in: the login screen as the program starts it.
+' Start and log in: the login screen as the program starts it.
 Public Class LoginTests
 
     <Fact>

@@ -1,4 +1,4 @@
-' J3 main menu: its buttons and the screens' Hoofdmenu buttons, the date and time labels, the About box, Afsluiten.
+' Main menu: its buttons and the screens' Hoofdmenu buttons, the date and time labels, the About box, Afsluiten.
 Public Class MenuTests
 
     <Fact>

@@ -1,4 +1,4 @@
-' J15 incoming drawings (frmBinnenkomst), J16 and J17 planning of returns (FrmPlanning, FrmPlanning2).
+' Incoming drawings (frmBinnenkomst), planning of returns (FrmPlanning, FrmPlanning2).
 Public Class PlanningTests
 
     <Fact>

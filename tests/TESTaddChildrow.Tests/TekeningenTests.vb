@@ -1,4 +1,4 @@
-' J8 drawings (FrmTekeningen), J9 new drawing and new revision (FrmNieuweTekening), J10 change a drawing
+' Drawings (FrmTekeningen), new drawing and new revision (FrmNieuweTekening), change a drawing
 ' (frmWijzigenTekeningen).
 Public Class TekeningenTests
 

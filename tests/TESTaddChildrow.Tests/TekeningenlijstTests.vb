@@ -1,4 +1,4 @@
-' J11 drawing list: FrmTekeningenlijst, its grid from Vullen_Tekeningenlijst7 and its two Excel exports.
+' Drawing list: FrmTekeningenlijst, its grid from Vullen_Tekeningenlijst7 and its two Excel exports.
 Public Class TekeningenlijstTests
 
     <Fact>

@@ -1,4 +1,4 @@
-' J12 transmittal letter: FrmVerzendbrief, its confirm dialog DialogSelectieTekeningen and the Word letter.
+' Transmittal letter: FrmVerzendbrief, its confirm dialog DialogSelectieTekeningen and the Word letter.
 Public Class VerzendbriefTests
 
     ' A werk with a company with a contact and two drawings (B1-, B2- and the werk number) and another company with one (A1-),

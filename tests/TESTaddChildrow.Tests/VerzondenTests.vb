@@ -1,4 +1,4 @@
-' J13 and J14 sent drawings: Verzonden_Tekeningen and VerzondenTekeningen2, over the rows the transmittal letter (J12) records.
+' Sent drawings: Verzonden_Tekeningen and VerzondenTekeningen2, over the rows the transmittal letter records.
 Public Class VerzondenTests
 
     <Fact>
