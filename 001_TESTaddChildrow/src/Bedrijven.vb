@@ -7,11 +7,11 @@ Partial Public Class Bedrijven
     Private Sub DataGridViewVerversen()
         ' Despite its name, this holds the connection string. The adapter opens and closes the
         ' connection itself during Fill.
-        Dim tableName As String = My.Settings.Test_sqlexpress_docregdata2ConnectionString
+        Dim connectionString As String = My.Settings.Test_sqlexpress_docregdata2ConnectionString
         Dim selectSQL As String = "SELECT BedrijvenID, Bedrijfsnaam, Plaats, Adres, [Postcode 1], Postbus, [Postcode 2], Telefoon, Fax" & _
                                  " from Bedrijven ORDER BY Bedrijfsnaam"
         selectSQL.ToString()
-        Dim objAdapter As SqlDataAdapter = New SqlDataAdapter(selectSQL, tableName)
+        Dim objAdapter As SqlDataAdapter = New SqlDataAdapter(selectSQL, connectionString)
         ' Fill adds rows to an existing table, so the table is emptied first; otherwise every
         ' refresh would append a second copy of the list.
         If objdataset.Tables.Contains("Bedrijventabel") Then
@@ -26,7 +26,7 @@ Partial Public Class Bedrijven
         Me.DgrBedrijven.Columns("BedrijvenID").Visible = False
     End Sub
     'Voor inlaadmoment'
-    Private Sub Hoofdmenu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Bedrijven_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         DataGridViewVerversen()
     End Sub
 

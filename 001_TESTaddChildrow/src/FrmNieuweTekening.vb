@@ -32,9 +32,9 @@ Public Class FrmNieuweTekening
         Me.StatusTableAdapter.Fill(Me.DocRegData2DataSet.Status)
         Me.DatumsTableAdapter.Fill(Me.DocRegData2DataSet.Datums)
         'in de tekeningenbindingsource worden de tekeningen van het gekozen werknummer geladen
-        Dim strbedrijf As String = FrmInlogscherm.CmbWerknummer.SelectedValue.ToString
+        Dim strWerknummer As String = FrmInlogscherm.CmbWerknummer.SelectedValue.ToString
         ' Only drawings of the work number chosen on the login screen are loaded into Tekeningen.
-        Me.TekeningenTableAdapter.FillBy(Me.DocRegData2DataSet.Tekeningen, strbedrijf)
+        Me.TekeningenTableAdapter.FillBy(Me.DocRegData2DataSet.Tekeningen, strWerknummer)
         Me.BedrijvenTableAdapter.Fill(Me.DocRegData2DataSet.Bedrijven)
 
         'statuskeuzes

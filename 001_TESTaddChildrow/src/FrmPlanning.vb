@@ -49,7 +49,7 @@ Public Class FrmPlanning
 
     End Sub
 
-    Private Sub FrmPlanning2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmPlanning_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Inladen_Tekeningen_retourgevraagd()
 

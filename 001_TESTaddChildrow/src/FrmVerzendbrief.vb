@@ -486,7 +486,7 @@ Public Class FrmVerzendbrief
         FrmHoofdmenu.Visible = True
     End Sub
 
-    Private Sub BtnFrmieuweTekening_Click(sender As System.Object, e As System.EventArgs) Handles BtnFrmNieuweTekening.Click
+    Private Sub BtnFrmNieuweTekening_Click(sender As System.Object, e As System.EventArgs) Handles BtnFrmNieuweTekening.Click
         Me.Visible = False
         FrmNieuweTekening.Visible = True
     End Sub

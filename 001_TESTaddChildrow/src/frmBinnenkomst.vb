@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 Public Class frmBinnenkomst
-    Private Sub frmPlanning_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmBinnenkomst_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Volg(Me.DatumsBindingSource, Me.DocRegData2DataSet.Datums, Me.TekeningenBindingSource, "TekeningID")
         Volg(Me.FKDatumsTekeningenBindingSource, Me.DocRegData2DataSet.Datums, Me.FKTekeningenBedrijvenBindingSource, "TekeningID")
         VolgPositie(Me)
