@@ -62,14 +62,14 @@ Public Class FrmContacten
 
     Private Sub BtnOpslaan_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOpslaan.Click
         ' ValueMember is BedrijvenID. If no company is listed, Nothing converts to 0.
-        Dim bedrijfsnaam As Integer = Me.CmbNieuwcontact.SelectedValue
-        Dim bedrijf As String = Me.TxtNieuwContact.Text
+        Dim bedrijvenID As Integer = Me.CmbNieuwcontact.SelectedValue
+        Dim contactpersoon As String = Me.TxtNieuwContact.Text
         Dim telefoon As String = Me.TxtMobielnummer.Text
         Dim email As String = Me.TxtEmail.Text
 
         Dim nieuweRij As DataRow = DocRegData2DataSet.Tables("Contacten").NewRow
-        nieuweRij("Contactpersoon") = bedrijf
-        nieuweRij("BedrijvenID") = bedrijfsnaam
+        nieuweRij("Contactpersoon") = contactpersoon
+        nieuweRij("BedrijvenID") = bedrijvenID
         nieuweRij("Mobiele Telefoon") = telefoon
         nieuweRij("e-mail") = email
 
