@@ -80,7 +80,6 @@ Public Class FrmPlanning
         Dim Status As String = ""
         Dim StatusID As String = ""
         Dim Verzenddatum As String = ""
-        Dim rets As String = ""
         Dim Retourdatum As Date
         Dim Bedrijfsnaam As String = ""
         Dim DatumID As String = ""
@@ -88,7 +87,6 @@ Public Class FrmPlanning
         Dim Uitspraak_datum As Date
         Dim Einde_Periode As Date
         Dim Revisie As String = ""
-        Dim rjam As String
         Dim cmd As SqlCommand
 
         ' Cells(0) is the designer's Retour checkbox and the generated columns follow it.
@@ -98,12 +96,12 @@ Public Class FrmPlanning
             ' A checkbox never ticked holds Nothing, which compares as False, so the row is
             ' skipped.
             If DataGridView1.Rows(i).Cells(0).Value = True Then
-                rets = DataGridView1.Rows(i).Cells(1).Value.ToString
+                Verzonden_naar = DataGridView1.Rows(i).Cells(1).Value.ToString
                 Tekeningnummer = DataGridView1.Rows(i).Cells(3).Value.ToString
                 DatumID = DataGridView1.Rows(i).Cells(7).Value.ToString
                 StatusID = DataGridView1.Rows(i).Cells(9).Value.ToString
                 Verzenddatum = CStr(DataGridView1.Rows(i).Cells(12).Value)
-                Alle_Verzonden_naar.Add(rets)
+                Alle_Verzonden_naar.Add(Verzonden_naar)
                 Alle_Tekeningnummer.Add(Tekeningnummer)
                 Alle_DatumID.Add(DatumID)
                 Alle_StatusID.Add(StatusID)
