@@ -116,6 +116,11 @@ Public Class TekeningenTests
                        ChooseWerk(werk)
                        Dim screen = ChangeScreen(werk, tek)
                        screen.TxtWijzNaam.Text = "Doorsnede"
+                       ' A date that does not read as one stops the change before anything is stored.
+                       screen.TxtWijzDatum.Text = "morgen"
+                       Assert.Equal({"Ongeldige datum."}, Click(screen.BtnWijzigGegevens))
+                       Assert.Equal("Plattegrond", Stored(tek)(0)(1))
+                       screen.TxtWijzDatum.Text = ""
                        Click(screen.BtnWijzigGegevens)
                        Assert.Equal({New Object() {"A-" & werk, "Doorsnede", 7, New Date(2026, 12, 1), "Voorlopig"},
                                      New Object() {"A-" & werk, "Doorsnede", 7, New Date(2026, 12, 10), "Definitief"}}, Stored(tek))
