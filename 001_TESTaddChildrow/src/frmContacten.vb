@@ -83,14 +83,9 @@ Public Class FrmContacten
     End Sub
 
     Private Sub BtnWijzigen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnWijzigen.Click
-        Dim naamoud As String
         Dim naamnieuw As String
         Dim nieuwemobiel As String
-        Dim oudemobiel As String
         Dim nieuwemail As String
-        Dim oudemail As String
-        ' The old name is taken from the combo's displayed text.
-        naamoud = Me.ContactpersoonComboBox.Text
         naamnieuw = Me.TxtNaamNieuw.Text
 
         Dim cmd As New SqlCommand
@@ -104,7 +99,6 @@ Public Class FrmContacten
                 ' The match is on ContactenID, so only the selected contact gets the new name.
                 .CommandText = "Update Contacten SET Contactpersoon = @Naamnieuw Where ContactenID = @ContactenID"
                 .Connection = New SqlConnection(My.Settings.Docregdata2ConnectionString)
-                .Parameters.AddWithValue("@NaamOud", naamoud)
                 .Parameters.AddWithValue("@naamNieuw", naamnieuw)
                 .Connection.Open()
                 .ExecuteNonQuery()
@@ -116,14 +110,11 @@ Public Class FrmContacten
 
         'Dit voer uit als er en mail nieuw werd ingevningen
         If Me.TxtEmailnieuw.Text <> "" Then
-            ' The bound box shows the selected contact's current e-mail.
-            oudemail = Me.E_mailTextBox.Text
             nieuwemail = Me.TxtEmailnieuw.Text
             With cmd
                 .CommandType = CommandType.Text
                 .CommandText = "Update Contacten SET [E-mail] = @Emailnieuw Where ContactenID = @ContactenID"
                 .Connection = New SqlConnection(My.Settings.Docregdata2ConnectionString)
-                .Parameters.AddWithValue("Emailoud", oudemail)
                 .Parameters.AddWithValue("Emailnieuw", nieuwemail)
                 .Connection.Open()
                 .ExecuteNonQuery()
@@ -135,7 +126,6 @@ Public Class FrmContacten
 
         ' An empty box leaves the mobile number unchanged.
         If Me.TxtMobielNieuw.Text <> "" Then
-            oudemobiel = Me.Mobiele_telefoonTextBox.Text
             nieuwemobiel = Me.TxtMobielNieuw.Text
 
 
@@ -143,7 +133,6 @@ Public Class FrmContacten
                 .CommandType = CommandType.Text
                 .CommandText = "Update Contacten SET [Mobiele telefoon]=@mobielnieuw Where ContactenID=@ContactenID"
                 .Connection = New SqlConnection(My.Settings.Docregdata2ConnectionString)
-                .Parameters.AddWithValue("@Mobieloud", oudemobiel)
                 .Parameters.AddWithValue("@Mobielnieuw", nieuwemobiel)
 
                 .Connection.Open()
