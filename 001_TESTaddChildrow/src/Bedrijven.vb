@@ -5,8 +5,7 @@ Partial Public Class Bedrijven
     Dim objdataset As New DataSet
     Private mobjBindingsource As New BindingSource
     Private Sub DataGridViewVerversen()
-        ' Despite its name, this holds the connection string. The adapter opens and closes the
-        ' connection itself during Fill.
+        ' The adapter opens and closes the connection itself during Fill.
         Dim connectionString As String = My.Settings.Test_sqlexpress_docregdata2ConnectionString
         Dim selectSQL As String = "SELECT BedrijvenID, Bedrijfsnaam, Plaats, Adres, [Postcode 1], Postbus, [Postcode 2], Telefoon, Fax" & _
                                  " from Bedrijven ORDER BY Bedrijfsnaam"
