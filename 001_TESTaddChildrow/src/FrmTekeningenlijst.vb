@@ -32,12 +32,8 @@ Public Class FrmTekeningenlijst
         objcommand.CommandType = CommandType.StoredProcedure
         objcommand.Parameters.AddWithValue("@Werknummer", strwerknummer)
         objdataAdapterlijst.SelectCommand = objcommand
-        objconnection.Open()
-        Try
-            objdataAdapterlijst.Fill(objdataset, "Tekeningenlijst")
-        Finally
-            objconnection.Close()
-        End Try
+        ' Fill opens the shared connection and closes it again, also when it fails.
+        objdataAdapterlijst.Fill(objdataset, "Tekeningenlijst")
         TekeningenlijstDataGridView.AutoGenerateColumns = True
         ' Result columns not covered by the designer columns are generated, so the export writes
         ' every column the procedure returns.

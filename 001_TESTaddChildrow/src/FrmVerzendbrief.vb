@@ -70,14 +70,10 @@ Public Class FrmVerzendbrief
         objsqlcommand.CommandType = CommandType.StoredProcedure
         objsqlcommand.Parameters.AddWithValue("@Werknummer", werknummer)
         objdataAdapter.SelectCommand = objsqlcommand
-        objconnection.Open()
         ' The table is cleared so that a refill does not add the rows a second time.
         objdatasetTekeningen.Clear()
-        Try
-            objdataAdapter.Fill(objdatasetTekeningen, "Tekeningenbedrijven")
-        Finally
-            objconnection.Close()
-        End Try
+        ' Fill opens the shared connection and closes it again, also when it fails.
+        objdataAdapter.Fill(objdatasetTekeningen, "Tekeningenbedrijven")
         objbindingsource.DataSource = objdatasetTekeningen.Tables("Tekeningenbedrijven")
         TekVanBedrijvenDataGridView.AutoGenerateColumns = True
         TekVanBedrijvenDataGridView.DataSource = objbindingsource
@@ -112,12 +108,7 @@ Public Class FrmVerzendbrief
         Dim strWerknummer As String = FrmInlogscherm.CmbWerknummer.SelectedValue.ToString
         objsqlcommand.Parameters.AddWithValue("@Werknummer", strWerknummer)
         objdataAdapter.SelectCommand = objsqlcommand
-        objconnection.Open()
-        Try
-            objdataAdapter.Fill(objdatasetTekeningen, "Tekeningenbedrijven")
-        Finally
-            objconnection.Close()
-        End Try
+        objdataAdapter.Fill(objdatasetTekeningen, "Tekeningenbedrijven")
         objbindingsource.DataSource = objdatasetTekeningen.Tables("Tekeningenbedrijven")
         TekVanBedrijvenDataGridView.AutoGenerateColumns = True
         TekVanBedrijvenDataGridView.DataSource = objbindingsource
@@ -529,17 +520,12 @@ Public Class FrmVerzendbrief
         objsqlcommand.Connection = objconnection
         objsqlcommand.Parameters.AddWithValue("@Werknummer", werknummer)
         objdataAdapter.SelectCommand = objsqlcommand
-        objconnection.Open()
         If objdatasetTekeningen.Tables.Contains("AlleTekeningen") Then
             objdatasetTekeningen.Tables("AlleTekeningen").Clear()
         End If
         ' A separate table name is used, so the Tekeningenbedrijven table does not receive these
         ' rows.
-        Try
-            objdataAdapter.Fill(objdatasetTekeningen, "AlleTekeningen")
-        Finally
-            objconnection.Close()
-        End Try
+        objdataAdapter.Fill(objdatasetTekeningen, "AlleTekeningen")
         objbindingsource.DataSource = objdatasetTekeningen.Tables("AlleTekeningen")
         TekVanBedrijvenDataGridView.AutoGenerateColumns = True
         TekVanBedrijvenDataGridView.DataSource = objbindingsource
