@@ -93,9 +93,8 @@ Public Class frmWijzigenTekeningen
 
         With SqlCmdDatumsnieuw
             If TxtWijzDatum.Text <> "" Then
-                ' The conversion uses the current culture. The text was checked at the start,
-                ' before any update ran.
-                Dim Datumnieuw As Date = TxtWijzDatum.Text
+                ' Read in the current culture at the start, before any update ran.
+                Dim Datumnieuw As Date = Datumcontrole
                 .CommandType = CommandType.Text
                 .CommandText = "Update Datums SET Datum = @DatumNieuw Where DatumID = @DatumID"
                 .Connection = New SqlConnection(My.Settings.Docregdata2ConnectionString)
